@@ -1,0 +1,127 @@
+Partial Public Class EmployeeDataForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TitleLabel2 As System.Windows.Forms.Label
+    Friend WithEvents SubtitleLabel As System.Windows.Forms.Label
+    Friend WithEvents DetailLabel As System.Windows.Forms.Label
+    Friend WithEvents AllRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents IssueDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ContentLayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ReferenceLabel As System.Windows.Forms.Label
+    Friend WithEvents CircumstanceDatePicker2 As Object
+    Friend WithEvents EmployeeCodeBox As Object
+    Friend WithEvents EmployeeCodeLabel As System.Windows.Forms.Label
+    Friend WithEvents UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents UnitBox As Object
+    Friend WithEvents EmployeeNameBox As Object
+    Friend WithEvents NameLabel As System.Windows.Forms.Label
+    Friend WithEvents AmountLabel As System.Windows.Forms.Label
+    Friend WithEvents NoteLabel2 As System.Windows.Forms.Label
+    Friend WithEvents NoteBox As Object
+    Friend WithEvents DeleteButton2 As Object
+    Friend WithEvents PrimaryControl As Object
+    Friend WithEvents DataAccessor As Object
+    Dim db As DataTable
+
+    Private Sub OnTabChangedSaveAndLoad(ByVal s As Object, ByVal e As EventArgs)
+        ' Only tabs 0 to 2 are handled here; any other index saves and reloads nothing.
+        Select Case StateValue6.SelectedTab.Index
+            Case 0
+                SaveRecordAndReload()
+                ClearPrimaryFields()
+                LoadVisitsByDateRange()
+                CaNhan()
+            Case 1
+                SaveMember()
+                ClearSecondaryFields()
+                LoadHouseholdStatistics()
+                ThietBi()
+            Case 2
+                SaveMemberAmount()
+                ClearDetailFields()
+                LoadDataSourceOrInitialize()
+                ThamGiaBaoHiem()
+        End Select
+    End Sub
+    Private Sub OnTabChangedUpdateButtons(ByVal s As Object, ByVal e As EventArgs)
+        ' Only tab 2 re-enables the two extra controls.
+        Select Case StateValue6.SelectedTab.Index
+            Case 0
+                LoadVisitsByDateRange()
+                CaNhan()
+            Case 1
+                LoadHouseholdStatistics()
+                ThietBi()
+            Case 2
+                LoadYearlyRecords()
+                ThamGiaBaoHiem()
+                StateValue29.Enabled = True
+                StateValue30.Enabled = True
+            Case 3
+                LoadElectionRecords()
+                LichSuHopDong_1()
+        End Select
+    End Sub
+    Private Sub ExportGridToExcel(ByVal s As Object, ByVal ex As EventArgs)
+        ' An empty grid exits before the save dialog is shown.
+        If StateValue2.Rows.Count = 0 Then Exit Sub
+        SaveDialog.Filter = "Excell Files(*.xls)|*.xls|All Files(*.*)|*.*"
+        If SaveDialog.ShowDialog = DialogResult.OK Then
+            ' Tab 0 has its own export routine; tabs 1 to 3 write the grid straight to the chosen
+            ' file.
+            Select Case StateValue6.SelectedTab.Index
+                Case 0
+                    XuatExcel()
+                Case 1
+                    Call StateValue14.Export(StateValue2, SaveDialog.FileName)
+                Case 2
+                    Call StateValue14.Export(StateValue2, SaveDialog.FileName)
+                Case 3
+                    Call StateValue14.Export(StateValue2, SaveDialog.FileName)
+            End Select
+        End If
+    End Sub
+    Private Sub SaveRecordAndReload()
+        ' Pending grid edits are committed before the dialog opens.
+        StateValue2.UpdateData()
+        Dim f As New Form1
+        f.ShowDialog()
+        ' The dialog is always shown first, but nothing is saved unless both codes are non-empty
+        ' and the dialog set its flag.
+        If StateValue17.Text = "" Or StateValue19.Text = "" Then
+            Exit Sub
+        Else
+            If f.flag = True Then
+                _dataSource.MANV = StateValue17.Text
+                _dataSource.MATTCD = StateValue19.Text
+                _dataSource.TENTTCD = StateValue33.Text
+                _dataSource.DVTTCD = StateValue34.Text
+                ' The date is written as year/month/day without zero padding, so 5 March 2024 is
+                ' stored as "2024/3/5".
+                _dataSource.THANG = "" & StateValue36.Value.Year.ToString & "/" & StateValue36.Value.Month.ToString & "/" & StateValue36.Value.Day.ToString & ""
+                ' Every amount comes from the closed dialog, so it must be read before that dialog
+                ' object is released.
+                _dataSource.TIENKH = f.TienKH
+                _dataSource.TIENTSL1 = f.TienTSL1
+                _dataSource.TIENTSL2 = f.TienTSL2
+                _dataSource.TIENBHXH = f.TienBHXH
+                _dataSource.TIENST = f.TienST
+                _dataSource.TIENNAMVIEN = f.TienNamVien
+                _dataSource.TIENPHAUTHUAT = f.TienPhauThuat
+                _dataSource.TIENKHHGD = f.TienKHHGD
+                _dataSource.TIENDAMTANG = f.TienDamTang
+                _dataSource.TIENKHOKHAN = f.TienKhoKhan
+                _dataSource.CHONBANG = 1
+                DataAccessor = New Object
+                ' The record is looked up with the filled-in values: if any row comes back it is
+                ' updated, otherwise a new one is inserted.
+                db = DataAccessor.LoadDS(_dataSource)
+                If db.Rows.Count > 0 Then
+                    DataAccessor.UpdateInfo(_dataSource)
+                Else
+                    DataAccessor.InsertInfo(_dataSource)
+                End If
+            End If
+        End If
+    End Sub
+End Class

@@ -1,0 +1,189 @@
+Imports System.Data.SqlClient
+Partial Public Class EmployeeDataForm
+    Inherits Form
+
+    Dim _resultTable As DataTable ' ds table
+#Region "Textbox change Event"
+    ''' <summary>
+    ''' Looks up a team leader once exactly six characters are typed.
+    ''' </summary>
+    Private Sub HandleLeaderCodeKeyUp(sender As Object, e As KeyEventArgs)
+        ' A code longer than six characters is wiped. That makes the box empty, so the reset below
+        ' runs in the same key-up.
+        If StateValue19.TextLength > 6 Then
+            StateValue19.Text = ""
+        End If
+        If StateValue19.TextLength = 6 Then
+            _dataSource.MANV = StateValue19.Text
+            DataAccessor = New Object
+            Dim params As SqlParameter() = {New SqlParameter("@NV_MA", SqlDbType.Text)}
+            params(0).Value = _dataSource.MANV
+            Dim dt As DataTable = DataAccessor.getTableProcedure_CoThamSo("SP_LOAD_DOANVIEN_THEOMA", params)
+            If dt IsNot Nothing Then
+                If dt.Rows.Count > 0 Then
+                    ' Only a member whose CD_CHUCVUDOAN equals the team-leader title is accepted.
+                    ' Anyone else returns with the typed code left as is and the name and unit
+                    ' boxes untouched.
+                    If dt.Rows.Item(0).Item("CD_CHUCVUDOAN").ToString = "Tổ Trưởng" Then
+                        StateValue19.Text = dt.Rows.Item(0).Item("NV_Ma").ToString
+                        StateValue33.Text = dt.Rows.Item(0).Item("NV_Ten").ToString
+                        StateValue34.Text = dt.Rows.Item(0).Item("DV_MA").ToString
+                    Else
+                        Return
+                    End If
+                Else
+                    ' An unknown code clears the fields and returns, skipping the reload below.
+                    ClearPrimaryFields()
+                    Return
+                End If
+            End If
+        End If
+
+
+        ' An empty box resets the fields, reloads the list and re-enables the buttons.
+        If StateValue19.TextLength = 0 Then
+            ClearPrimaryFields()
+            LoadVisitsByDateRange()
+            EnableButtons()
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same six-character lookup for any member, without the leader check.
+    ''' </summary>
+    Private Sub HandleMemberCodeKeyUp(sender As Object, e As KeyEventArgs)
+        If StateValue17.TextLength > 6 Then
+            StateValue17.Text = ""
+        End If
+        If StateValue17.TextLength = 6 Then
+            _dataSource.MANV = StateValue17.Text
+            DataAccessor = New Object
+            Dim params As SqlParameter() = {New SqlParameter("@NV_MA", SqlDbType.Text)}
+            params(0).Value = _dataSource.MANV
+            Dim dt As DataTable = DataAccessor.getTableProcedure_CoThamSo("SP_LOAD_DOANVIEN_THEOMA", params)
+            If dt IsNot Nothing Then
+                If dt.Rows.Count > 0 Then
+                    StateValue17.Text = dt.Rows.Item(0).Item("NV_Ma").ToString
+                    StateValue16.Text = dt.Rows.Item(0).Item("NV_Ten").ToString
+                    StateValue15.Text = dt.Rows.Item(0).Item("DV_MA").ToString
+                Else
+                    ClearPrimaryFields()
+                    Return
+                End If
+            End If
+        End If
+
+
+        If StateValue17.TextLength = 0 Then
+            ClearPrimaryFields()
+            LoadVisitsByDateRange()
+            EnableButtons()
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same lookup for the employee code, name and unit boxes. An empty box reloads
+    ''' LoadHouseholdStatistics instead.
+    ''' </summary>
+    Private Sub HandleTeamCodeKeyUp(sender As Object, e As KeyEventArgs)
+        If EmployeeCodeBox.TextLength > 6 Then
+            EmployeeCodeBox.Text = ""
+        End If
+        If EmployeeCodeBox.TextLength = 6 Then
+            _dataSource.MANV = EmployeeCodeBox.Text
+            DataAccessor = New Object
+            Dim params As SqlParameter() = {New SqlParameter("@NV_MA", SqlDbType.Text)}
+            params(0).Value = _dataSource.MANV
+            Dim dt As DataTable = DataAccessor.getTableProcedure_CoThamSo("SP_LOAD_DOANVIEN_THEOMA", params)
+            If dt IsNot Nothing Then
+                If dt.Rows.Count > 0 Then
+                    EmployeeCodeBox.Text = dt.Rows.Item(0).Item("NV_Ma").ToString
+                    EmployeeNameBox.Text = dt.Rows.Item(0).Item("NV_Ten").ToString
+                    UnitBox.Text = dt.Rows.Item(0).Item("DV_MA").ToString
+                Else
+                    ClearSecondaryFields()
+                    Return
+                End If
+            End If
+        End If
+
+
+        If EmployeeCodeBox.TextLength = 0 Then
+            ClearSecondaryFields()
+            LoadHouseholdStatistics()
+            ResetDetails()
+        End If
+    End Sub
+    ''' <summary>
+    ''' Same lookup for StateValue24. An empty box reloads the yearly records.
+    ''' </summary>
+    Private Sub HandleCodeKeyUp(s As Object, e As KeyEventArgs)
+        If StateValue24.TextLength > 6 Then
+            StateValue24.Text = ""
+        End If
+        If StateValue24.TextLength = 6 Then
+            _dataSource.MANV = StateValue24.Text
+            DataAccessor = New Object
+            Dim params As SqlParameter() = {New SqlParameter("@NV_MA", SqlDbType.Text)}
+            params(0).Value = _dataSource.MANV
+            Dim qt As DataTable = DataAccessor.getTableProcedure_CoThamSo("SP_LOAD_DOANVIEN_THEOMA", params)
+            If qt IsNot Nothing Then
+                If qt.Rows.Count > 0 Then
+                    StateValue24.Text = qt.Rows.Item(0).Item("NV_Ma").ToString
+                    StateValue23.Text = qt.Rows.Item(0).Item("NV_Ten").ToString
+                    StateValue22.Text = qt.Rows.Item(0).Item("DV_MA").ToString
+                Else
+                    ClearDetailFields()
+                    Return
+                End If
+            End If
+        End If
+
+
+        If StateValue24.TextLength = 0 Then
+            ClearDetailFields()
+            LoadYearlyRecords()
+            RestoreButtons()
+        End If
+    End Sub
+#End Region
+    Private Sub InitializeForm(sender As Object, e As EventArgs)
+        StateValue2.DataSource = Nothing
+        LoadDataSourceOrInitialize()
+        StateValue29.Enabled = True
+        StateValue30.Enabled = True
+    End Sub
+    Private Sub SaveMonthlyDues(sender As Object, e As EventArgs)
+        StateValue2.UpdateData()
+        Dim frm As Object = New Object
+        frm.ShowDialog()
+        ' Nothing is saved unless the dialog sets flag. The amount it returns is applied to every
+        ' ticked row.
+        If frm.flag = True Then
+
+            For i As Integer = 0 To StateValue2.Rows.Count - 1
+                ' Column 1 is the tick box, and unticked rows are skipped.
+                If StateValue2.Rows(i).Cells(1).Value = True Then
+                    _dataSource.CHONBANG = 1
+                    _dataSource.MANV = StateValue2.Rows(i).Cells("NV_Ma").Value.ToString
+                    ' Only the year of the chosen date is stored, as four-digit text, even though
+                    ' the field is THANG.
+                    _dataSource.THANG = CType(StateValue25.Value, Date).Year.ToString
+                    _dataSource.SOTIEN = frm.TienTVL
+                    _dataSource.GHICHU = StateValue20.Text
+                    DataAccessor = New Object
+                    _resultTable = DataAccessor.LoadDS(_dataSource)
+                    ' If any entry is found for this member it is updated, otherwise a new one is
+                    ' inserted. This lookup runs once per ticked row.
+                    If _resultTable.Rows.Count > 0 Then
+                        DataAccessor.UpdateInfo(_dataSource)
+                    Else
+                        DataAccessor.InsertInfo(_dataSource)
+                    End If
+                End If
+            Next
+            ' Fields are cleared and the data reloaded only after every ticked row is written.
+            ClearDetailFields()
+            LoadDataSourceOrInitialize()
+            RestoreButtons()
+        End If
+    End Sub
+End Class

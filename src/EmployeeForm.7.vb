@@ -1,0 +1,273 @@
+Partial Public Class EmployeeForm
+    Inherits Form
+
+    Private Sub SaveIncrementDetails()
+        If Val(CustomerTextBox.Text) = 0 And Val(SupplierTextBox.Text) = 0 Then Exit Sub
+        If _actionMode = "ADD" Then
+            _incrementDocNo = 0
+            _commandText = "select isnull(max(nIncDoc),0) from BbPAGen..PrIncrement where cEmpCode = '" & _employeeCode & "'"
+            Dim ds As New DataSet
+            If ds.Tables(0).Rows.Count > 0 Then _incrementDocNo = ds.Tables(0).Rows(0).Item(0)
+            _incrementDocNo += 1
+            _commandText = "delete from BbPAGen..PrEarnDedu where cEmpCode = '" & _employeeCode & "'"
+            _commandText = "delete from BbPAGen..PrEarnPer where cEmpCode = '" & _employeeCode & "'"
+            _commandText = "delete from BbPAGen..PrDeduPer where cEmpCode = '" & _employeeCode & "'"
+
+            _commandText = "insert into BbPAGen..PrIncrement" & _
+                        "(cEmpCode, nIncDoc, lEffFrom, nPrevRate, nIncrement, " & _
+                        "nCurrRate, nOthers, " & _
+                        "cPrevDesgName, cCurrDesgName, cPrevDeptCode, cCurrDeptCode, cPrevCatg, cCurrCatg, " & _
+                        "cPfFlag, cEsiFlag) " & _
+                        "values('" & _employeeCode & "'," & _incrementDocNo & ",'" & Format(DatePicker.Value, "yyyy/MM/dd") & "'," & _
+                        Val(InvoiceNumberTextBox.Text) & "," & _
+                        Val(CustomerTextBox.Text) & "," & _
+                        Val(SupplierTextBox.Text) & "," & _
+                        Val(CommentTextBox.Text) & ",'" & _
+                        NameTextBox2.Text & "','" & NameTextBox2.Text & "','" & _
+                        _departmentCode & "','" & _departmentCode & "','" & _
+                        _categoryCode & "','" & _categoryCode & "','" & _
+                        IIf(SelectAllCheckBox.Checked = True, "C", "A") & "','" & _
+                        IIf(EditModeCheckBox.Checked = True, "Y", "N") & "')"
+
+            For Each earnRow As DataRow In _earningsTable.Rows
+                If earnRow.Item("EarnAmt") > 0 Then
+                    If earnRow.Item("ET") <> "C" Then
+                        _commandText = "insert into BbPAGen..PrEarnDedu(cEmpCode, cVarCode, nEDAmt) " & _
+                                    "values('" & _employeeCode & "'," & _
+                                    "'" & earnRow.Item("EarnCode") & "'," & _
+                                    earnRow.Item("EarnAmt") & " )"
+                    Else
+                        _commandText = "insert into BbPAGen..PrEarnPer(cEmpCode, cVarCode, nDeduPer) " & _
+                                    "values('" & _employeeCode & "'," & _
+                                    "'" & earnRow.Item("EarnCode") & "'," & _
+                                    earnRow.Item("EarnAmt") & " )"
+                    End If
+                End If
+            Next
+
+            For Each dr As DataRow In _branchTable.Rows
+                If dr.Item("DeduAmt") > 0 Then
+                    If dr.Item("DT") = "D" Then
+                        _commandText = "insert into BbPAGen..PrEarnDedu(cEmpCode, cVarCode, nEDAmt) " & _
+                                    "values('" & _employeeCode & "'," & _
+                                    "'" & dr.Item("DeduCode") & "'," & _
+                                    dr.Item("DeduAmt") & " )"
+                    Else
+                        _commandText = "insert into BbPAGen..PrDeduPer(cEmpCode, cVarCode, nDeduPer) " & _
+                                    "values('" & _employeeCode & "'," & _
+                                    "'" & dr.Item("DeduCode") & "'," & _
+                                    dr.Item("DeduAmt") & " )"
+                    End If
+                End If
+            Next
+
+            If SelectAllCheckBox.Checked = True Then
+                _commandText = "update BbPAGen..PrEmpMas set " & _
+                            "cPfFlag = 'C', cPfNo = '" & BreakDeduTextBox.Text.Trim & "', " & _
+                            "lPfDate = '" & Format(ToDatePicker.Value, "yyyy/MM/dd") & "', " & _
+                            "nEePfCeil = " & Val(CadreTextBox.Text) & ", " & _
+                            "nEePfPer = " & Val(CatgTextBox.Text) & ", " & _
+                            "nErPfCeil = " & Val(ShiftTextBox.Text) & ", " & _
+                            "nErPfPer = " & Val(OtMinTextBox.Text) & ", " & _
+                            "nErFpfPer = " & Val(BreakTimeTextBox.Text) & " " & _
+                            "where cEmpCode = '" & _employeeCode & "' "
+            End If
+
+            If EditModeCheckBox.Checked = True Then
+                _commandText = "update BbPAGen..PrEmpMas set " & _
+                            "bEsiElig = 1, cEsiNo = '" & DeptTextBox.Text.Trim & "', " & _
+                            "cEsiLocat = '" & DesgTextBox.Text.Trim & "', " & _
+                            "lEsiDate = '" & Format(FromDatePicker.Value, "yyyy/MM/dd") & "', " & _
+                            "nEeEsiPer = " & Val(CodeTextBox.Text) & ", " & _
+                            "nErEsiPer = " & Val(NameTextBox.Text) & " " & _
+                            "where cEmpCode = '" & _employeeCode & "' "
+            End If
+        ElseIf _actionMode = "MOD" Then
+            _incrementDocNo = _lunchCount
+            _commandText = "delete from BbPAGen..PrEarnDedu where cEmpCode = '" & _employeeCode & "'"
+            _commandText = "delete from BbPAGen..PrEarnPer where cEmpCode = '" & _employeeCode & "'"
+            _commandText = "delete from BbPAGen..PrDeduPer where cEmpCode = '" & _employeeCode & "'"
+
+            _commandText = "update BbPAGen..PrIncrement set " & _
+                        "lEffFrom = '" & Format(DatePicker.Value, "yyyy/MM/dd") & "', " & _
+                        "nPrevRate = " & Val(InvoiceNumberTextBox.Text) & ", " & _
+                        "nIncrement = " & Val(CustomerTextBox.Text) & ", " & _
+                        "nCurrRate = " & Val(SupplierTextBox.Text) & ", " & _
+                        "nOthers = " & Val(CommentTextBox.Text) & ", " & _
+                        "cPrevDesgName = '" & NameTextBox2.Text & "', cCurrDesgName = '" & NameTextBox2.Text & "', " & _
+                        "cPrevDeptCode = '" & _departmentCode & "', cCurrDeptCode = '" & _departmentCode & "', " & _
+                        "cPrevCatg = '" & _categoryCode & "', cCurrCatg = '" & _categoryCode & "', " & _
+                        "cPfFlag = '" & IIf(SelectAllCheckBox.Checked = True, "C", "A") & "', " & _
+                        "cEsiFlag = '" & IIf(EditModeCheckBox.Checked = True, "Y", "N") & "' " & _
+                        "where cEmpCode = '" & _employeeCode & "' and nIncDoc = " & _incrementDocNo
+
+            For Each earnRow As DataRow In _earningsTable.Rows
+                If earnRow.Item("EarnAmt") > 0 Then
+                    If earnRow.Item("ET") <> "C" Then
+                        _commandText = "insert into BbPAGen..PrEarnDedu(cEmpCode, cVarCode, nEDAmt) " & _
+                                    "values('" & _employeeCode & "'," & _
+                                    "'" & earnRow.Item("EarnCode") & "'," & _
+                                    earnRow.Item("EarnAmt") & " )"
+                    Else
+                        _commandText = "insert into BbPAGen..PrEarnPer(cEmpCode, cVarCode, nDeduPer) " & _
+                                    "values('" & _employeeCode & "'," & _
+                                    "'" & earnRow.Item("EarnCode") & "'," & _
+                                    earnRow.Item("EarnAmt") & " )"
+                    End If
+                End If
+            Next
+
+            For Each dr As DataRow In _branchTable.Rows
+                If dr.Item("DeduAmt") > 0 Then
+                    If dr.Item("DT") = "D" Then
+                        _commandText = "insert into BbPAGen..PrEarnDedu(cEmpCode, cVarCode, nEDAmt) " & _
+                                    "values('" & _employeeCode & "'," & _
+                                    "'" & dr.Item("DeduCode") & "'," & _
+                                    dr.Item("DeduAmt") & " )"
+                    Else
+                        _commandText = "insert into BbPAGen..PrDeduPer(cEmpCode, cVarCode, nDeduPer) " & _
+                                    "values('" & _employeeCode & "'," & _
+                                    "'" & dr.Item("DeduCode") & "'," & _
+                                    dr.Item("DeduAmt") & " )"
+                    End If
+                End If
+            Next
+
+            If SelectAllCheckBox.Checked = True Then
+                _commandText = "update BbPAGen..PrEmpMas set " & _
+                            "cPfFlag = 'C', cPfNo = '" & BreakDeduTextBox.Text.Trim & "', " & _
+                            "lPfDate = '" & Format(ToDatePicker.Value, "yyyy/MM/dd") & "', " & _
+                            "nEePfCeil = " & Val(CadreTextBox.Text) & ", " & _
+                            "nEePfPer = " & Val(CatgTextBox.Text) & ", " & _
+                            "nErPfCeil = " & Val(ShiftTextBox.Text) & ", " & _
+                            "nErPfPer = " & Val(OtMinTextBox.Text) & ", " & _
+                            "nErFpfPer = " & Val(BreakTimeTextBox.Text) & " " & _
+                            "where cEmpCode = '" & _employeeCode & "' "
+            Else
+                _commandText = "update BbPAGen..PrEmpMas set " & _
+                            "cPfFlag = 'A' " & _
+                            "where cEmpCode = '" & _employeeCode & "' "
+            End If
+
+            If EditModeCheckBox.Checked = True Then
+                _commandText = "update BbPAGen..PrEmpMas set " & _
+                            "bEsiElig = 1, cEsiNo = '" & DeptTextBox.Text.Trim & "', " & _
+                            "cEsiLocat = '" & DesgTextBox.Text.Trim & "', " & _
+                            "lEsiDate = '" & Format(FromDatePicker.Value, "yyyy/MM/dd") & "', " & _
+                            "nEeEsiPer = " & Val(CodeTextBox.Text) & ", " & _
+                            "nErEsiPer = " & Val(NameTextBox.Text) & " " & _
+                            "where cEmpCode = '" & _employeeCode & "' "
+            Else
+                _commandText = "update BbPAGen..PrEmpMas set " & _
+                            "bEsiElig = 0 " & _
+                            "where cEmpCode = '" & _employeeCode & "' "
+            End If
+        End If
+    End Sub
+
+    Public Sub ResetForm()
+
+    End Sub
+
+    Public Sub RefreshAll()
+        ResetForm2()
+    End Sub
+
+    Private Sub ApplyEmployeeCode(ByVal code As String)
+
+    End Sub
+
+    Private Sub OnEffectiveFromToggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles SubscribeCheckBox.CheckedChanged
+        If _formMode = "MOD" Then
+            If SubscribeCheckBox.Checked = True Then
+                If Year(StartDatePicker.Value) = 1900 Then
+                    StartDatePicker.Value = Format(Now, "yyyy/MM/dd")
+                End If
+                StartDatePicker.Enabled = True
+                PhoneInput.Enabled = True
+            Else
+                StartDatePicker.Value = "1900/01/01"
+                StartDatePicker.Enabled = False
+                PhoneInput.Enabled = False
+            End If
+        End If
+    End Sub
+
+    Private Sub OnEnterMovesNext(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles mq8Tb.KeyDown, mLn1k7Yd9DneRw.KeyDown, Rti25wP.KeyDown, Qs2_j.KeyDown, qt.KeyDown, Coj71.KeyDown, sFc4A8dx9b.KeyDown, qr.KeyDown, ex0GfQy.KeyDown, wZi29ycDnKg.KeyDown, Xek95Wj.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{TAB}")
+        End If
+    End Sub
+
+    Private Sub OnEffectiveDateTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartDatePicker.ValueChanged
+        If _formMode = "MOD" Then
+            If StartDatePicker.Text = "" Then
+                PhoneInput.Enabled = False
+            Else
+                PhoneInput.Enabled = True
+            End If
+        End If
+    End Sub
+
+    Private Sub ResetMainToolbar(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+        _formMode = ""
+        _cachedSelection.ToolStripLabel1.Text = ""
+        _cachedSelection.ToolStripLabel3.Text = ""
+        _cachedSelection.MenuStrip.Visible = True
+    End Sub
+
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.MdiParent = _cachedSelection
+        Me.Dock = DockStyle.Fill
+        _cachedSelection.ToolStripLabel1.Text = "EMPLOYEE MAST"
+        _cachedSelection.ToolStripLabel3.Text = ""
+        _cachedSelection.MenuStrip.Visible = False
+
+        ToolbarContextMenu.Items.Clear()
+        ToolbarContextMenu.Items.Add("!NONE!")
+        ToolbarContextMenu.Items.Add("A +ve")
+        ToolbarContextMenu.Items.Add("A -ve")
+        ToolbarContextMenu.Items.Add("A1 +ve")
+        ToolbarContextMenu.Items.Add("A1 -ve")
+        ToolbarContextMenu.Items.Add("B +ve")
+        ToolbarContextMenu.Items.Add("B -ve")
+        ToolbarContextMenu.Items.Add("O +ve")
+        ToolbarContextMenu.Items.Add("O -ve")
+        ToolbarContextMenu.Items.Add("AB +ve")
+        ToolbarContextMenu.Items.Add("AB -ve")
+        ToolbarContextMenu.Items.Add("A1B +ve")
+        ToolbarContextMenu.Items.Add("A1B -ve")
+
+        ItemContextMenu.Items.Clear()
+        ItemContextMenu.Items.Add("Weekly Off is Random")
+        ItemContextMenu.Items(0).Tag = 0
+        ItemContextMenu.Items(0).ForeColor = Color.Red
+        ItemContextMenu.Items.Add("SUNDAY")
+        ItemContextMenu.Items(1).Tag = 1
+        ItemContextMenu.Items.Add("MONDAY")
+        ItemContextMenu.Items(2).Tag = 2
+        ItemContextMenu.Items.Add("TUESDAY")
+        ItemContextMenu.Items(3).Tag = 3
+        ItemContextMenu.Items.Add("WEDNESDAY")
+        ItemContextMenu.Items(4).Tag = 4
+        ItemContextMenu.Items.Add("THURSDAY")
+        ItemContextMenu.Items(5).Tag = 5
+        ItemContextMenu.Items.Add("FRIDAY")
+        ItemContextMenu.Items(6).Tag = 6
+        ItemContextMenu.Items.Add("SATURDAY")
+        ItemContextMenu.Items(7).Tag = 7
+        For i = 1 To 7
+            ItemContextMenu.Items(i).ForeColor = Color.RoyalBlue
+        Next
+
+        InitializeDataTables()
+
+        ResetForm2()
+        LoadLookups()
+
+        AgreeCheckBox.Checked = False
+        NewMenuItem.Visible = False
+        DeleteMenuItem.Visible = False
+    End Sub
+
+End Class
