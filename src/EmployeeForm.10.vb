@@ -12,6 +12,7 @@ Partial Public Class EmployeeForm
         _employeeEsiCeil = 0
         _commandText = "select * from BbPAGen..PrParam "
         Dim dS02 As New DataSet
+        _dbConnection.Fill(dS02, _commandText)
 
         ' If PrParam returns several rows, the values from the last row win.
         For Each dR05 As DataRow In dS02.Tables(0).Rows
@@ -37,6 +38,7 @@ Partial Public Class EmployeeForm
 
         _commandText = "select *  from BbPAGen..PrDeptMas order by cDeptName "
         Dim dS07 As New DataSet
+        _dbConnection.Fill(dS07, _commandText)
         For Each dR09 As DataRow In dS07.Tables(0).Rows
             TreeContextMenu.Items.Add(dR09("cDeptName"))
             TreeContextMenu.Items(_itemIndex).Tag = dR09("cDeptCode")
@@ -58,6 +60,7 @@ Partial Public Class EmployeeForm
 
         _commandText = "select * from BbPAGen..PrBranMas order by cBranName "
         Dim dS03 As New DataSet
+        _dbConnection.Fill(dS03, _commandText)
         For Each dR01 As DataRow In dS03.Tables(0).Rows
             ListContextMenu.Items.Add(dR01("cBranName"))
             ListContextMenu.Items(_itemIndex).Tag = dR01("cBranCode")
@@ -78,6 +81,7 @@ Partial Public Class EmployeeForm
 
         _commandText = "select * from BbPAGen..PrBankMas order by cBankName "
         Dim dS05 As New DataSet
+        _dbConnection.Fill(dS05, _commandText)
         For Each dR03 As DataRow In dS05.Tables(0).Rows
             TabContextMenu.Items.Add(dR03("cBankName"))
             TabContextMenu.Items(_itemIndex).Tag = dR03("cBankCode")
@@ -93,6 +97,7 @@ Partial Public Class EmployeeForm
 
         _commandText = "select * from BbPAGen..PrCategory order by cCatgName "
         Dim DS01 As New DataSet
+        _dbConnection.Fill(DS01, _commandText)
         For Each dR02 As DataRow In DS01.Tables(0).Rows
             NotifyContextMenu.Items.Add(dR02("cCatgName"))
             NotifyContextMenu.Items(_itemIndex).Tag = dR02("cCatg")
@@ -110,6 +115,7 @@ Partial Public Class EmployeeForm
         ' Only shifts whose code ends in A are offered.
         _commandText = "select * from BbAtten..PrShiftMas where RIGHT(cShift,1)='A' order by cShiftName "
         Dim dS04 As New DataSet
+        _dbConnection.Fill(dS04, _commandText)
         For Each dR04 As DataRow In dS04.Tables(0).Rows
             StatusContextMenu.Items.Add(dR04("cShiftName"))
             StatusContextMenu.Items(_itemIndex).Tag = dR04("cShift")
@@ -184,6 +190,7 @@ Partial Public Class EmployeeForm
                 ' Quotes are doubled so the shift code cannot end the literal.
                 _commandText = "select a.*from BbAtten..PrShiftMas a where a.cShift = '" & _bloodGroup.Replace("'", "''") & "' "
                 Dim dS201 As New DataSet
+                _dbConnection.Fill(dS201, _commandText)
                 ' If several rows match, the last one fills the boxes.
                 For Each dR201 As DataRow In dS201.Tables(0).Rows
                     RemarksTextBox.Text = dR201("nMBrkTime")
@@ -193,7 +200,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub SelectCategoryValue(sender As Object, e As ToolStripItemClickedEventArgs) Handles ValueContextMenu.ItemClicked
+    Private Sub SelectCategoryValue(sender As Object, e As ToolStripItemClickedEventArgs) Handles ItemContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             AddressTextBox.Text = e.ClickedItem.Text.Trim
             ' Tag is converted to Integer, so it must hold a numeric value.
@@ -201,7 +208,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub ShowCalcMode(sender As Object, e As EventArgs) Handles CalcModeButton.Click
+    Private Sub ShowCalcMode(sender As Object, e As EventArgs) Handles SaveMenuItem2.Click
 
         _lookupType = "CALC"
         _filterCadre = ""
@@ -244,10 +251,10 @@ Partial Public Class EmployeeForm
             If _lookupType = "DESG" Or _lookupType = "REGN" Then
 
             Else
-                If DetailPanel.Visible Then
-                    ' The grid size follows DetailPanel: a height of 500 gives a footer of 400 and
+                If FindPanel.Visible Then
+                    ' The grid size follows FindPanel: a height of 500 gives a footer of 400 and
                     ' a grid of 330.
-                    FooterPanel2.Height = DetailPanel.Height - 100
+                    FooterPanel2.Height = FindPanel.Height - 100
                     ItemsGrid.Height = FooterPanel2.Height - 70
                     ItemsGrid.Visible = True
                     InputTextBox.ReadOnly = False
@@ -261,11 +268,11 @@ Partial Public Class EmployeeForm
             If _lookupType = "DESG" Or _lookupType = "REGN" Then
 
             Else
-                If DetailPanel.Visible Then
+                If FindPanel.Visible Then
                     ' On focus, the grid reopens only while no name is shown or no code has been
                     ' picked.
                     If InputTextBox.Text.Trim = "" Or _filterCadre.Trim = "" Then
-                        FooterPanel2.Height = DetailPanel.Height - 100
+                        FooterPanel2.Height = FindPanel.Height - 100
                         ItemsGrid.Height = FooterPanel2.Height - 70
                         ItemsGrid.Visible = True
                         InputTextBox.ReadOnly = False
@@ -395,7 +402,7 @@ Partial Public Class EmployeeForm
         End Try
     End Sub
 
-    Private Sub SelectCategoryCode(sender As Object, e As ToolStripItemClickedEventArgs) Handles CodeContextMenu.ItemClicked
+    Private Sub SelectCategoryCode(sender As Object, e As ToolStripItemClickedEventArgs) Handles GridContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             ReferenceTextBox.Text = e.ClickedItem.Text.Trim
             ' Tag is converted to String.
@@ -412,7 +419,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub SelectPeriodType(sender As Object, e As ToolStripItemClickedEventArgs) Handles PeriodContextMenu.ItemClicked
+    Private Sub SelectPeriodType(sender As Object, e As ToolStripItemClickedEventArgs) Handles HistoryContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             CodeTextBox2.Text = e.ClickedItem.Text.Trim
             _accountNumber = e.ClickedItem.Tag
@@ -424,7 +431,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub SelectWeekDay(sender As Object, e As ToolStripItemClickedEventArgs) Handles WeekDayContextMenu.ItemClicked
+    Private Sub SelectWeekDay(sender As Object, e As ToolStripItemClickedEventArgs) Handles RowContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             ' A week day is kept only for a WEEKLY period; otherwise both fields are cleared.
             If CodeTextBox2.Text.ToUpper.Trim = "WEEKLY" Then

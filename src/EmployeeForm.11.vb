@@ -46,7 +46,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub OnMenuItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles PresetMenuStrip.ItemClicked
+    Private Sub OnMenuItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles RowContextMenu2.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             SearchTextBox.Text = e.ClickedItem.Text.Trim
         End If

@@ -2,7 +2,7 @@ Partial Class EmployeeForm
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents MainPanel As System.Windows.Forms.Panel
-    Friend WithEvents _findPanel As System.Windows.Forms.Panel
+    Friend WithEvents FindPanel As System.Windows.Forms.Panel
     Friend WithEvents SearchTextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents FilterTextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents StatusLabel As System.Windows.Forms.Label

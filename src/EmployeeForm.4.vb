@@ -55,7 +55,7 @@ Partial Public Class EmployeeForm
         _cachedSelection.ToolStripLabel3.Text = "NEW"
         ' AgreeCheckBox follows _allowEdit, and only the exact value "Y" ticks it.
         If _allowEdit = "Y" Then AgreeCheckBox.Checked = True Else AgreeCheckBox.Checked = False
-        ModifyPanel.Visible = False
+        FindPanel.Visible = False
         SearchBox.ReadOnly = False
         ' Emptying the table means new mode never starts with rows left over from a modify
         ' listing.
@@ -88,7 +88,7 @@ Partial Public Class EmployeeForm
     Public Sub EnterModifyMode()
         _cachedSelection.ToolStripLabel3.Text = "MODIFY"
         If _allowEdit = "Y" Then AgreeCheckBox.Checked = True Else AgreeCheckBox.Checked = False
-        ModifyPanel.Visible = True
+        FindPanel.Visible = True
         EmailTextBox.ReadOnly = True
         PhoneTextBox.ReadOnly = True
         CityTextBox.ReadOnly = True
@@ -113,6 +113,7 @@ Partial Public Class EmployeeForm
         ' spaces on the earlier fragments keep the clauses apart.
         _commandText = _commandText & "order by a.cEmpName "
         Dim employeeData As New DataSet
+        _dbConnection.Fill(employeeData, _commandText)
         For Each employeeRow As DataRow In employeeData.Tables(0).Rows
             _currentRow2 = _employeeTable.NewRow
             _currentRow2("FSel") = False

@@ -19,7 +19,7 @@ Partial Public Class EmployeeForm
             AgreeCheckBox.Checked = False
         End If
 
-        HeaderPanel.Visible = True
+        FindPanel.Visible = True
         EmailTextBox.ReadOnly = True
         PhoneTextBox.ReadOnly = True
         CityTextBox.ReadOnly = True
@@ -54,6 +54,7 @@ Partial Public Class EmployeeForm
         _commandText = _commandText & "order by a.cEmpName "
 
         Dim lodset As New DataSet
+        _dbConnection.Fill(lodset, _commandText)
 
         For Each dr As DataRow In lodset.Tables(0).Rows
 
@@ -119,7 +120,7 @@ Partial Public Class EmployeeForm
     Public Sub ResetForm2()
         _cachedSelection.ToolStripLabel3.Text = ""
 
-        HeaderPanel.Dock = DockStyle.Fill
+        FindPanel.Dock = DockStyle.Fill
 
         If _allowEdit = "Y" Then
             AgreeCheckBox.Checked = True
@@ -127,7 +128,7 @@ Partial Public Class EmployeeForm
             AgreeCheckBox.Checked = False
         End If
 
-        HeaderPanel.Visible = False
+        FindPanel.Visible = False
 
         QuantityPicker.Value = 0
         AmountPicker.Value = 0
@@ -145,6 +146,7 @@ Partial Public Class EmployeeForm
         _commandText = "select * from BbPAGen..PrParam where cDivCode = '" & _divisionCode & "'"
 
         Dim lodset As New DataSet
+        _dbConnection.Fill(lodset, _commandText)
 
         For Each dr1 As DataRow In lodset.Tables(0).Rows
 
@@ -218,7 +220,7 @@ Partial Public Class EmployeeForm
 
         ' The footer is kept 120 pixels shorter than the header, which fills its container. For
         ' example, a 500-pixel header gives a 380-pixel footer.
-        FooterPanel2.Height = HeaderPanel.Height - 120
+        FooterPanel2.Height = FindPanel.Height - 120
 
         _designationCode = ""
         _departmentCode = ""
@@ -250,6 +252,7 @@ Partial Public Class EmployeeForm
         ' Clearing the data set and setting the index to 0 makes navigation start again from the
         ' first record.
         _dataSet.Clear()
+        _dbConnection.Fill(_dataSet, _commandText)
         _currentIndex = 0
 
         LinesGrid.Columns.Item("EarnAmt").ReadOnly = True
@@ -282,7 +285,7 @@ Partial Public Class EmployeeForm
             AgreeCheckBox.Checked = False
         End If
 
-        HeaderPanel.Visible = True
+        FindPanel.Visible = True
         EmailTextBox.ReadOnly = True
         PhoneTextBox.ReadOnly = True
         CityTextBox.ReadOnly = True
@@ -316,6 +319,7 @@ Partial Public Class EmployeeForm
         _commandText = _commandText & "order by a.cEmpName "
 
         Dim lodset As New DataSet
+        _dbConnection.Fill(lodset, _commandText)
 
         For Each dr As DataRow In lodset.Tables(0).Rows
 

@@ -148,6 +148,7 @@ Partial Public Class EmployeeForm
 
             _commandText = "SELECT isnull(max(cEmpCode),'') FROM BbPAGen..PrEmpMas "
             Dim xData = New DataSet
+            _dbConnection.Fill(xData, _commandText)
             If xData.Tables(0).Rows.Count > 0 Then
                 _employeeCode = xData.Tables(0).Rows(0).Item(0).ToString.Trim
             End If
@@ -166,6 +167,7 @@ Partial Public Class EmployeeForm
                         "'" + DiscountTextBox.Text.Trim + "','" + _cadre.Trim + "', '" + _filterText.Trim + "', '','" + _attendanceCalcType + "', 0, 0, 0, 0, 0, 0, 0," &
                         Val(RemarksTextBox.Text) & "," & Val(LimitTextBox.Text) & "," & IIf(ShowHiddenCheckBox.Checked = True, 1, 0) & "," & IIf(ActiveCheckBox.Checked = True, 1, 0) &
                         ",'" & _accountNumber & "','" & _weekStartDay & "') "
+            _dbConnection.Execute(_commandText)
             _commandText = "insert into BbPAGen..PrEmpPer(cEmpCode, cAdd1, cAdd2, cAdd3, cCityName, cPinCode, cStateName, cQual," +
                 " cBlood, nExpYear, nExpMonth, cConPerson, cPerMail, cPerMobile, cComAdd1, cComAdd2, cComAdd3, cComCity, cComState, cComPin)" +
                 " values('" + _employeeCode.Trim + "','" + CountryInput.Text.ToUpper.Trim + "','" + MobileInput.Text.ToUpper.ToUpper + "','" +
@@ -173,6 +175,7 @@ Partial Public Class EmployeeForm
                     TotalCodeInput.Text.ToUpper.Trim + "','" + SearchTextBox3.Text.Trim + "'," & QuantityPicker.Value & "," & AmountPicker.Value & ",'" + AddressInput.Text.ToUpper.Trim + "','" +
                     OptionalInput.Text.Trim + "','" + ExtraInput.Text.Trim + "','" + RemarksInput.Text.ToUpper.Trim + "','" + DetailsInput.Text.ToUpper.Trim + "','" + ContactInput.Text.ToUpper.Trim + "','" +
                     CommentInput.Text.ToUpper.Trim + "','" + ReferenceInput.Text.ToUpper.Trim + "','" + SummaryInput.Text.Trim + "'" & Val(Me.SearchTextBox.Text) & ") "
+            _dbConnection.Execute(_commandText)
             DeletePhoto()
             ResetForm()
             SaveIncrementDetails()
@@ -208,9 +211,11 @@ Partial Public Class EmployeeForm
                     ", bOtSalCalc = " & IIf(ShowHiddenCheckBox.Checked = True, 1, 0) &
                     ", bLunchDedu = " & IIf(ActiveCheckBox.Checked = True, 1, 0) &
                     ", lresigndate = '', cReason = '', bWorking = 1 where cEmpCode='" & _employeeCode.Trim & "'"
+                _dbConnection.Execute(_commandText)
 
 
                 _commandText = "delete from  BbPAGen..PrEmpPer  where cEmpCode = '" + _employeeCode.Trim + "'"
+                _dbConnection.Execute(_commandText)
                 _commandText = "insert into BbPAGen..PrEmpPer(cEmpCode, cAdd1, cAdd2, cAdd3, cCityName, cPinCode, cStateName, cQual," +
                     " cBlood, nExpYear, nExpMonth, cConPerson, cPerMail, cPerMobile, cComAdd1, cComAdd2, cComAdd3, cComCity, cComState, cComPin)" +
                     " values('" + _employeeCode.Trim + "','" + CountryInput.Text.ToUpper.Trim + "','" + MobileInput.Text.ToUpper.ToUpper + "','" +
@@ -218,11 +223,13 @@ Partial Public Class EmployeeForm
                         TotalCodeInput.Text.ToUpper.Trim + "','" + SearchTextBox3.Text.Trim + "'," & QuantityPicker.Value & "," & AmountPicker.Value & ",'" + AddressInput.Text.ToUpper.Trim + "','" +
                         OptionalInput.Text.Trim + "','" + ExtraInput.Text.Trim + "','" + RemarksInput.Text.ToUpper.Trim + "','" + DetailsInput.Text.ToUpper.Trim + "','" + ContactInput.Text.ToUpper.Trim + "','" +
                         CommentInput.Text.ToUpper.Trim + "','" + ReferenceInput.Text.ToUpper.Trim + "','" + SummaryInput.Text.Trim + "') "
+                _dbConnection.Execute(_commandText)
                 DeletePhoto()
                 ResetForm()
             Else
                 _commandText = "update BbPAGen..PrEmpMas set lresigndate = '" + Format(StartDatePicker.Value, "yyyy/MM/dd") +
                     "', cReason = '" + PhoneInput.Text.Trim + "', bWorking = 0 where cEmpCode='" + _employeeCode.Trim + "'"
+                _dbConnection.Execute(_commandText)
             End If
             SaveIncrementDetails()
 
@@ -234,8 +241,11 @@ Partial Public Class EmployeeForm
                                    "Are you sure do you want to continue?", "LORNEREX Payroll", MessageBoxButtons.YesNo,
                                   MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
                     _commandText = "delete from  BbPAGen..PrEmpPhoto  where cEmpCode = '" + _employeeCode + "'"
+                    _dbConnection.Execute(_commandText)
                     _commandText = "delete from  BbPAGen..PrEmpPer  where cEmpCode = '" + _employeeCode + "'"
+                    _dbConnection.Execute(_commandText)
                     _commandText = "delete from  BbPAGen..PrEmpMas  where cEmpCode = '" + _employeeCode + "'"
+                    _dbConnection.Execute(_commandText)
 
                 Else
                     MessageBox.Show("Deletion Aborted...")

@@ -7,11 +7,15 @@ Partial Public Class EmployeeForm
             _incrementDocNo = 0
             _commandText = "select isnull(max(nIncDoc),0) from BbPAGen..PrIncrement where cEmpCode = '" & _employeeCode & "'"
             Dim ds As New DataSet
+            _dbConnection.Fill(ds, _commandText)
             If ds.Tables(0).Rows.Count > 0 Then _incrementDocNo = ds.Tables(0).Rows(0).Item(0)
             _incrementDocNo += 1
             _commandText = "delete from BbPAGen..PrEarnDedu where cEmpCode = '" & _employeeCode & "'"
+            _dbConnection.Execute(_commandText)
             _commandText = "delete from BbPAGen..PrEarnPer where cEmpCode = '" & _employeeCode & "'"
+            _dbConnection.Execute(_commandText)
             _commandText = "delete from BbPAGen..PrDeduPer where cEmpCode = '" & _employeeCode & "'"
+            _dbConnection.Execute(_commandText)
 
             _commandText = "insert into BbPAGen..PrIncrement" & _
                         "(cEmpCode, nIncDoc, lEffFrom, nPrevRate, nIncrement, " & _
@@ -28,6 +32,7 @@ Partial Public Class EmployeeForm
                         _categoryCode & "','" & _categoryCode & "','" & _
                         IIf(SelectAllCheckBox.Checked = True, "C", "A") & "','" & _
                         IIf(EditModeCheckBox.Checked = True, "Y", "N") & "')"
+            _dbConnection.Execute(_commandText)
 
             For Each earnRow As DataRow In _earningsTable.Rows
                 If earnRow.Item("EarnAmt") > 0 Then
@@ -36,11 +41,13 @@ Partial Public Class EmployeeForm
                                     "values('" & _employeeCode & "'," & _
                                     "'" & earnRow.Item("EarnCode") & "'," & _
                                     earnRow.Item("EarnAmt") & " )"
+                        _dbConnection.Execute(_commandText)
                     Else
                         _commandText = "insert into BbPAGen..PrEarnPer(cEmpCode, cVarCode, nDeduPer) " & _
                                     "values('" & _employeeCode & "'," & _
                                     "'" & earnRow.Item("EarnCode") & "'," & _
                                     earnRow.Item("EarnAmt") & " )"
+                        _dbConnection.Execute(_commandText)
                     End If
                 End If
             Next
@@ -52,11 +59,13 @@ Partial Public Class EmployeeForm
                                     "values('" & _employeeCode & "'," & _
                                     "'" & dr.Item("DeduCode") & "'," & _
                                     dr.Item("DeduAmt") & " )"
+                        _dbConnection.Execute(_commandText)
                     Else
                         _commandText = "insert into BbPAGen..PrDeduPer(cEmpCode, cVarCode, nDeduPer) " & _
                                     "values('" & _employeeCode & "'," & _
                                     "'" & dr.Item("DeduCode") & "'," & _
                                     dr.Item("DeduAmt") & " )"
+                        _dbConnection.Execute(_commandText)
                     End If
                 End If
             Next
@@ -71,6 +80,7 @@ Partial Public Class EmployeeForm
                             "nErPfPer = " & Val(OtMinTextBox.Text) & ", " & _
                             "nErFpfPer = " & Val(BreakTimeTextBox.Text) & " " & _
                             "where cEmpCode = '" & _employeeCode & "' "
+                _dbConnection.Execute(_commandText)
             End If
 
             If EditModeCheckBox.Checked = True Then
@@ -81,12 +91,16 @@ Partial Public Class EmployeeForm
                             "nEeEsiPer = " & Val(CodeTextBox.Text) & ", " & _
                             "nErEsiPer = " & Val(NameTextBox.Text) & " " & _
                             "where cEmpCode = '" & _employeeCode & "' "
+                _dbConnection.Execute(_commandText)
             End If
         ElseIf _actionMode = "MOD" Then
             _incrementDocNo = _lunchCount
             _commandText = "delete from BbPAGen..PrEarnDedu where cEmpCode = '" & _employeeCode & "'"
+            _dbConnection.Execute(_commandText)
             _commandText = "delete from BbPAGen..PrEarnPer where cEmpCode = '" & _employeeCode & "'"
+            _dbConnection.Execute(_commandText)
             _commandText = "delete from BbPAGen..PrDeduPer where cEmpCode = '" & _employeeCode & "'"
+            _dbConnection.Execute(_commandText)
 
             _commandText = "update BbPAGen..PrIncrement set " & _
                         "lEffFrom = '" & Format(DatePicker.Value, "yyyy/MM/dd") & "', " & _
@@ -100,6 +114,7 @@ Partial Public Class EmployeeForm
                         "cPfFlag = '" & IIf(SelectAllCheckBox.Checked = True, "C", "A") & "', " & _
                         "cEsiFlag = '" & IIf(EditModeCheckBox.Checked = True, "Y", "N") & "' " & _
                         "where cEmpCode = '" & _employeeCode & "' and nIncDoc = " & _incrementDocNo
+            _dbConnection.Execute(_commandText)
 
             For Each earnRow As DataRow In _earningsTable.Rows
                 If earnRow.Item("EarnAmt") > 0 Then
@@ -108,11 +123,13 @@ Partial Public Class EmployeeForm
                                     "values('" & _employeeCode & "'," & _
                                     "'" & earnRow.Item("EarnCode") & "'," & _
                                     earnRow.Item("EarnAmt") & " )"
+                        _dbConnection.Execute(_commandText)
                     Else
                         _commandText = "insert into BbPAGen..PrEarnPer(cEmpCode, cVarCode, nDeduPer) " & _
                                     "values('" & _employeeCode & "'," & _
                                     "'" & earnRow.Item("EarnCode") & "'," & _
                                     earnRow.Item("EarnAmt") & " )"
+                        _dbConnection.Execute(_commandText)
                     End If
                 End If
             Next
@@ -124,11 +141,13 @@ Partial Public Class EmployeeForm
                                     "values('" & _employeeCode & "'," & _
                                     "'" & dr.Item("DeduCode") & "'," & _
                                     dr.Item("DeduAmt") & " )"
+                        _dbConnection.Execute(_commandText)
                     Else
                         _commandText = "insert into BbPAGen..PrDeduPer(cEmpCode, cVarCode, nDeduPer) " & _
                                     "values('" & _employeeCode & "'," & _
                                     "'" & dr.Item("DeduCode") & "'," & _
                                     dr.Item("DeduAmt") & " )"
+                        _dbConnection.Execute(_commandText)
                     End If
                 End If
             Next
@@ -143,10 +162,12 @@ Partial Public Class EmployeeForm
                             "nErPfPer = " & Val(OtMinTextBox.Text) & ", " & _
                             "nErFpfPer = " & Val(BreakTimeTextBox.Text) & " " & _
                             "where cEmpCode = '" & _employeeCode & "' "
+                _dbConnection.Execute(_commandText)
             Else
                 _commandText = "update BbPAGen..PrEmpMas set " & _
                             "cPfFlag = 'A' " & _
                             "where cEmpCode = '" & _employeeCode & "' "
+                _dbConnection.Execute(_commandText)
             End If
 
             If EditModeCheckBox.Checked = True Then
@@ -157,12 +178,75 @@ Partial Public Class EmployeeForm
                             "nEeEsiPer = " & Val(CodeTextBox.Text) & ", " & _
                             "nErEsiPer = " & Val(NameTextBox.Text) & " " & _
                             "where cEmpCode = '" & _employeeCode & "' "
+                _dbConnection.Execute(_commandText)
             Else
                 _commandText = "update BbPAGen..PrEmpMas set " & _
                             "bEsiElig = 0 " & _
                             "where cEmpCode = '" & _employeeCode & "' "
+                _dbConnection.Execute(_commandText)
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Loads the opened employee's salary details, the inverse of SaveIncrementDetails: the
+    ''' earnings and deduction amounts, the increment history with its latest increment, and the
+    ''' P.F. and E.S.I. parts of PrEmpMas.
+    ''' </summary>
+    Private Sub LoadSalaryDetails(ByVal code As String)
+        Dim amountOf = Function(table As String, column As String, varCode As Object) As Double
+                           Return Val(_dbConnection.Scalar("select " & column & " from " & table & " where cEmpCode = ? and cVarCode = ?", code, varCode) & "")
+                       End Function
+        For Each earnRow As DataRow In _earningsTable.Rows
+            If earnRow.Item("ET") <> "C" Then
+                earnRow.Item("EarnAmt") = amountOf("BbPAGen..PrEarnDedu", "nEDAmt", earnRow.Item("EarnCode"))
+            Else
+                earnRow.Item("EarnAmt") = amountOf("BbPAGen..PrEarnPer", "nDeduPer", earnRow.Item("EarnCode"))
+            End If
+        Next
+        For Each dr As DataRow In _branchTable.Rows
+            If dr.Item("DT") = "D" Then
+                dr.Item("DeduAmt") = amountOf("BbPAGen..PrEarnDedu", "nEDAmt", dr.Item("DeduCode"))
+            Else
+                dr.Item("DeduAmt") = amountOf("BbPAGen..PrDeduPer", "nDeduPer", dr.Item("DeduCode"))
+            End If
+        Next
+
+        _departmentTable.Clear()
+        _lunchCount = 0
+        InvoiceNumberTextBox.Text = "" : CustomerTextBox.Text = "" : SupplierTextBox.Text = "" : CommentTextBox.Text = ""
+        Dim increments As New DataSet
+        _dbConnection.Fill(increments, "select * from BbPAGen..PrIncrement where cEmpCode = ? order by nIncDoc", code)
+        ' Oldest first, so the fields end up holding the latest increment.
+        For Each incRow As DataRow In increments.Tables(0).Rows
+            _departmentTable.Rows.Add(incRow("nIncDoc"), incRow("lEffFrom"), incRow("nPrevRate"), incRow("nIncrement"), incRow("nCurrRate"), incRow("nOthers"),
+                                      incRow("cPrevDesgName"), incRow("cCurrDesgName"), incRow("cPrevDeptCode"), incRow("cCurrDeptCode"), incRow("cPrevCatg"), incRow("cCurrCatg"))
+            _lunchCount = incRow("nIncDoc")
+            DatePicker.Value = incRow("lEffFrom")
+            InvoiceNumberTextBox.Text = incRow("nPrevRate")
+            CustomerTextBox.Text = incRow("nIncrement")
+            SupplierTextBox.Text = incRow("nCurrRate")
+            CommentTextBox.Text = incRow("nOthers")
+        Next
+
+        Dim master As New DataSet
+        _dbConnection.Fill(master, "select * from BbPAGen..PrEmpMas where cEmpCode = ?", code)
+        For Each empRow As DataRow In master.Tables(0).Rows
+            SelectAllCheckBox.Checked = empRow("cPfFlag").ToString.Trim = "C"
+            BreakDeduTextBox.Text = empRow("cPfNo").ToString.Trim
+            If empRow("lPfDate").ToString.Trim <> "" Then ToDatePicker.Value = empRow("lPfDate")
+            CadreTextBox.Text = empRow("nEePfCeil")
+            CatgTextBox.Text = empRow("nEePfPer")
+            ShiftTextBox.Text = empRow("nErPfCeil")
+            OtMinTextBox.Text = empRow("nErPfPer")
+            BreakTimeTextBox.Text = empRow("nErFpfPer")
+            EditModeCheckBox.Checked = empRow("bEsiElig")
+            DeptTextBox.Text = empRow("cEsiNo").ToString.Trim
+            DesgTextBox.Text = empRow("cEsiLocat").ToString.Trim
+            If empRow("lEsiDate").ToString.Trim <> "" Then FromDatePicker.Value = empRow("lEsiDate")
+            CodeTextBox.Text = empRow("nEeEsiPer")
+            NameTextBox.Text = empRow("nErEsiPer")
+        Next
     End Sub
 
     Public Sub ResetForm()
@@ -193,7 +277,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub OnEnterMovesNext(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles mq8Tb.KeyDown, mLn1k7Yd9DneRw.KeyDown, Rti25wP.KeyDown, Qs2_j.KeyDown, qt.KeyDown, Coj71.KeyDown, sFc4A8dx9b.KeyDown, qr.KeyDown, ex0GfQy.KeyDown, wZi29ycDnKg.KeyDown, Xek95Wj.KeyDown
+    Private Sub OnEnterMovesNext(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles NameInput.KeyDown, AddressInput.KeyDown, ZipCodeInput.KeyDown, StateInput.KeyDown, CountryInput.KeyDown, FaxInput.KeyDown, MobileInput.KeyDown, WebsiteInput.KeyDown, CompanyInput.KeyDown, ReferenceInput.KeyDown, RemarksInput.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{TAB}")
         End If

@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class EmployeeForm
     Inherits Form
 
-    Private _dbConnection As Object = New Object
+    Private _dbConnection As Object = New PayrollConnection
     Private _dataSet As New DataSet
 
     Public Sub LoadEmployee(ByVal code As String)
@@ -22,6 +22,7 @@ Partial Public Class EmployeeForm
         _commandText = "select a.*, b.cDeptName, c.cBranName, d.cCatgName, e.cShiftName from  BbPAGen..PrEmpMas a Inner Join BbPAGen..PrDeptMas b On b.cDeptCode = a.cDeptCode Inner Join BbPAGen..PrBranMas c On c.cBranCode = a.cBranCode Inner Join BbPAGen..PrCategory d On d.cCatg = a.cCatg Left Outer Join BbAtten..PrShiftMas e On e.cShift = a.cGenCode where a.cEmpCode='" & code & "'"
 
         Dim employeeData As New DataSet
+        _dbConnection.Fill(employeeData, _commandText)
         Dim bankIndex, weekDayIndex As Integer
         Dim row As DataRow
         For Each row In employeeData.Tables(0).Rows
@@ -146,6 +147,7 @@ Partial Public Class EmployeeForm
         _commandText = "select * from  BbPAGen..PrEmpPer where cEmpCode='" & code & "'"
 
         Dim personalData As New DataSet
+        _dbConnection.Fill(personalData, _commandText)
 
 
         Dim personalRow As DataRow
@@ -181,7 +183,7 @@ Partial Public Class EmployeeForm
         _salaryAmount = 1
         ThumbnailPicture.Refresh()
 
-        N_q1mn(code)
+        LoadSalaryDetails(code)
 
 
         If _formMode = "ADD" Or _formMode = "MOD" Then
@@ -226,6 +228,7 @@ Partial Public Class EmployeeForm
     Private Sub DeletePhoto()
         If FileDialog.FileName = "" Then Exit Sub
         _commandText = "Delete BbPAGen..PrEmpPhoto where cEmpCode = '" & _employeeCode & "' "
+        _dbConnection.Execute(_commandText)
         InsertPhoto(_employeeCode)
     End Sub
 
@@ -256,6 +259,8 @@ Partial Public Class EmployeeForm
 
     Sub New()
         InitializeComponent()
+        _divisionCode = PayrollConnection.DivisionCode
+        _cachedSelection = Application.OpenForms("MainForm")
     End Sub
 
     Public Sub InsertPhoto(ByVal employeeCode As String)

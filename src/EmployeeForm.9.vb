@@ -60,6 +60,7 @@ Partial Public Class EmployeeForm
         If Not _isNewRecord Then : _commandText = _commandText & " and cVarCode <> 'E003' " : End If
         _commandText = _commandText & "order by nSeqNo "
         Dim dst_Earn As New DataSet
+        _dbConnection.Fill(dst_Earn, _commandText)
         For Each dr_Allow As DataRow In dst_Earn.Tables(0).Rows
             _currentRow = _earningsTable.NewRow
             _currentRow.Item("Sno1") = dr_Allow.Item("nSeqNo")
@@ -109,6 +110,7 @@ Partial Public Class EmployeeForm
         ' Only deduction types A and D are listed, and D001 and D003 are always left out.
         _commandText = "select cVarCode, cVarName, nSeqNo, cDeduType from BbPAGen..PrVarMas where cVarType = 'D' and cDeduType in ('A','D') and cVarCode not in ('D001','D003') order by nSeqNo "
         Dim dst_Dedu As New DataSet
+        _dbConnection.Fill(dst_Dedu, _commandText)
         For Each dr_Dedu1 As DataRow In dst_Dedu.Tables(0).Rows
             _currentRow = _branchTable.NewRow
             _currentRow.Item("Sno2") = dr_Dedu1.Item("nSeqNo")
@@ -155,25 +157,25 @@ Partial Public Class EmployeeForm
     ''' The code box is editable only in ADD or MOD mode. The state is reapplied on every focus, so
     ''' a mode change takes effect the next time the box is entered.
     ''' </summary>
-    Private Sub ApplyReadOnlyState(ByVal sender As System.Object, ByVal s As EventArgs) Handles txt_EmpCode.GotFocus
+    Private Sub ApplyReadOnlyState(ByVal sender As System.Object, ByVal s As EventArgs) Handles EmailInput.GotFocus
         If _formMode = "ADD" Or _formMode = "MOD" Then
             sender.readonly = False
         Else : sender.readonly = True : End If
     End Sub
 
-    Private Sub SendTabOnEnterKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles EntryBox1.KeyDown, EntryBox2.KeyDown, EntryBox3.KeyDown, EntryBox4.KeyDown _
-                                                                                                    , EntryBox5.KeyDown, EntryBox6.KeyDown, EntryBox7.KeyDown, txt_EmpCode.KeyDown
+    Private Sub SendTabOnEnterKey(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SummaryInput.KeyDown, DetailsInput.KeyDown, ContactInput.KeyDown, CommentInput.KeyDown _
+                                                                                                    , ExtraInput.KeyDown, OptionalInput.KeyDown, ReferenceCodeInput.KeyDown, EmailInput.KeyDown
         ' Sending Tab moves focus along the form's tab order, so the tab order sets the field
         ' sequence.
         If e.KeyCode = Keys.Enter Then : System.Windows.Forms.SendKeys.Send("{TAB}") : End If
     End Sub
 
-    Private Sub SendTabOnEnterKeyAlt(sender As System.Object, e As KeyEventArgs) Handles EntryBox8.KeyDown, EntryBox9.KeyDown, EntryBox10.KeyDown, EntryBox11.KeyDown, EntryBox12.KeyDown _
-                                                                            , EntryBox13.KeyDown, EntryBox14.KeyDown, EntryBox15.KeyDown, EntryBox16.KeyDown, EntryBox17.KeyDown
+    Private Sub SendTabOnEnterKeyAlt(sender As System.Object, e As KeyEventArgs) Handles TotalCodeInput.KeyDown, SearchTextBox3.KeyDown, CityTextBox.KeyDown, AddressTextBox.KeyDown, LimitTextBox.KeyDown _
+                                                                            , CodeTextBox2.KeyDown, ReferenceTextBox.KeyDown, RemarksTextBox.KeyDown, NotesTextBox.KeyDown, DiscountTextBox.KeyDown
         If e.KeyCode = Keys.Enter Then : System.Windows.Forms.SendKeys.Send("{TAB}") : End If
     End Sub
 
-    Private Sub SendTabOnEnterKeyOther(sender As System.Object, e As KeyEventArgs) Handles EntryBox18.KeyDown, EntryBox19.KeyDown
+    Private Sub SendTabOnEnterKeyOther(sender As System.Object, e As KeyEventArgs) Handles TaxTextBox.KeyDown, SearchTextBox.KeyDown
         If e.KeyCode = Keys.Enter Then : System.Windows.Forms.SendKeys.Send("{TAB}") : End If
     End Sub
 
@@ -231,7 +233,7 @@ Partial Public Class EmployeeForm
     End Sub
     Private Sub CloseLookupAndLoad(sender As System.Object, e As System.EventArgs) Handles OpenMenuItem.Click
         If _formMode = "MOD" Or _formMode = "DEL" Or _formMode = "FIND" Then
-            pnl_Window1.Visible = False
+            FindPanel.Visible = False
             ' _employeeCode is empty after a multi-row click, but Open is disabled in that case.
             LoadEmployee(_employeeCode.Trim) : AgreeCheckBox.Enabled = True : TotalInput.Focus()
         End If
@@ -284,6 +286,7 @@ Partial Public Class EmployeeForm
         Dim Ds_Dept As DataSet
         Dim dr_Emp As DataRow
         Ds_Dept = New DataSet
+        _dbConnection.Fill(Ds_Dept, _commandText)
         For Each dr_Emp In Ds_Dept.Tables(0).Rows
             _currentRow2 = _salaryTable.NewRow
             _currentRow2("UpdName") = dr_Emp.Item("cDeptName")
@@ -303,7 +306,7 @@ Partial Public Class EmployeeForm
         Else : MessageBox.Show("Should be select Mimimum One Employee...") : FooterPanel2.Visible = False : End If
     End Sub
 
-    Private Sub ApplyBulkUpdate(sender As System.Object, e As System.EventArgs) Handles ApplyUpdateButton.Click
+    Private Sub ApplyBulkUpdate(sender As System.Object, e As System.EventArgs) Handles OkButton.Click
         If temp_UpdCode = "DEPT" Then
             If _filterCadre.Trim <> "" Then
                 ' Each statement stops right after "cEmpCode = '", so an employee code and a
@@ -339,7 +342,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub HideLookupPanel(sender As System.Object, e As System.EventArgs) Handles CloseLookupButton.Click
+    Private Sub HideLookupPanel(sender As System.Object, e As System.EventArgs) Handles CancelButton.Click
         FooterPanel2.Visible = False
     End Sub
 
@@ -351,6 +354,7 @@ Partial Public Class EmployeeForm
         Dim Ds_Dept As DataSet
         Dim dr_Emp As DataRow
         Ds_Dept = New DataSet
+        _dbConnection.Fill(Ds_Dept, _commandText)
         For Each dr_Emp In Ds_Dept.Tables(0).Rows
             _currentRow2 = _salaryTable.NewRow
             _currentRow2("UpdName") = dr_Emp.Item("cBranName")
@@ -369,6 +373,7 @@ Partial Public Class EmployeeForm
         Dim Ds_Dept As DataSet
         Dim dr_Emp As DataRow
         Ds_Dept = New DataSet
+        _dbConnection.Fill(Ds_Dept, _commandText)
         For Each dr_Emp In Ds_Dept.Tables(0).Rows
             _currentRow2 = _salaryTable.NewRow
             _currentRow2("UpdName") = dr_Emp.Item("cShiftName")
@@ -389,7 +394,7 @@ Partial Public Class EmployeeForm
         _salaryTable.Clear() : InputTextBox.Text = ""
     End Sub
 
-    Private Sub OnToolStripItemClicked(sender As System.Object, e As ToolStripItemClickedEventArgs) Handles LookupMenuStrip.ItemClicked
+    Private Sub OnToolStripItemClicked(sender As System.Object, e As ToolStripItemClickedEventArgs) Handles TreeContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             EmailTextBox.Text = e.ClickedItem.Text.Trim
             ' The menu text is shown, while the code comes from Tag. Every item must carry a

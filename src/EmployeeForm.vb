@@ -16,7 +16,6 @@ Partial Public Class EmployeeForm
     ''' fields unhooks those handlers from the old control and hooks them to the new one.
     ''' Setting a field to Nothing leaves its handlers attached to no control.
     ''' </summary>
-    Friend WithEvents _titleLabel As Label
     Friend WithEvents _employeeTextBox As TextBox
     Friend WithEvents _openFileDialog As OpenFileDialog
     Friend WithEvents _signaturePictureBox As PictureBox
@@ -47,7 +46,6 @@ Partial Public Class EmployeeForm
     Friend WithEvents _pinTextBox As TextBox
     Friend WithEvents _address2TextBox As TextBox
     Friend WithEvents _address3TextBox As TextBox
-    Friend WithEvents _cityTextBox As TextBox
     Friend WithEvents _captionLabel12 As Label
     Friend WithEvents _captionLabel31 As Label
     Friend WithEvents _captionLabel41 As Label
@@ -63,10 +61,9 @@ Partial Public Class EmployeeForm
     Friend WithEvents _captionLabel24 As Label
     Friend WithEvents _personMailTextBox As TextBox
     Friend WithEvents _panTextBox As TextBox
-    Friend WithEvents _birthDatePicker As DateTimePicker
     Friend WithEvents _yearNumericUpDown As NumericUpDown
     Friend WithEvents _monthNumericUpDown As NumericUpDown
-    Friend WithEvents _captionLabel9 As Label
+    Friend WithEvents PanNoLabel As Label
     Friend WithEvents _fatherTextBox As TextBox
     Friend WithEvents _qualificationTextBox As TextBox
     Friend WithEvents _captionLabel27 As Label
@@ -82,9 +79,7 @@ Partial Public Class EmployeeForm
     Friend WithEvents _captionLabel59 As Label
     Friend WithEvents _designationTextBox As TextBox
     Friend WithEvents _departmentTextBox As TextBox
-    Friend WithEvents _branchTextBox As TextBox
     Friend WithEvents _weekOffTextBox As TextBox
-    Friend WithEvents _shiftTextBox As TextBox
     Friend WithEvents _staffRadioButton As RadioButton
     Friend WithEvents _workerRadioButton As RadioButton
     Friend WithEvents _captionLabel20 As Label
@@ -102,9 +97,8 @@ Partial Public Class EmployeeForm
     Friend WithEvents _resiMenuItem As ToolStripMenuItem
     Friend WithEvents _modifiedLabel As Label
     Friend WithEvents _updateButton As Button
-    Friend WithEvents _cancelButton As Button
     Friend WithEvents _updateTextBox As TextBox
-    Friend WithEvents _captionLabel25 As Label
+    Friend WithEvents BankLabel As Label
     Friend WithEvents _captionLabel23 As Label
     Friend WithEvents _categoryTextBox As TextBox
     Friend WithEvents _bankTextBox As TextBox
@@ -144,7 +138,6 @@ Partial Public Class EmployeeForm
     Friend WithEvents _hourAttendanceMonthlySalaryMenuItem As ToolStripMenuItem
     Friend WithEvents _updateGrid As DataGridView
     Friend WithEvents _findBranchTextBox As TextBox
-    Friend WithEvents _branchLabel As Label
     Friend WithEvents _findDepartmentTextBox As TextBox
     Friend WithEvents _departmentLabel As Label
     Friend WithEvents _findBranchContextMenu As ContextMenuStrip

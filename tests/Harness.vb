@@ -1,0 +1,65 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' Starts the program's main window on a fresh database, opens forms from its menu and answers
+''' the message boxes and dialogs that they show, through the real dialogs.
+''' </summary>
+Public Module Harness
+
+    ''' <summary>The texts of the message boxes answered so far, oldest first.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly _answers As New Queue(Of DialogResult)
+    Private WithEvents _timer As New Timer With {.Interval = 50}
+
+    Public Function StartMainWindow() As MainForm
+        For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+            open.Close()
+        Next
+        File.Delete(Path.Combine(Path.GetDirectoryName(GetType(MainForm).Assembly.Location), "payroll.db"))
+        Messages.Clear() : _answers.Clear()
+        Dim main As New MainForm
+        main.Show()
+        Application.DoEvents()
+        _timer.Start()
+        Return main
+    End Function
+
+    Public Function OpenFromMenu(ByVal main As MainForm, ByVal caption As String) As Form
+        For Each top As ToolStripMenuItem In main.MenuStrip.Items
+            For Each item As ToolStripItem In top.DropDownItems
+                If item.Text = caption Then item.PerformClick()
+            Next
+        Next
+        Application.DoEvents()
+        Return main.ActiveMdiChild
+    End Function
+
+    ''' <summary>Runs a toolbar command of the main window as a click on its button.</summary>
+    Public Sub Command(ByVal main As MainForm, ByVal caption As String)
+        main.ToolStrip.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = caption).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The next message boxes are answered with these buttons; any other gets OK.</summary>
+    Public Sub Answer(ByVal ParamArray results() As DialogResult)
+        For Each result In results
+            _answers.Enqueue(result)
+        Next
+    End Sub
+
+    Private Sub CloseDialog() Handles _timer.Tick
+        For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If open.Modal AndAlso TypeOf open IsNot MainForm Then
+                Messages.Add(String.Join(" ", open.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & MessageText(open))
+                open.DialogResult = If(_answers.Count > 0, _answers.Dequeue(), DialogResult.OK)
+            End If
+        Next
+    End Sub
+
+    Private Function MessageText(ByVal dialog As Form) As String
+        Dim field = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Return If(field Is Nothing, "", CStr(field.GetValue(dialog)))
+    End Function
+
+End Module
