@@ -173,7 +173,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub SelectMenuItem(sender As Object, e As ToolStripItemClickedEventArgs) Handles ItemContextMenu.ItemClicked
+    Private Sub SelectMenuItem(sender As Object, e As ToolStripItemClickedEventArgs) Handles ToolbarContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             SearchTextBox3.Text = e.ClickedItem.Text.Trim
         End If
@@ -210,7 +210,7 @@ Partial Public Class EmployeeForm
 
     Private Sub ShowCalcMode(sender As Object, e As EventArgs) Handles SaveMenuItem2.Click
 
-        _lookupType = "CALC"
+        temp_UpdCode = "CALC"
         _filterCadre = ""
         InputTextBox.Text = ""
 
@@ -248,7 +248,7 @@ Partial Public Class EmployeeForm
     Private Sub ShowUpdatePanel(sender As Object, e As EventArgs) Handles InputTextBox.DoubleClick
         If _formMode <> "" Then
             ' DESG and REGN lookups never open the option grid from here.
-            If _lookupType = "DESG" Or _lookupType = "REGN" Then
+            If temp_UpdCode = "DESG" Or temp_UpdCode = "REGN" Then
 
             Else
                 If FindPanel.Visible Then
@@ -265,7 +265,7 @@ Partial Public Class EmployeeForm
 
     Private Sub ShowUpdatePanelIfEmpty(sender As Object, e As EventArgs) Handles InputTextBox.GotFocus
         If _formMode <> "" Then
-            If _lookupType = "DESG" Or _lookupType = "REGN" Then
+            If temp_UpdCode = "DESG" Or temp_UpdCode = "REGN" Then
 
             Else
                 If FindPanel.Visible Then

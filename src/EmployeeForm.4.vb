@@ -53,6 +53,7 @@ Partial Public Class EmployeeForm
 
     Public Sub EnterNewMode()
         _cachedSelection.ToolStripLabel3.Text = "NEW"
+        _formMode = "ADD"
         ' AgreeCheckBox follows _allowEdit, and only the exact value "Y" ticks it.
         If _allowEdit = "Y" Then AgreeCheckBox.Checked = True Else AgreeCheckBox.Checked = False
         FindPanel.Visible = False
@@ -87,6 +88,7 @@ Partial Public Class EmployeeForm
     End Sub
     Public Sub EnterModifyMode()
         _cachedSelection.ToolStripLabel3.Text = "MODIFY"
+        _formMode = "MOD"
         If _allowEdit = "Y" Then AgreeCheckBox.Checked = True Else AgreeCheckBox.Checked = False
         FindPanel.Visible = True
         EmailTextBox.ReadOnly = True

@@ -13,6 +13,7 @@ Partial Public Class EmployeeForm
         ' _cachedSelection is declared as Object, so ToolStripLabel3 is resolved by late binding
         ' at run time.
         _cachedSelection.ToolStripLabel3.Text = "DELETE"
+        _formMode = "DEL"
         If _allowEdit = "Y" Then
             AgreeCheckBox.Checked = True
         Else
@@ -229,7 +230,8 @@ Partial Public Class EmployeeForm
         _bankCode = ""
         _bloodGroup = ""
         _filterCadre = ""
-        _actionMode = ""
+        _formMode = ""
+        _attendanceCalcType = ""
 
         _itemIndex = 0
 
@@ -277,6 +279,7 @@ Partial Public Class EmployeeForm
 
         ResetForm2()
         _cachedSelection.ToolStripLabel3.Text = "FIND"
+        _formMode = "FIND"
 
 
         If _allowEdit = "Y" Then
@@ -407,7 +410,8 @@ Partial Public Class EmployeeForm
                 _currentIndex = _dataSet.Tables(0).Rows.Count - 1
         End Select
 
-        ' Loads the employee whose code is in the current row of the first table.
+        ' Loads the employee whose code is in the current row of the first table, for modifying.
+        _formMode = "MOD"
         LoadEmployee(CStr(_dataSet.Tables(0).Rows(CInt(_currentIndex))("cEmpCode")))
     End Sub
 

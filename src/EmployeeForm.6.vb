@@ -148,9 +148,11 @@ Partial Public Class EmployeeForm
 
             _commandText = "SELECT isnull(max(cEmpCode),'') FROM BbPAGen..PrEmpMas "
             Dim xData = New DataSet
-            _dbConnection.Fill(xData, _commandText)
+            ' The next free code: the name's first letter and a serial one above the highest code
+            ' with that letter, five characters in all.
+            _dbConnection.Fill(xData, _commandText & "where cEmpCode like ?", _employeeCode & "%")
             If xData.Tables(0).Rows.Count > 0 Then
-                _employeeCode = xData.Tables(0).Rows(0).Item(0).ToString.Trim
+                _employeeCode = _employeeCode & Format(Val(Mid(xData.Tables(0).Rows(0).Item(0).ToString.Trim, 2)) + 1, "0000")
             End If
 
             _commandText = "insert into  BbPAGen..PrEmpMas(cDivCode, cEmpCode, cEmpName, ccatg, cDeptCode, cfhname, cDesgName, csex," +
@@ -162,11 +164,11 @@ Partial Public Class EmployeeForm
                     SearchBox.Text.ToUpper.Trim + "','" + _categoryCode.Trim + "','" + _departmentCode + "','" + TotalInput.Text.ToUpper.Trim + "','" +
                     NameTextBox2.Text.ToUpper.Trim + "','" + _gender.Trim + "','" + Format(ExpiryDatePicker.Value, "yyyy/MM/dd") + "','" + Format(BirthDatePicker.Value, "yyyy/MM/dd") + "'," +
                     "'A',''," +
-                    "0,'','','" + NotesTextBox.Text.Trim + "'," & _incrementCount & ",1,'" + EmailInput.Text.ToUpper.Trim + "','','','',1,'" + _employeeCodeText + "','','R','" + _bloodGroup + "','','','','" + ReferenceCodeInput.Text.ToUpper.Trim + "'," +
+                    "0,'','','" + NotesTextBox.Text.Trim + "'," & _incrementCount & ",1,'" + EmailInput.Text.ToUpper.Trim + "','','','',1,'" + _employeeCodeText + "','" + _bankCode + "','R','" + _bloodGroup + "','','','','" + ReferenceCodeInput.Text.ToUpper.Trim + "'," +
                         "'" + NameInput.Text.Trim + "','" + ZipCodeInput.Text.Trim() + "','" + _branchCode2 + "','','" + CityInput.Text.Trim + "'," +
                         "'" + DiscountTextBox.Text.Trim + "','" + _cadre.Trim + "', '" + _filterText.Trim + "', '','" + _attendanceCalcType + "', 0, 0, 0, 0, 0, 0, 0," &
                         Val(RemarksTextBox.Text) & "," & Val(LimitTextBox.Text) & "," & IIf(ShowHiddenCheckBox.Checked = True, 1, 0) & "," & IIf(ActiveCheckBox.Checked = True, 1, 0) &
-                        ",'" & _accountNumber & "','" & _weekStartDay & "') "
+                        ",'" & _accountNumber & "','" & _weekStartDay & "'," & Val(Me.SearchTextBox.Text) & ") "
             _dbConnection.Execute(_commandText)
             _commandText = "insert into BbPAGen..PrEmpPer(cEmpCode, cAdd1, cAdd2, cAdd3, cCityName, cPinCode, cStateName, cQual," +
                 " cBlood, nExpYear, nExpMonth, cConPerson, cPerMail, cPerMobile, cComAdd1, cComAdd2, cComAdd3, cComCity, cComState, cComPin)" +
@@ -174,7 +176,7 @@ Partial Public Class EmployeeForm
                     WebsiteInput.Text.ToUpper.Trim + "','" + CompanyInput.Text.ToUpper.Trim + "','" + FaxInput.Text.Trim + "','" + StateInput.Text.ToUpper.Trim + "','" +
                     TotalCodeInput.Text.ToUpper.Trim + "','" + SearchTextBox3.Text.Trim + "'," & QuantityPicker.Value & "," & AmountPicker.Value & ",'" + AddressInput.Text.ToUpper.Trim + "','" +
                     OptionalInput.Text.Trim + "','" + ExtraInput.Text.Trim + "','" + RemarksInput.Text.ToUpper.Trim + "','" + DetailsInput.Text.ToUpper.Trim + "','" + ContactInput.Text.ToUpper.Trim + "','" +
-                    CommentInput.Text.ToUpper.Trim + "','" + ReferenceInput.Text.ToUpper.Trim + "','" + SummaryInput.Text.Trim + "'" & Val(Me.SearchTextBox.Text) & ") "
+                    CommentInput.Text.ToUpper.Trim + "','" + ReferenceInput.Text.ToUpper.Trim + "','" + SummaryInput.Text.Trim + "') "
             _dbConnection.Execute(_commandText)
             DeletePhoto()
             ResetForm()

@@ -3,7 +3,7 @@ Partial Public Class EmployeeForm
 
     Private Sub SaveIncrementDetails()
         If Val(CustomerTextBox.Text) = 0 And Val(SupplierTextBox.Text) = 0 Then Exit Sub
-        If _actionMode = "ADD" Then
+        If _formMode = "ADD" Then
             _incrementDocNo = 0
             _commandText = "select isnull(max(nIncDoc),0) from BbPAGen..PrIncrement where cEmpCode = '" & _employeeCode & "'"
             Dim ds As New DataSet
@@ -93,7 +93,7 @@ Partial Public Class EmployeeForm
                             "where cEmpCode = '" & _employeeCode & "' "
                 _dbConnection.Execute(_commandText)
             End If
-        ElseIf _actionMode = "MOD" Then
+        ElseIf _formMode = "MOD" Then
             _incrementDocNo = _lunchCount
             _commandText = "delete from BbPAGen..PrEarnDedu where cEmpCode = '" & _employeeCode & "'"
             _dbConnection.Execute(_commandText)
@@ -340,6 +340,7 @@ Partial Public Class EmployeeForm
         ItemContextMenu.Items(6).Tag = 6
         ItemContextMenu.Items.Add("SATURDAY")
         ItemContextMenu.Items(7).Tag = 7
+        GridContextMenu.Items.Add("HOUR WEEKLY").Tag = "W"
         For i = 1 To 7
             ItemContextMenu.Items(i).ForeColor = Color.RoyalBlue
         Next

@@ -9,7 +9,6 @@ Partial Public Class EmployeeForm
     Public Sub LoadEmployee(ByVal code As String)
 
 
-        _formMode = "MOD"
         EmailTextBox.ReadOnly = True
         PhoneTextBox.ReadOnly = True
         CityTextBox.ReadOnly = True
@@ -270,16 +269,9 @@ Partial Public Class EmployeeForm
             Dim photo() As Byte = New Byte(stream.Length) {}
             reader.Read(photo, 0, stream.Length)
             stream.Close()
-            _dbConnection.Open()
             Dim sql As String = "insert into BbPAGen..PrEmpPhoto(cDivCode,cEmpCode,cPhoto)  values(?,?,?)"
-            Dim command As New OleDb.OleDbCommand(sql, _dbConnection)
-            command.Parameters.Add("@cDivCode", OleDb.OleDbType.Char, 5).Value = _divisionCode
-            command.Parameters.Add("@cEmpCode", OleDb.OleDbType.Char, 5).Value = employeeCode
-            command.Parameters.Add("@cPhoto", OleDb.OleDbType.Binary, photo.Length).Value = photo
-            command.ExecuteNonQuery()
-            _dbConnection.Close()
+            _dbConnection.Execute(sql, _divisionCode, employeeCode, photo)
         Catch ex As Exception
-            _dbConnection.Close()
             MessageBox.Show("Error In Insertphoto", "LORNEREX Payroll", MessageBoxButtons.OK, MessageBoxIcon.Error)
             MessageBox.Show(ex.ToString)
         End Try
@@ -288,11 +280,7 @@ Partial Public Class EmployeeForm
     Public Sub LoadPhoto(ByVal employeeCode As String)
         Try
             Dim sql As String = "SELECT cPhoto FROM BbPAGen..PrEmpPhoto WHERE cEmpCode = ? "
-            _dbConnection.Open()
-            Dim command As New OleDb.OleDbCommand(sql, _dbConnection)
-            command.Parameters.AddWithValue("@cEmpCode", If(employeeCode, String.Empty))
-            Dim photo As Byte() = command.ExecuteScalar
-            _dbConnection.Close()
+            Dim photo As Byte() = _dbConnection.Scalar(sql, If(employeeCode, String.Empty))
 
             If photo.Length > 0 Then
                 Dim stream As MemoryStream = New MemoryStream(photo, True)

@@ -180,7 +180,7 @@ Partial Public Class EmployeeForm
     End Sub
 
 
-    Private Sub UpdateButtonStateOnClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles FilterTextBox.TextChanged
+    Private Sub UpdateButtonStateOnClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchTextBox2.TextChanged
         ' The list is filtered only in the modes that show the employee lookup grid. In ADD the
         ' typing has no effect.
         If _formMode = "MOD" Or _formMode = "DEL" Or _formMode = "FIND" Then
@@ -300,6 +300,9 @@ Partial Public Class EmployeeForm
         ' These are the employees ticked in the results grid.
         _matchedRows = _employeeTable.Select("FSel")
         If _matchedRows.Length > 0 Then
+            For Each matchedRow As DataRow In _matchedRows
+                _dbConnection.Execute(updateSql & matchedRow("FEmpCd").ToString.Trim.Replace("'", "''") & "'")
+            Next
             ' The form is reset only when at least one employee is ticked. With none ticked, the
             ' panel closes and the current state is kept.
             MessageBox.Show("Successfull Updated...") : FooterPanel2.Visible = False : ResetForm2()

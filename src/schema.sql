@@ -59,7 +59,7 @@ insert into PrEmpMas (cDivCode, cEmpCode, cEmpName, cCatg, cDeptCode, cFhName, c
   cGenCode, cBranCode, cCadre, cAttnFrom, nLunchBrk, nOtMin) values
   ('D0001', 'A0001', 'ANAND KUMAR', 'CT001', 'DP001', 'KUMAR', 'ACCOUNTANT', 'M', '1985/04/12', '2015/06/01', 'T101', 'GENA', 'BR001', 'S', 'R', 30, 60),
   ('D0001', 'B0001', 'BHAVANI S', 'CT002', 'DP002', 'SELVAM', 'OPERATOR', 'F', '1992/11/03', '2019/02/15', 'T102', 'NGTA', 'BR002', 'W', 'M', 45, 90),
-  ('D0001', 'C0001', 'CHANDRAN R', 'CT002', 'DP003', 'RAMAN', 'STORE KEEPER', 'M', '1988/01/20', '2017/09/10', 'T103', 'GENA', 'BR001', 'W', 'H', 30, 60);
+  ('D0001', 'C0001', 'CHANDRAN R', 'CT002', 'DP003', 'RAMAN', 'STORE KEEPER', 'M', '1988/01/20', '2017/09/10', 'T103', 'GENA', 'BR001', 'W', 'W', 30, 60);
 insert into PrEmpPer (cEmpCode, cAdd1, cCityName, cStateName, cQual, cBlood) values
   ('A0001', '12 MAIN ROAD', 'CHENNAI', 'TAMIL NADU', 'B.COM', 'B +ve'),
   ('B0001', '4 LAKE STREET', 'MADURAI', 'TAMIL NADU', 'ITI', 'O +ve'),

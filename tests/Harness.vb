@@ -57,6 +57,35 @@ Public Module Harness
         Next
     End Sub
 
+    ''' <summary>Chooses an item of a right-click menu as a user does.</summary>
+    Public Sub Pick(ByVal menu As ContextMenuStrip, ByVal text As String)
+        Raise(menu, "OnItemClicked", New ToolStripItemClickedEventArgs(menu.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = text)))
+    End Sub
+
+    ''' <summary>Left-clicks a cell of a grid, as the mouse does.</summary>
+    Public Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal column As Integer = 2)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        Raise(grid, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(column, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+    End Sub
+
+    ''' <summary>Types a value into a grid cell and leaves it.</summary>
+    Public Sub EditCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As String, ByVal value As Object)
+        grid.Rows(row).Cells(column).Value = value
+        Raise(grid, "OnCellEndEdit", New DataGridViewCellEventArgs(grid.Columns(column).Index, row))
+    End Sub
+
+    Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Reads the program's database.</summary>
+    Public Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Dim data As New DataSet
+        Call New PayrollConnection().Fill(data, sql, values)
+        Return data.Tables(0)
+    End Function
+
     Private Function MessageText(ByVal dialog As Form) As String
         Dim field = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Return If(field Is Nothing, "", CStr(field.GetValue(dialog)))
