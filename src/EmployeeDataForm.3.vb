@@ -8,22 +8,22 @@ Partial Public Class EmployeeDataForm
     Friend WithEvents IssueDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents ContentLayoutPanel As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents ReferenceLabel As System.Windows.Forms.Label
-    Friend WithEvents CircumstanceDatePicker2 As Object
-    Friend WithEvents EmployeeCodeBox As Object
+    Friend WithEvents CircumstanceDatePicker2 As DateEditor
+    Friend WithEvents EmployeeCodeBox As TextEditor
     Friend WithEvents EmployeeCodeLabel As System.Windows.Forms.Label
     Friend WithEvents UnitLabel As System.Windows.Forms.Label
-    Friend WithEvents UnitBox As Object
-    Friend WithEvents EmployeeNameBox As Object
+    Friend WithEvents UnitBox As TextEditor
+    Friend WithEvents EmployeeNameBox As TextEditor
     Friend WithEvents NameLabel As System.Windows.Forms.Label
     Friend WithEvents AmountLabel As System.Windows.Forms.Label
     Friend WithEvents NoteLabel2 As System.Windows.Forms.Label
-    Friend WithEvents NoteBox As Object
-    Friend WithEvents DeleteButton2 As Object
+    Friend WithEvents NoteBox As TextEditor
+    Friend WithEvents DeleteButton2 As ToolButton
     Friend WithEvents PrimaryControl As Object
     Friend WithEvents DataAccessor As Object
     Dim db As DataTable
 
-    Private Sub OnTabChangedSaveAndLoad(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub OnTabChangedSaveAndLoad(ByVal s As Object, ByVal e As EventArgs) Handles StateValue11.Click
         ' Only tabs 0 to 2 are handled here; any other index saves and reloads nothing.
         Select Case StateValue6.SelectedTab.Index
             Case 0
@@ -43,7 +43,7 @@ Partial Public Class EmployeeDataForm
                 ThamGiaBaoHiem()
         End Select
     End Sub
-    Private Sub OnTabChangedUpdateButtons(ByVal s As Object, ByVal e As EventArgs)
+    Private Sub OnTabChangedUpdateButtons(ByVal s As Object, ByVal e As EventArgs) Handles StateValue12.Click
         ' Only tab 2 re-enables the two extra controls.
         Select Case StateValue6.SelectedTab.Index
             Case 0
@@ -62,7 +62,7 @@ Partial Public Class EmployeeDataForm
                 LichSuHopDong_1()
         End Select
     End Sub
-    Private Sub ExportGridToExcel(ByVal s As Object, ByVal ex As EventArgs)
+    Private Sub ExportGridToExcel(ByVal s As Object, ByVal ex As EventArgs) Handles StateValue13.Click
         ' An empty grid exits before the save dialog is shown.
         If StateValue2.Rows.Count = 0 Then Exit Sub
         SaveDialog.Filter = "Excell Files(*.xls)|*.xls|All Files(*.*)|*.*"
@@ -96,9 +96,9 @@ Partial Public Class EmployeeDataForm
                 _dataSource.MATTCD = StateValue19.Text
                 _dataSource.TENTTCD = StateValue33.Text
                 _dataSource.DVTTCD = StateValue34.Text
-                ' The date is written as year/month/day without zero padding, so 5 March 2024 is
-                ' stored as "2024/3/5".
-                _dataSource.THANG = "" & StateValue36.Value.Year.ToString & "/" & StateValue36.Value.Month.ToString & "/" & StateValue36.Value.Day.ToString & ""
+                ' The date is written as year/month/day with zero padding, so 5 March 2024 is
+                ' stored as "2024/03/05" and dates compare in their order.
+                _dataSource.THANG = Format(StateValue36.Value, "yyyy/MM/dd")
                 ' Every amount comes from the closed dialog, so it must be read before that dialog
                 ' object is released.
                 _dataSource.TIENKH = f.TienKH
@@ -112,7 +112,7 @@ Partial Public Class EmployeeDataForm
                 _dataSource.TIENDAMTANG = f.TienDamTang
                 _dataSource.TIENKHOKHAN = f.TienKhoKhan
                 _dataSource.CHONBANG = 1
-                DataAccessor = New Object
+                DataAccessor = New UnionMemberData
                 ' The record is looked up with the filled-in values: if any row comes back it is
                 ' updated, otherwise a new one is inserted.
                 db = DataAccessor.LoadDS(_dataSource)

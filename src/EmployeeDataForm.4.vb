@@ -26,7 +26,7 @@ Partial Public Class EmployeeDataForm
         _dataSource.ngayphatqua = IssueDatePicker.Text
         _dataSource.CHONBANG = 2
 
-        DataAccessor = New Object()
+        DataAccessor = New UnionMemberData()
         _existingRecords = DataAccessor.LoadDS(_dataSource)
         If (_existingRecords.Rows.Count > 0) Then
             ' ans is False only when No is chosen, and No is the default button, so an existing
@@ -53,7 +53,7 @@ Partial Public Class EmployeeDataForm
         _dataSource.GHICHU = StateValue20.Text
         _dataSource.CHONBANG = 3
 
-        DataAccessor = New Object()
+        DataAccessor = New UnionMemberData()
         _existingRecords = DataAccessor.LoadDS(_dataSource)
         ' Unlike SaveMember, an existing record is overwritten here without asking.
         If (_existingRecords.Rows.Count > 0) Then
@@ -63,11 +63,11 @@ Partial Public Class EmployeeDataForm
         End If
     End Sub
     Sub LoadVisitsByDateRange()
-        DataAccessor = New Object()
-        ' Built as year/month/day without zero padding and sent as text, so a single digit month
-        ' or day stays one digit.
-        Dim TUNGAY = CDate(StateValue18.Value).Year.ToString + "/" + CDate(StateValue18.Value).Month.ToString + "/" + CDate(StateValue18.Value).Day.ToString
-        Dim DENNGAY = CDate(StateValue35.Value).Year.ToString + "/" + CDate(StateValue35.Value).Month.ToString + "/" + CDate(StateValue35.Value).Day.ToString
+        DataAccessor = New UnionMemberData()
+        ' Built as year/month/day with zero padding and sent as text, so the range compares as
+        ' dates do.
+        Dim TUNGAY = Format(CDate(StateValue18.Value), "yyyy/MM/dd")
+        Dim DENNGAY = Format(CDate(StateValue35.Value), "yyyy/MM/dd")
         Dim args() As SqlParameter = New SqlParameter() _
         {
         New SqlParameter("@TUNGAY", SqlDbType.Text),
@@ -79,7 +79,7 @@ Partial Public Class EmployeeDataForm
         StateValue2.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_THAMHOI_DOANVIEN", args)
     End Sub
     Sub LoadHouseholdStatistics()
-        DataAccessor = New Object()
+        DataAccessor = New UnionMemberData()
         _dataSource.THANG = CDate(CircumstanceDatePicker2.Value).Year.ToString
         Dim args() As SqlParameter = New SqlParameter() _
        {
@@ -130,7 +130,7 @@ Partial Public Class EmployeeDataForm
         StateValue2.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_HOANCANH_DOANVIEN", args)
     End Sub
     Sub LoadYearlyRecords()
-        DataAccessor = New Object()
+        DataAccessor = New UnionMemberData()
         _dataSource.THANG = CDate(StateValue25.Value).Year.ToString
 
         Dim args() As SqlParameter = New SqlParameter() _
@@ -142,7 +142,7 @@ Partial Public Class EmployeeDataForm
         StateValue2.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_QUYTLV_DOANVIEN", args)
     End Sub
     Sub LoadElectionRecords()
-        DataAccessor = New Object()
+        DataAccessor = New UnionMemberData()
         _dataSource.THANG = CDate(StateValue27.Value).Year.ToString
 
         Dim args() As SqlParameter = New SqlParameter() _
@@ -154,7 +154,7 @@ Partial Public Class EmployeeDataForm
         StateValue2.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_BINHBAU_DOANVIEN", args)
     End Sub
     Sub LoadDataSourceOrInitialize()
-        DataAccessor = New Object()
+        DataAccessor = New UnionMemberData()
         StateValue2.DataSource = DataAccessor.getTableProcedure("LAYDL_QUYTLV_DOANVIEN")
         ' FormatGrid runs only when the grid has at least one row.
         If (StateValue2.Rows.Count <= 0) Then Exit Sub

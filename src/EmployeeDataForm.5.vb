@@ -92,7 +92,7 @@ Partial Public Class EmployeeDataForm
         StateValue31.Text = ""
     End Sub
 
-    Private Sub OnSelectedTabChanged(sender As Object, e As EventArgs)
+    Private Sub OnSelectedTabChanged(sender As Object, e As EventArgs) Handles StateValue2.CellClick
         ' Maps each tab index to its loader; tab 3 has no loader.
         Select Case StateValue6.SelectedTab.Index
             Case 0
@@ -104,7 +104,7 @@ Partial Public Class EmployeeDataForm
         End Select
     End Sub
 
-    Private Sub ClearFieldsOnTabChange(sender As Object, e As EventArgs)
+    Private Sub ClearFieldsOnTabChange(sender As Object, e As EventArgs) Handles StateValue6.Deselected
         Select Case StateValue6.SelectedTab.Index
             Case 0
                 ClearPrimaryFields()
@@ -119,7 +119,7 @@ Partial Public Class EmployeeDataForm
     ''' Each case unbinds the grid and resets only that tab's date picker to now. Tab 2 alone shows
     ''' StateValue28 to StateValue30, and tab 3 hides StateValue11 and clears no fields.
     ''' </summary>
-    Private Sub ApplyTabLayout(sender As Object, e As Object)
+    Private Sub ApplyTabLayout(sender As Object, e As Object) Handles StateValue6.SelectedIndexChanged, Me.Load
         Select Case StateValue6.SelectedTab.Index
             Case 0
                 ClearPrimaryFields()
@@ -157,7 +157,7 @@ Partial Public Class EmployeeDataForm
 
     End Sub
 
-    Private Sub FilterNumericKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterNumericKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles StateValue21.KeyPress
         ' Lets backspace (8) and '.' (46) through, and setting KeyChar to ChrW(0) drops any other
         ' key that IsNumeric rejects. Because '.' passes, "1.2.3" can still be typed.
         If (Not (Convert.ToInt32(e.KeyChar) = 8) And Not Convert.ToInt32((e.KeyChar)) = 46) Then
@@ -175,7 +175,7 @@ Partial Public Class EmployeeDataForm
     ''' <summary>
     ''' Same filter as FilterNumericKeyPress.
     ''' </summary>
-    Private Sub OnNumericKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnNumericKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles StateValue17.KeyPress, StateValue19.KeyPress, EmployeeCodeBox.KeyPress, StateValue24.KeyPress
 
         If (Not (Convert.ToInt32(e.KeyChar) = 8) And Not Convert.ToInt32((e.KeyChar)) = 46) Then
             If Not (IsNumeric(e.KeyChar)) Then

@@ -7,7 +7,7 @@ Partial Public Class EmployeeDataForm
     ''' <summary>
     ''' Looks up a team leader once exactly six characters are typed.
     ''' </summary>
-    Private Sub HandleLeaderCodeKeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub HandleLeaderCodeKeyUp(sender As Object, e As KeyEventArgs) Handles StateValue19.KeyUp
         ' A code longer than six characters is wiped. That makes the box empty, so the reset below
         ' runs in the same key-up.
         If StateValue19.TextLength > 6 Then
@@ -15,7 +15,7 @@ Partial Public Class EmployeeDataForm
         End If
         If StateValue19.TextLength = 6 Then
             _dataSource.MANV = StateValue19.Text
-            DataAccessor = New Object
+            DataAccessor = New UnionMemberData
             Dim params As SqlParameter() = {New SqlParameter("@NV_MA", SqlDbType.Text)}
             params(0).Value = _dataSource.MANV
             Dim dt As DataTable = DataAccessor.getTableProcedure_CoThamSo("SP_LOAD_DOANVIEN_THEOMA", params)
@@ -50,13 +50,13 @@ Partial Public Class EmployeeDataForm
     ''' <summary>
     ''' Same six-character lookup for any member, without the leader check.
     ''' </summary>
-    Private Sub HandleMemberCodeKeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub HandleMemberCodeKeyUp(sender As Object, e As KeyEventArgs) Handles StateValue17.KeyUp
         If StateValue17.TextLength > 6 Then
             StateValue17.Text = ""
         End If
         If StateValue17.TextLength = 6 Then
             _dataSource.MANV = StateValue17.Text
-            DataAccessor = New Object
+            DataAccessor = New UnionMemberData
             Dim params As SqlParameter() = {New SqlParameter("@NV_MA", SqlDbType.Text)}
             params(0).Value = _dataSource.MANV
             Dim dt As DataTable = DataAccessor.getTableProcedure_CoThamSo("SP_LOAD_DOANVIEN_THEOMA", params)
@@ -83,13 +83,13 @@ Partial Public Class EmployeeDataForm
     ''' Same lookup for the employee code, name and unit boxes. An empty box reloads
     ''' LoadHouseholdStatistics instead.
     ''' </summary>
-    Private Sub HandleTeamCodeKeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub HandleTeamCodeKeyUp(sender As Object, e As KeyEventArgs) Handles EmployeeCodeBox.KeyUp
         If EmployeeCodeBox.TextLength > 6 Then
             EmployeeCodeBox.Text = ""
         End If
         If EmployeeCodeBox.TextLength = 6 Then
             _dataSource.MANV = EmployeeCodeBox.Text
-            DataAccessor = New Object
+            DataAccessor = New UnionMemberData
             Dim params As SqlParameter() = {New SqlParameter("@NV_MA", SqlDbType.Text)}
             params(0).Value = _dataSource.MANV
             Dim dt As DataTable = DataAccessor.getTableProcedure_CoThamSo("SP_LOAD_DOANVIEN_THEOMA", params)
@@ -115,13 +115,13 @@ Partial Public Class EmployeeDataForm
     ''' <summary>
     ''' Same lookup for StateValue24. An empty box reloads the yearly records.
     ''' </summary>
-    Private Sub HandleCodeKeyUp(s As Object, e As KeyEventArgs)
+    Private Sub HandleCodeKeyUp(s As Object, e As KeyEventArgs) Handles StateValue24.KeyUp
         If StateValue24.TextLength > 6 Then
             StateValue24.Text = ""
         End If
         If StateValue24.TextLength = 6 Then
             _dataSource.MANV = StateValue24.Text
-            DataAccessor = New Object
+            DataAccessor = New UnionMemberData
             Dim params As SqlParameter() = {New SqlParameter("@NV_MA", SqlDbType.Text)}
             params(0).Value = _dataSource.MANV
             Dim qt As DataTable = DataAccessor.getTableProcedure_CoThamSo("SP_LOAD_DOANVIEN_THEOMA", params)
@@ -145,15 +145,15 @@ Partial Public Class EmployeeDataForm
         End If
     End Sub
 #End Region
-    Private Sub InitializeForm(sender As Object, e As EventArgs)
+    Private Sub InitializeForm(sender As Object, e As EventArgs) Handles StateValue28.Click
         StateValue2.DataSource = Nothing
         LoadDataSourceOrInitialize()
         StateValue29.Enabled = True
         StateValue30.Enabled = True
     End Sub
-    Private Sub SaveMonthlyDues(sender As Object, e As EventArgs)
+    Private Sub SaveMonthlyDues(sender As Object, e As EventArgs) Handles StateValue29.Click
         StateValue2.UpdateData()
-        Dim frm As Object = New Object
+        Dim frm As Object = New FundAmountForm
         frm.ShowDialog()
         ' Nothing is saved unless the dialog sets flag. The amount it returns is applied to every
         ' ticked row.
@@ -162,14 +162,14 @@ Partial Public Class EmployeeDataForm
             For i As Integer = 0 To StateValue2.Rows.Count - 1
                 ' Column 1 is the tick box, and unticked rows are skipped.
                 If StateValue2.Rows(i).Cells(1).Value = True Then
-                    _dataSource.CHONBANG = 1
+                    _dataSource.CHONBANG = 3
                     _dataSource.MANV = StateValue2.Rows(i).Cells("NV_Ma").Value.ToString
                     ' Only the year of the chosen date is stored, as four-digit text, even though
                     ' the field is THANG.
                     _dataSource.THANG = CType(StateValue25.Value, Date).Year.ToString
                     _dataSource.SOTIEN = frm.TienTVL
                     _dataSource.GHICHU = StateValue20.Text
-                    DataAccessor = New Object
+                    DataAccessor = New UnionMemberData
                     _resultTable = DataAccessor.LoadDS(_dataSource)
                     ' If any entry is found for this member it is updated, otherwise a new one is
                     ' inserted. This lookup runs once per ticked row.
@@ -186,4 +186,109 @@ Partial Public Class EmployeeDataForm
             RestoreButtons()
         End If
     End Sub
+#Region "Grid layout and buttons"
+    ''' <summary>
+    ''' Lays out the result grid: read-only columns sized to their contents, captioned from the
+    ''' pairs of column name and caption.
+    ''' </summary>
+    Private Sub LayOutGrid(ByVal ParamArray captions() As String)
+        For Each column As DataGridViewColumn In StateValue2.Columns
+            column.ReadOnly = True
+        Next
+        For i As Integer = 0 To captions.Length - 1 Step 2
+            If StateValue2.Columns.Contains(captions(i)) Then StateValue2.Columns(captions(i)).HeaderText = captions(i + 1)
+        Next
+        StateValue2.AutoResizeColumns()
+    End Sub
+
+    ''' <summary>The visits list.</summary>
+    Sub CaNhan()
+        LayOutGrid("CD_MANV", "Số Thẻ ĐV", "NV_Ten", "Tên ĐV", "DV_MA", "Đơn Vị", "CD_MA_TTCD", "Số Thẻ TTCĐ",
+                   "CD_TEN_TTCD", "Tên TTCĐ", "CD_DV_TTCD", "Đơn Vị TTCĐ", "CD_NGAY", "Ngày")
+    End Sub
+
+    ''' <summary>The circumstances list.</summary>
+    Sub ThietBi()
+        LayOutGrid("NV_Ma", "Mã NV", "NV_Ten", "Tên NV", "DV_MA", "Đơn Vị", "CD_NGHEO", "Nghèo", "CD_CANNGHEO", "Cận Nghèo",
+                   "CD_GHICHU", "Ghi chú", "CD_NGAYPHATQUA", "Ngày phát quà")
+    End Sub
+
+    ''' <summary>The fund's lists, with their tick column.</summary>
+    Sub ThamGiaBaoHiem()
+        FormatGrid()
+    End Sub
+
+    ''' <summary>The evaluations list.</summary>
+    Sub LichSuHopDong_1()
+        LayOutGrid("NV_Ma", "Mã NV", "NV_Ten", "Tên NV", "DV_MA", "Đơn Vị", "CD_XEPLOAI", "Xếp Loại", "CD_GHICHU", "Ghi Chú")
+    End Sub
+
+    ''' <summary>
+    ''' Lays out a fund list: its column 1 becomes a tick box (Boolean), the one column that can be
+    ''' edited, which Nhóm reads.
+    ''' </summary>
+    Sub FormatGrid()
+        Dim table As DataTable = StateValue2.DataSource
+        If table Is Nothing Then Exit Sub
+        If table.Columns(1).DataType IsNot GetType(Boolean) Then
+            Dim ticks As DataTable = table.Clone()
+            ticks.Columns(1).DataType = GetType(Boolean)
+            For Each row As DataRow In table.Rows
+                ticks.ImportRow(row)
+            Next
+            StateValue2.DataSource = ticks
+        End If
+        LayOutGrid("NV_Ma", "Mã NV", "CD_CHON", "Chọn", "NV_Ten", "Tên NV", "DV_MA", "Đơn Vị", "CD_SOTIEN", "Số Tiền", "CD_GHICHU", "Ghi Chú")
+        StateValue2.Columns(1).ReadOnly = False
+    End Sub
+
+    ''' <summary>The visits list to the file chosen in SaveDialog.</summary>
+    Sub XuatExcel()
+        StateValue14.Export(StateValue2, SaveDialog.FileName)
+    End Sub
+
+    ''' <summary>The visits tab's buttons, as ApplyTabLayout sets them.</summary>
+    Sub EnableButtons()
+        StateValue11.Visible = True
+        StateValue28.Visible = False
+        StateValue29.Visible = False
+        StateValue30.Visible = False
+    End Sub
+
+    ''' <summary>The fund tab's buttons, as ApplyTabLayout and InitializeForm set them.</summary>
+    Sub RestoreButtons()
+        StateValue11.Visible = True
+        StateValue28.Visible = True
+        StateValue29.Visible = True
+        StateValue30.Visible = True
+        StateValue29.Enabled = True
+        StateValue30.Enabled = True
+    End Sub
+
+    ''' <summary>The circumstance details that the member's code does not fill.</summary>
+    Sub ResetDetails()
+        NoteBox.Text = ""
+        IssueDatePicker.Value = DateTime.Now
+    End Sub
+
+    ''' <summary>The fund's count and total for the year.</summary>
+    Sub RefreshSummary()
+        _dataSource.THANG = CDate(StateValue25.Value).Year.ToString
+        _dataSource.CHONBANG = 4
+        Dim dt As DataTable = DataAccessor.LoadDS(_dataSource)
+        If dt.Rows.Count > 0 Then
+            StateValue32.Text = dt.Rows(0)("TONGSO").ToString
+            StateValue31.Text = dt.Rows(0)("TONGTIEN").ToString
+        End If
+    End Sub
+
+    ''' <summary>The circumstances list after a delete: laid out, the deleted member's fields cleared.</summary>
+    Sub LoadEmployeeList()
+        ThietBi()
+        EmployeeCodeBox.Text = ""
+        EmployeeNameBox.Text = ""
+        UnitBox.Text = ""
+        ResetDetails()
+    End Sub
+#End Region
 End Class

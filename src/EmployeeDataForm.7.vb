@@ -11,9 +11,9 @@ Partial Public Class EmployeeDataForm
 #Region "Sự kiện"
 
     'lưu
-    Private Sub SaveEmployeeData(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SaveEmployeeData(ByVal sender As Object, ByVal e As System.EventArgs) Handles StateValue30.Click
         StateValue2.UpdateData()
-        Dim form As Object = New Object()
+        Dim form As Object = New FundAmountForm()
         form.ShowDialog()
         ' Nothing is written unless the dialog sets flag to True.
         If form.flag = True Then
@@ -29,7 +29,7 @@ Partial Public Class EmployeeDataForm
                 _dataSource.THANG = CDate(StateValue25.Value).Year.ToString()
                 _dataSource.SOTIEN = form.TienTVL
                 _dataSource.GHICHU = StateValue20.Text
-                DataAccessor = New Object()
+                DataAccessor = New UnionMemberData()
                 ' kiem tra xem da ton tai du theo yeu cau moi chi cap nhat ko thi them moi
                 _resultTable = DataAccessor.LoadDS(_dataSource)
                 ' When the lookup returns any row the record is updated, otherwise a new one is
@@ -53,12 +53,12 @@ Partial Public Class EmployeeDataForm
     End Sub
 
     'bắt sự kiện click button xóa
-    Private Sub EnableControl(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub EnableControl(ByVal sender As Object, ByVal e As EventArgs) Handles CsvOptionButton.CheckedChanged, PdfOptionButton.CheckedChanged
         NoteBox.Enabled = True
     End Sub
 
 
-    Private Sub DeleteEmployeeData(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DeleteEmployeeData(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteButton2.Click
         _dataSource.MANV = EmployeeCodeBox.Text.Trim()
         Dim parameters = New ArrayList(1)
         parameters.Add(New SqlParameter("@MANV", _dataSource.MANV))

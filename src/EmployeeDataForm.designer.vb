@@ -2,77 +2,77 @@ Partial Class EmployeeDataForm
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents MainPanel As System.Windows.Forms.Panel
-    Friend WithEvents StateValue1 As Object
+    Friend WithEvents StateValue1 As CollapsibleSplitter
     Friend WithEvents SidePanel As System.Windows.Forms.Panel
-    Friend WithEvents StateValue2 As Object
-    Friend WithEvents StateValue3 As Object
-    Friend WithEvents StateValue4 As Object
-    Friend WithEvents StateValue5 As Object
-    Friend WithEvents StateValue6 As Object
-    Friend WithEvents StateValue7 As Object
-    Friend WithEvents StateValue8 As Object
-    Friend WithEvents StateValue9 As Object
-    Friend WithEvents StateValue10 As Object
-    Friend WithEvents StateValue11 As Object
-    Friend WithEvents StateValue12 As Object
-    Friend WithEvents StateValue13 As Object
-    Friend WithEvents StateValue14 As Object
+    Friend WithEvents StateValue2 As ResultGrid
+    Friend WithEvents StateValue3 As CaptionBar
+    Friend WithEvents StateValue4 As ButtonToolBar
+    Friend WithEvents StateValue5 As CaptionBar
+    Friend WithEvents StateValue6 As TabbedPanel
+    Friend WithEvents StateValue7 As TabPageControl
+    Friend WithEvents StateValue8 As TabPageControl
+    Friend WithEvents StateValue9 As TabPageControl
+    Friend WithEvents StateValue10 As TabPageControl
+    Friend WithEvents StateValue11 As ToolButton
+    Friend WithEvents StateValue12 As ToolButton
+    Friend WithEvents StateValue13 As ToolButton
+    Friend WithEvents StateValue14 As GridExporter
     Friend WithEvents SaveDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents HelpToolTip As System.Windows.Forms.ToolTip
     Friend WithEvents InfoLabel1 As System.Windows.Forms.Label
-    Friend WithEvents StateValue15 As Object
-    Friend WithEvents StateValue16 As Object
-    Friend WithEvents StateValue17 As Object
-    Friend WithEvents StateValue18 As Object
+    Friend WithEvents StateValue15 As TextEditor
+    Friend WithEvents StateValue16 As TextEditor
+    Friend WithEvents StateValue17 As TextEditor
+    Friend WithEvents StateValue18 As DateEditor
     Friend WithEvents InfoLabel2 As System.Windows.Forms.Label
     Friend WithEvents OptionsGroup1 As System.Windows.Forms.GroupBox
     Friend WithEvents InfoLabel3 As System.Windows.Forms.Label
     Friend WithEvents InfoLabel4 As System.Windows.Forms.Label
-    Friend WithEvents StateValue19 As Object
+    Friend WithEvents StateValue19 As TextEditor
     Friend WithEvents OptionsGroup2 As System.Windows.Forms.GroupBox
     Friend WithEvents PdfOptionButton As System.Windows.Forms.RadioButton
     Friend WithEvents CsvOptionButton As System.Windows.Forms.RadioButton
     Friend WithEvents OptionsGroup3 As System.Windows.Forms.GroupBox
-    Friend WithEvents StateValue20 As Object
-    Friend WithEvents StateValue21 As Object
+    Friend WithEvents StateValue20 As TextEditor
+    Friend WithEvents StateValue21 As TextEditor
     Friend WithEvents InfoLabel5 As System.Windows.Forms.Label
     Friend WithEvents InfoLabel6 As System.Windows.Forms.Label
     Friend WithEvents InfoLabel7 As System.Windows.Forms.Label
-    Friend WithEvents StateValue22 As Object
+    Friend WithEvents StateValue22 As TextEditor
     Friend WithEvents InfoLabel8 As System.Windows.Forms.Label
-    Friend WithEvents StateValue23 As Object
+    Friend WithEvents StateValue23 As TextEditor
     Friend WithEvents InfoLabel9 As System.Windows.Forms.Label
-    Friend WithEvents StateValue24 As Object
-    Friend WithEvents StateValue25 As Object
+    Friend WithEvents StateValue24 As TextEditor
+    Friend WithEvents StateValue25 As DateEditor
     Friend WithEvents InfoLabel10 As System.Windows.Forms.Label
     Friend WithEvents IconList As System.Windows.Forms.ImageList
-    Friend WithEvents StateValue26 As Object
+    Friend WithEvents StateValue26 As TabPageControl
     Friend WithEvents OptionsGroup4 As System.Windows.Forms.GroupBox
     Friend WithEvents InfoLabel11 As System.Windows.Forms.Label
-    Friend WithEvents StateValue27 As Object
+    Friend WithEvents StateValue27 As DateEditor
     Friend WithEvents LayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents LayoutPanel2 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents LayoutPanel3 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents OptionsGroup5 As System.Windows.Forms.GroupBox
-    Friend WithEvents StateValue28 As Object
-    Friend WithEvents StateValue29 As Object
-    Friend WithEvents StateValue30 As Object
-    Friend WithEvents StateValue31 As Object
+    Friend WithEvents StateValue28 As ToolButton
+    Friend WithEvents StateValue29 As ToolButton
+    Friend WithEvents StateValue30 As ToolButton
+    Friend WithEvents StateValue31 As TextEditor
     Friend WithEvents InfoLabel12 As System.Windows.Forms.Label
-    Friend WithEvents StateValue32 As Object
+    Friend WithEvents StateValue32 As TextEditor
     Friend WithEvents InfoLabel13 As System.Windows.Forms.Label
     Friend WithEvents InfoLabel14 As System.Windows.Forms.Label
     Friend WithEvents InfoLabel15 As System.Windows.Forms.Label
-    Friend WithEvents StateValue33 As Object
+    Friend WithEvents StateValue33 As TextEditor
     Friend WithEvents InfoLabel16 As System.Windows.Forms.Label
-    Friend WithEvents StateValue34 As Object
-    Friend WithEvents StateValue35 As Object
+    Friend WithEvents StateValue34 As TextEditor
+    Friend WithEvents StateValue35 As DateEditor
     Friend WithEvents InfoLabel17 As System.Windows.Forms.Label
-    Friend WithEvents StateValue36 As Object
+    Friend WithEvents StateValue36 As DateEditor
     Friend WithEvents InfoLabel18 As System.Windows.Forms.Label
-    Friend WithEvents StateValue37 As Object
-    Friend WithEvents StateValue38 As Object
-    Friend WithEvents StateValue39 As Object
-    Friend WithEvents StateValue40 As Object
+    Friend WithEvents StateValue37 As TextEditor
+    Friend WithEvents StateValue38 As TextEditor
+    Friend WithEvents StateValue39 As TextEditor
+    Friend WithEvents StateValue40 As TextEditor
     Friend WithEvents InfoLabel19 As System.Windows.Forms.Label
 End Class

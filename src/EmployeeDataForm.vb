@@ -105,10 +105,10 @@ Partial Public Class EmployeeDataForm
     Friend WithEvents PrimaryPanel As Object
 
     ''' <summary>
-    ''' Starts as a plain Object rather than Nothing, so this field is never Nothing until something
+    ''' Starts as an empty record rather than Nothing, so this field is never Nothing until something
     ''' reassigns it.
     ''' </summary>
-    Private _dataSource As Object = New Object
+    Private _dataSource As Object = New UnionMemberInfo
     ''' <summary>
     ''' Field initializers run before the constructor body, so this empty table exists before
     ''' InitializeComponent builds any control. It has no columns or rows until it is filled.

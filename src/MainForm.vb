@@ -18,6 +18,7 @@ Public Class MainForm
         WindowState = FormWindowState.Maximized
         Dim masters As New ToolStripMenuItem("Masters")
         masters.DropDownItems.Add("Employee Master", Nothing, Sub() OpenChild(New EmployeeForm))
+        masters.DropDownItems.Add("Chăm Lo Đoàn Viên", Nothing, Sub() OpenChild(New EmployeeDataForm))
         masters.DropDownItems.Add("Exit", Nothing, Sub() Close())
         MenuStrip.Items.Add(masters)
         ' Save stays at index 7: the employee master enables ToolStrip.Items(7) in new mode.

@@ -40,12 +40,20 @@ Public Class PayrollConnection
         connection.Open()
         Dim command As New SqliteCommand(Translate(sql), connection)
         For Each value As Object In values
-            command.Parameters.Add(New SqliteParameter With {.Value = value})
+            Dim named = TryCast(value, IDataParameter)
+            If named IsNot Nothing Then
+                command.Parameters.Add(New SqliteParameter(named.ParameterName, named.Value))
+            Else
+                command.Parameters.Add(New SqliteParameter With {.Value = value})
+            End If
         Next
         Return command
     End Function
 
-    ''' <summary>Fills data with the rows of sql; each value binds the next ? in order.</summary>
+    ''' <summary>
+    ''' Fills data with the rows of sql. Each value binds the next ? in order; a parameter binds
+    ''' its @-name.
+    ''' </summary>
     Public Sub Fill(ByVal data As DataSet, ByVal sql As String, ByVal ParamArray values() As Object)
         Using command As SqliteCommand = Open(sql, values), connection As SqliteConnection = command.Connection
             Call New SqliteDataAdapter(command).Fill(data)

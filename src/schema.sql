@@ -67,3 +67,44 @@ insert into PrEmpPer (cEmpCode, cAdd1, cCityName, cStateName, cQual, cBlood) val
 insert into PrIncrement (cEmpCode, nIncDoc, lEffFrom, nPrevRate, nIncrement, nCurrRate, nOthers, cCurrDesgName, cCurrDeptCode, cCurrCatg) values
   ('A0001', 1, '2015/06/01', 0, 18000, 18000, 1000, 'ACCOUNTANT', 'DP001', 'CT001');
 insert into PrEarnDedu values ('A0001', 'E001', 12000), ('A0001', 'E002', 6000), ('A0001', 'E004', 1000), ('A0001', 'D002', 200);
+
+-- The union-member care form (EmployeeDataForm): members, visits, circumstances, the fund and evaluations.
+create table CD_DOANVIEN (NV_Ma varchar(6) primary key, NV_Ten varchar(50) not null, DV_MA varchar(30) default '',
+  CD_CHUCVUDOAN varchar(30) default '', CD_KHOME bit default 0);
+create table CD_THAMHOI (CD_MANV varchar(6), CD_NGAY varchar(10), CD_MA_TTCD varchar(6) default '', CD_TEN_TTCD varchar(50) default '',
+  CD_DV_TTCD varchar(30) default '', CD_TIENKH numeric(12,2) default 0, CD_TIENTSL1 numeric(12,2) default 0, CD_TIENTSL2 numeric(12,2) default 0,
+  CD_TIENBHXH numeric(12,2) default 0, CD_TIENST numeric(12,2) default 0, CD_TIENNAMVIEN numeric(12,2) default 0,
+  CD_TIENPHAUTHUAT numeric(12,2) default 0, CD_TIENKHHGD numeric(12,2) default 0, CD_TIENDAMTANG numeric(12,2) default 0,
+  CD_TIENKHOKHAN numeric(12,2) default 0, primary key (CD_MANV, CD_NGAY));
+create table CD_HOANCANH (CD_MANV varchar(6), CD_NAM varchar(4), CD_NGHEO bit default 0, CD_CANNGHEO bit default 0,
+  CD_GHICHU varchar(200) default '', CD_NGAYPHATQUA varchar(10) default '', primary key (CD_MANV, CD_NAM));
+create table CD_QUYTLV (CD_MANV varchar(6), CD_NAM varchar(4), CD_SOTIEN numeric(12,2) default 0, CD_GHICHU varchar(200) default '',
+  primary key (CD_MANV, CD_NAM));
+create table CD_BINHBAU (CD_MANV varchar(6), CD_NAM varchar(4), CD_XEPLOAI varchar(30) default '', CD_GHICHU varchar(200) default '',
+  primary key (CD_MANV, CD_NAM));
+
+-- SQLite has no stored procedures: the form's procedures are named SQL, run with the callers' @-named values.
+create table StoredProcedure (Name varchar(50) primary key, Body text not null);
+insert into StoredProcedure values
+  ('LOADDS_THAMHOI_DOANVIEN', 'select t.CD_MANV, m.NV_Ten, m.DV_MA, t.CD_MA_TTCD, t.CD_TEN_TTCD, t.CD_DV_TTCD, t.CD_NGAY, t.CD_TIENKH, t.CD_TIENTSL1,
+     t.CD_TIENTSL2, t.CD_TIENBHXH, t.CD_TIENST, t.CD_TIENNAMVIEN, t.CD_TIENPHAUTHUAT, t.CD_TIENKHHGD, t.CD_TIENDAMTANG, t.CD_TIENKHOKHAN
+     from CD_THAMHOI t join CD_DOANVIEN m on m.NV_Ma = t.CD_MANV where t.CD_NGAY between @TUNGAY and @DENNGAY order by t.CD_NGAY, t.CD_MANV'),
+  ('LOADDS_HOANCANH_DOANVIEN', 'select m.NV_Ma, m.NV_Ten, m.DV_MA, h.CD_NGHEO, h.CD_CANNGHEO, h.CD_GHICHU, h.CD_NGAYPHATQUA
+     from CD_HOANCANH h join CD_DOANVIEN m on m.NV_Ma = h.CD_MANV where h.CD_NAM = @NAM
+     and (@ALL = 1 or (@NGHEO = 1 and h.CD_NGHEO = 1) or (@CANNGHEO = 1 and h.CD_CANNGHEO = 1)) order by m.NV_Ma'),
+  ('LOADDS_QUYTLV_DOANVIEN', 'select m.NV_Ma, 0 as CD_CHON, m.NV_Ten, m.DV_MA, q.CD_SOTIEN, q.CD_GHICHU
+     from CD_QUYTLV q join CD_DOANVIEN m on m.NV_Ma = q.CD_MANV where q.CD_NAM = @NAM order by m.NV_Ma'),
+  ('LOADDS_BINHBAU_DOANVIEN', 'select m.NV_Ma, m.NV_Ten, m.DV_MA, b.CD_XEPLOAI, b.CD_GHICHU
+     from CD_BINHBAU b join CD_DOANVIEN m on m.NV_Ma = b.CD_MANV where b.CD_NAM = @NAM order by m.NV_Ma'),
+  ('LAYDL_QUYTLV_DOANVIEN', 'select NV_Ma, 0 as CD_CHON, NV_Ten, DV_MA from CD_DOANVIEN order by NV_Ma'),
+  ('SP_LOAD_DOANVIEN_THEOMA', 'select NV_Ma, NV_Ten, DV_MA, CD_CHUCVUDOAN from CD_DOANVIEN where NV_Ma = @NV_MA'),
+  ('SP_CD_HOANCACHDOANVIEN_D', 'delete from CD_HOANCANH where CD_MANV = @MANV');
+
+insert into CD_DOANVIEN values
+  ('100001', 'Nguyễn Văn An', 'Phân xưởng 1', 'Tổ Trưởng', 0),
+  ('100002', 'Trần Thị Bình', 'Phân xưởng 1', 'Đoàn Viên', 0),
+  ('100003', 'Thạch Sa Rên', 'Phân xưởng 2', 'Đoàn Viên', 1),
+  ('100004', 'Lê Văn Cường', 'Phân xưởng 2', 'Tổ Trưởng', 0),
+  ('100005', 'Sơn Thị Phalla', 'Văn phòng', 'Đoàn Viên', 1);
+insert into CD_BINHBAU values
+  ('100001', '2026', 'Xuất sắc', ''), ('100002', '2026', 'Khá', ''), ('100003', '2026', 'Tốt', ''), ('100004', '2025', 'Tốt', '');

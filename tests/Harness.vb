@@ -1,6 +1,9 @@
 Imports System.IO
 Imports System.Reflection
 
+' The forms run on one UI thread: the test classes take turns.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Starts the program's main window on a fresh database, opens forms from its menu and answers
 ''' the message boxes and dialogs that they show, through the real dialogs.
@@ -9,7 +12,7 @@ Public Module Harness
 
     ''' <summary>The texts of the message boxes answered so far, oldest first.</summary>
     Public ReadOnly Messages As New List(Of String)
-    Private ReadOnly _answers As New Queue(Of DialogResult)
+    Private ReadOnly _answers As New Queue(Of KeyValuePair(Of DialogResult, Action(Of Form)))
     Private WithEvents _timer As New Timer With {.Interval = 50}
 
     Public Function StartMainWindow() As MainForm
@@ -44,15 +47,24 @@ Public Module Harness
     ''' <summary>The next message boxes are answered with these buttons; any other gets OK.</summary>
     Public Sub Answer(ByVal ParamArray results() As DialogResult)
         For Each result In results
-            _answers.Enqueue(result)
+            _answers.Enqueue(New KeyValuePair(Of DialogResult, Action(Of Form))(result, Nothing))
         Next
+    End Sub
+
+    ''' <summary>The next dialog is first filled in, then answered with result.</summary>
+    Public Sub AnswerAfter(ByVal fill As Action(Of Form), ByVal result As DialogResult)
+        _answers.Enqueue(New KeyValuePair(Of DialogResult, Action(Of Form))(result, fill))
     End Sub
 
     Private Sub CloseDialog() Handles _timer.Tick
         For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
             If open.Modal AndAlso TypeOf open IsNot MainForm Then
                 Messages.Add(String.Join(" ", open.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & MessageText(open))
-                open.DialogResult = If(_answers.Count > 0, _answers.Dequeue(), DialogResult.OK)
+                Dim answer = If(_answers.Count > 0, _answers.Dequeue(), New KeyValuePair(Of DialogResult, Action(Of Form))(DialogResult.OK, Nothing))
+                If answer.Value IsNot Nothing Then answer.Value.Invoke(open)
+                ' A button that gives the answer is clicked, so that its own Click runs too.
+                Dim button = AllControls(open).OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = answer.Key)
+                If button IsNot Nothing Then button.PerformClick() Else open.DialogResult = answer.Key
             End If
         Next
     End Sub
@@ -84,6 +96,10 @@ Public Module Harness
         Dim data As New DataSet
         Call New PayrollConnection().Fill(data, sql, values)
         Return data.Tables(0)
+    End Function
+
+    Public Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
     Private Function MessageText(ByVal dialog As Form) As String
