@@ -53,7 +53,7 @@ Partial Public Class EmployeeDataForm
     End Sub
 
     'bắt sự kiện click button xóa
-    Private Sub EnableControl(ByVal sender As Object, ByVal e As EventArgs) Handles CsvOptionButton.CheckedChanged, PdfOptionButton.CheckedChanged
+    Private Sub EnableControl(ByVal sender As Object, ByVal e As EventArgs) Handles EmployeeCodeBox.TextChanged
         NoteBox.Enabled = True
     End Sub
 

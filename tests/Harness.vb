@@ -62,9 +62,15 @@ Public Module Harness
                 Messages.Add(String.Join(" ", open.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & MessageText(open))
                 Dim answer = If(_answers.Count > 0, _answers.Dequeue(), New KeyValuePair(Of DialogResult, Action(Of Form))(DialogResult.OK, Nothing))
                 If answer.Value IsNot Nothing Then answer.Value.Invoke(open)
-                ' A button that gives the answer is clicked, so that its own Click runs too.
-                Dim button = AllControls(open).OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = answer.Key)
-                If button IsNot Nothing Then button.PerformClick() Else open.DialogResult = answer.Key
+                ' In the program's own dialogs the button that gives the answer is clicked, so that
+                ' its Click runs too; a file dialog's OK is its accept button, which takes the file.
+                If open.GetType().Assembly Is GetType(MainForm).Assembly Then
+                    AllControls(open).OfType(Of Button).First(Function(b) b.DialogResult = answer.Key).PerformClick()
+                ElseIf answer.Key = DialogResult.OK AndAlso open.AcceptButton IsNot Nothing Then
+                    open.AcceptButton.PerformClick()
+                Else
+                    open.DialogResult = answer.Key
+                End If
             End If
         Next
     End Sub
@@ -77,6 +83,7 @@ Public Module Harness
     ''' <summary>Left-clicks a cell of a grid, as the mouse does.</summary>
     Public Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal column As Integer = 2)
         grid.CurrentCell = grid.Rows(row).Cells(column)
+        Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(column, row))
         Raise(grid, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(column, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
     End Sub
 
