@@ -12,6 +12,11 @@ Public Class ResultGrid
         ' Rows counts only the DataSource's rows: no row for adding, none deleted by the keyboard.
         AllowUserToAddRows = False
         AllowUserToDeleteRows = False
+        ' The top of the header band is the grid's caption area, which the form's toolbar overlaps;
+        ' the column captions sit at its bottom.
+        ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        ColumnHeadersHeight = 48
+        ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomLeft
     End Sub
 
     Public ReadOnly Property ActiveRow As DataGridViewRow

@@ -6,6 +6,13 @@ Public Class ButtonToolBar
 
     Public Property Guid As Guid
 
+    Public Sub New()
+        ' The size that the designer gives it, with each caption beside its image.
+        AutoSize = False
+        TextAlign = ToolBarTextAlign.Right
+        Appearance = ToolBarAppearance.Flat
+    End Sub
+
     Protected Overrides Sub OnButtonClick(ByVal e As ToolBarButtonClickEventArgs)
         MyBase.OnButtonClick(e)
         CType(e.Button, ToolButton).PerformClick()

@@ -141,6 +141,8 @@ Public Class EmployeeDataFormTests
 
         ClickButton(_form.StateValue28)
         Assert.Equal(5, _form.StateValue2.Rows.Count)
+        ClickCell(_form.StateValue2, 1, 1)
+        Assert.Equal("Trần Thị Bình", _form.StateValue23.Text)
         _form.StateValue2.Rows(1).Cells(1).Value = True
         _form.StateValue2.Rows(2).Cells(1).Value = True
         AnswerAfter(Amounts(20000), DialogResult.OK)
