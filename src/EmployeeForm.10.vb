@@ -294,6 +294,7 @@ Partial Public Class EmployeeForm
         Try
             ' Quotes are doubled so the typed text stays inside the literal. If the filter parser
             ' rejects the expression, it raises an exception, which is ignored here.
+            ItemsGrid.CurrentCell = Nothing
             _salaryTable.DefaultView.RowFilter = "UpdName like '%" & InputTextBox.Text.Trim.Replace("'", "''") & "%'"
         Catch EX As Exception
 

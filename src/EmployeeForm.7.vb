@@ -250,7 +250,7 @@ Partial Public Class EmployeeForm
     End Sub
 
     Public Sub ResetForm()
-
+        FileDialog.FileName = ""
     End Sub
 
     Public Sub RefreshAll()

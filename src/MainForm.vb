@@ -52,6 +52,32 @@ Public Class MainForm
     Private Sub OpenChild(ByVal child As Form)
         child.MdiParent = Me
         child.Show()
+        ShowContextMenuStrips(child)
+        TakeKeyboardFocus()
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a TextBox is made with its own edit menu, which a right-click shows in place of
+    ''' the ContextMenuStrip that the designer gives the box. Dropping that menu lets the strip show.
+    ''' </summary>
+    Private Shared Sub ShowContextMenuStrips(ByVal parent As Control)
+        For Each box As Control In parent.Controls
+            If box.ContextMenuStrip IsNot Nothing Then box.ContextMenu = Nothing
+            ShowContextMenuStrips(box)
+        Next
+    End Sub
+
+    Private Declare Function XSetInputFocus Lib "libX11" (ByVal display As IntPtr, ByVal window As IntPtr, ByVal revertTo As Integer, ByVal time As IntPtr) As Integer
+
+    ''' <summary>
+    ''' Under Mono, SendKeys gives its keys to the top-level window that holds the X input focus,
+    ''' which hands them to its focused box. Without a window manager no window is given that focus
+    ''' and the forms' SendKeys("{TAB}") is lost, so the main window takes it for the forms inside it.
+    ''' </summary>
+    Private Sub TakeKeyboardFocus()
+        Dim x11 = Type.GetType("System.Windows.Forms.XplatUIX11, System.Windows.Forms")
+        Dim display As IntPtr = If(x11 Is Nothing, IntPtr.Zero, x11.GetField("DisplayHandle", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing))
+        If display <> IntPtr.Zero Then XSetInputFocus(display, Handle, 2, IntPtr.Zero)
     End Sub
 
 End Class

@@ -16,6 +16,28 @@ Public Class EmployeeFormTests
         Assert.Equal({"PROFESSION TAX", "CANTEEN", "WELFARE FUND"}, _form.SummaryGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("DeduHead").Value))
     End Sub
 
+    <Fact>
+    Public Sub ARightClickOnALookupBoxShowsItsList()
+        Command(_main, "New")
+        ' Mono's own edit menu would hold the thread until it is closed by hand.
+        Using watchdog As New Threading.Timer(Sub(state) Environment.FailFast("A right-click opened the box's own edit menu"), Nothing, 10000, Threading.Timeout.Infinite)
+            For Each box In AllControls(_form).Where(Function(c) c.ContextMenuStrip IsNot Nothing)
+                Dim rightClick = Message.Create(box.Handle, &H7B, box.Handle, New IntPtr(-1))
+                box.GetType().GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {rightClick})
+                Assert.True(box.ContextMenuStrip.Visible, box.Name)
+                box.ContextMenuStrip.Items(0).PerformClick()
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EnterInAnEmployeeFieldMovesToTheNextField()
+        Command(_main, "New")
+        _form.SearchBox.Focus()
+        PressKey(_form.SearchBox, Keys.Enter)
+        Assert.Same(_form.EmailInput, _form.ActiveControl)
+    End Sub
+
     Private Sub FillNewEmployee(ByVal name As String)
         Command(_main, "New")
         _form.SearchBox.Text = name : _form.NameTextBox2.Text = "CLERK"
@@ -186,7 +208,8 @@ Public Class EmployeeFormTests
     End Sub
 
     <Fact>
-    Public Sub BulkChangeUpdatesEveryTickedEmployee()
+    Public Sub BulkChangesUpdateEveryTickedEmployeeOneAfterAnother()
+        _main.Size = New Drawing.Size(1270, 1000)
         Command(_main, "Modify")
         _form.PrintMenuItem2.PerformClick()
         _form.OkButton.PerformClick()
@@ -197,8 +220,7 @@ Public Class EmployeeFormTests
         _form.SaveMenuItem.PerformClick()
         _form.PrintMenuItem2.PerformClick()
         Raise(_form.InputTextBox, "OnDoubleClick", EventArgs.Empty)
-        _form.ItemsGrid.CurrentCell = _form.ItemsGrid.Rows(2).Cells(0)
-        Raise(_form.ItemsGrid, "OnCellMouseDoubleClick", New DataGridViewCellMouseEventArgs(0, 2, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
+        DoubleClickCell(_form.ItemsGrid, 2, 0)
         Assert.Equal("STORES", _form.InputTextBox.Text)
         _form.OkButton.PerformClick()
         Assert.Equal({"A0001 DP003", "B0001 DP003", "C0001 DP003"},
@@ -208,6 +230,25 @@ Public Class EmployeeFormTests
         _form.InputTextBox.Text = "HOUR WEEKLY"
         _form.OkButton.PerformClick()
         Assert.Contains(Messages, Function(m) m.Contains("Should be Select Attendance Calculate Type..."))
+
+        ' The next lists are picked from by double-click, then by typing, Down and Enter.
+        Command(_main, "Modify")
+        ClickCell(_form.ResultsGrid, 0)
+        _form.SaveMenuItem.PerformClick()
+        _form.HelpMenuItem.PerformClick()
+        Raise(_form.InputTextBox, "OnDoubleClick", EventArgs.Empty)
+        DoubleClickCell(_form.ItemsGrid, 1, 0)
+        _form.OkButton.PerformClick()
+        Command(_main, "Modify")
+        ClickCell(_form.ResultsGrid, 0)
+        _form.SaveMenuItem.PerformClick()
+        _form.AboutMenuItem.PerformClick()
+        Raise(_form.InputTextBox, "OnDoubleClick", EventArgs.Empty)
+        _form.InputTextBox.Text = "NIG"
+        Raise(_form.InputTextBox, "OnKeyDown", New KeyEventArgs(Keys.Down))
+        Raise(_form.ItemsGrid, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        _form.OkButton.PerformClick()
+        Assert.Equal("BR002 NGTA", Query("select cBranCode || ' ' || cGenCode from PrEmpMas where cEmpCode = 'A0001'").Rows(0)(0))
     End Sub
 
     <Fact>
@@ -222,6 +263,10 @@ Public Class EmployeeFormTests
         Answer(DialogResult.OK, DialogResult.Yes, DialogResult.Yes)
         Command(_main, "Save")
         Assert.Equal(1, Query("select * from PrEmpPhoto where cEmpCode = 'B0001'").Rows.Count)
+        OpenFromList("Modify", 2)
+        Answer(DialogResult.Yes, DialogResult.Yes)
+        Command(_main, "Save")
+        Assert.Equal(0, Query("select * from PrEmpPhoto where cEmpCode = 'C0001'").Rows.Count)
         Command(_main, "Refresh")
         Command(_main, "Next")
         Assert.Equal(New Drawing.Size(40, 30), _form.ImagePreview.Image.Size)

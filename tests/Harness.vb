@@ -80,11 +80,39 @@ Public Module Harness
         Raise(menu, "OnItemClicked", New ToolStripItemClickedEventArgs(menu.Items.Cast(Of ToolStripItem).First(Function(i) i.Text = text)))
     End Sub
 
+    ''' <summary>
+    ''' Presses a key on a control inside a message loop: under Mono the loop, not DoEvents, moves
+    ''' the focus on a Tab that SendKeys sends.
+    ''' </summary>
+    Public Sub PressKey(ByVal target As Control, ByVal key As Keys)
+        Dim loopContext As New ApplicationContext
+        Dim press As New Timer With {.Interval = 1}
+        AddHandler press.Tick,
+            Sub()
+                press.Stop()
+                target.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {New KeyEventArgs(key)})
+                loopContext.ExitThread()
+            End Sub
+        press.Start()
+        Application.Run(loopContext)
+    End Sub
+
     ''' <summary>Left-clicks a cell of a grid, as the mouse does.</summary>
     Public Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal column As Integer = 2)
         grid.CurrentCell = grid.Rows(row).Cells(column)
         Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(column, row))
         Raise(grid, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(column, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+    End Sub
+
+    ''' <summary>Double-clicks a cell of a grid through the grid's own mouse handling, as Mono runs it.</summary>
+    Public Sub DoubleClickCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer)
+        Dim cell = grid.GetCellDisplayRectangle(column, row, False)
+        For Each clicks In {1, 2}
+            Dim at As New MouseEventArgs(MouseButtons.Left, clicks, cell.X + 2, cell.Y + 2, 0)
+            Raise(grid, "OnMouseDown", at)
+            If clicks = 2 Then Raise(grid, "OnMouseDoubleClick", at)
+            Raise(grid, "OnMouseUp", at)
+        Next
     End Sub
 
     ''' <summary>Types a value into a grid cell and leaves it.</summary>
