@@ -20,13 +20,15 @@ Public Class EmployeeFormTests
     Public Sub ARightClickOnALookupBoxShowsItsList()
         Command(_main, "New")
         ' Mono's own edit menu would hold the thread until it is closed by hand.
-        Using watchdog As New Threading.Timer(Sub(state) Environment.FailFast("A right-click opened the box's own edit menu"), Nothing, 10000, Threading.Timeout.Infinite)
+        Using shown As New Threading.ManualResetEvent(False)
+            Call New Threading.Thread(Sub() If Not shown.WaitOne(10000) Then Environment.FailFast("A right-click opened the box's own edit menu")) With {.IsBackground = True}.Start()
             For Each box In AllControls(_form).Where(Function(c) c.ContextMenuStrip IsNot Nothing)
                 Dim rightClick = Message.Create(box.Handle, &H7B, box.Handle, New IntPtr(-1))
                 box.GetType().GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {rightClick})
                 Assert.True(box.ContextMenuStrip.Visible, box.Name)
                 box.ContextMenuStrip.Items(0).PerformClick()
             Next
+            shown.Set()
         End Using
     End Sub
 
