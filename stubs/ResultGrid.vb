@@ -12,11 +12,11 @@ Public Class ResultGrid
         ' Rows counts only the DataSource's rows: no row for adding, none deleted by the keyboard.
         AllowUserToAddRows = False
         AllowUserToDeleteRows = False
-        ' The top of the header band is the grid's caption area, which the form's toolbar overlaps;
-        ' the column captions sit at its bottom.
+        ' The top of the header band is the grid's caption area, which the form's toolbar overlaps
+        ' (35 pixels of it under Mono). Mono centres the column captions in the band, so the band is
+        ' tall enough that they show below the toolbar.
         ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        ColumnHeadersHeight = 48
-        ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomLeft
+        ColumnHeadersHeight = 88
     End Sub
 
     Public ReadOnly Property ActiveRow As DataGridViewRow
