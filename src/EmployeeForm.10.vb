@@ -292,9 +292,11 @@ Partial Public Class EmployeeForm
 
     Private Sub FilterUpdateOptions(sender As Object, e As EventArgs) Handles InputTextBox.TextChanged
         Try
+            ' The current cell is dropped first: Mono's grid would keep one of the rows that the
+            ' filter replaces, and the next click or Enter on the list would fail on it.
+            ItemsGrid.CurrentCell = Nothing
             ' Quotes are doubled so the typed text stays inside the literal. If the filter parser
             ' rejects the expression, it raises an exception, which is ignored here.
-            ItemsGrid.CurrentCell = Nothing
             _salaryTable.DefaultView.RowFilter = "UpdName like '%" & InputTextBox.Text.Trim.Replace("'", "''") & "%'"
         Catch EX As Exception
 
