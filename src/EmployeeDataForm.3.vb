@@ -86,6 +86,7 @@ Partial Public Class EmployeeDataForm
         StateValue2.UpdateData()
         Dim f As New Form1
         f.ShowDialog()
+        f.Dispose()
         ' The dialog is always shown first, but nothing is saved unless both codes are non-empty
         ' and the dialog set its flag.
         If StateValue17.Text = "" Or StateValue19.Text = "" Then
@@ -99,8 +100,8 @@ Partial Public Class EmployeeDataForm
                 ' The date is written as year/month/day with zero padding, so 5 March 2024 is
                 ' stored as "2024/03/05" and dates compare in their order.
                 _dataSource.THANG = Format(StateValue36.Value, "yyyy/MM/dd")
-                ' Every amount comes from the closed dialog, so it must be read before that dialog
-                ' object is released.
+                ' Every amount comes from the closed dialog's fields, which keep their values after
+                ' it is released.
                 _dataSource.TIENKH = f.TienKH
                 _dataSource.TIENTSL1 = f.TienTSL1
                 _dataSource.TIENTSL2 = f.TienTSL2

@@ -155,6 +155,7 @@ Partial Public Class EmployeeDataForm
         StateValue2.UpdateData()
         Dim frm As Object = New FundAmountForm
         frm.ShowDialog()
+        frm.Dispose()
         ' Nothing is saved unless the dialog sets flag. The amount it returns is applied to every
         ' ticked row.
         If frm.flag = True Then

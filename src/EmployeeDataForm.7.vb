@@ -15,6 +15,7 @@ Partial Public Class EmployeeDataForm
         StateValue2.UpdateData()
         Dim form As Object = New FundAmountForm()
         form.ShowDialog()
+        form.Dispose()
         ' Nothing is written unless the dialog sets flag to True.
         If form.flag = True Then
 
@@ -62,6 +63,7 @@ Partial Public Class EmployeeDataForm
         _dataSource.MANV = EmployeeCodeBox.Text.Trim()
         Dim parameters = New ArrayList(1)
         parameters.Add(New SqlParameter("@MANV", _dataSource.MANV))
+        parameters.Add(New SqlParameter("@NAM", CDate(StateValue25.Value).Year.ToString()))
         ' Button2 (No) is the default, so pressing Enter cancels the delete.
         If MessageBox.Show("Bạn có muốn xoá dữ liệu của nhân viên có số thẻ " & _dataSource.MANV & " trong năm " & CDate(StateValue25.Value).Year.ToString() & " ?", "Thông báo", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No Then
             Exit Sub

@@ -160,78 +160,77 @@ Partial Public Class EmployeeForm
                 " cFPfNo, lresigndate, creason, bWorking, cPayType, cBankCode, cShiftType, cGenCode, cEGrpCode, lPfdate," +
                 " lEsiDate, cPanNo, cCardNo, cMailId, cBranCode, cPhone, cMobile, cBankAcNm, cCadre, cNatWrk, cWrkCnCode," +
                 " cAttnFrom, nEePfPer, nErPfper, nErFpfPer, nEeEsiPer, nErEsiPer, nEePfCeil, nErPfCeil, nLunchBrk, nOtMin," +
-                " bOtSalCalc, bLunchDedu, cSalIssue, cWeekStart, nOtFact) values ('" + _divisionCode + "', '" + _employeeCode.Trim + "','" +
-                    SearchBox.Text.ToUpper.Trim + "','" + _categoryCode.Trim + "','" + _departmentCode + "','" + TotalInput.Text.ToUpper.Trim + "','" +
-                    NameTextBox2.Text.ToUpper.Trim + "','" + _gender.Trim + "','" + Format(ExpiryDatePicker.Value, "yyyy/MM/dd") + "','" + Format(BirthDatePicker.Value, "yyyy/MM/dd") + "'," +
-                    "'A',''," +
-                    "0,'','','" + NotesTextBox.Text.Trim + "'," & _incrementCount & ",1,'" + EmailInput.Text.ToUpper.Trim + "','','','',1,'" + _employeeCodeText + "','" + _bankCode + "','R','" + _bloodGroup + "','','','','" + ReferenceCodeInput.Text.ToUpper.Trim + "'," +
-                        "'" + NameInput.Text.Trim + "','" + ZipCodeInput.Text.Trim() + "','" + _branchCode2 + "','','" + CityInput.Text.Trim + "'," +
-                        "'" + DiscountTextBox.Text.Trim + "','" + _cadre.Trim + "', '" + _filterText.Trim + "', '','" + _attendanceCalcType + "', 0, 0, 0, 0, 0, 0, 0," &
+                " bOtSalCalc, bLunchDedu, cSalIssue, cWeekStart, nOtFact) values (?, ?, ?, ?, ?, ?, ?, ?, ?, ?," +
+                    " 'A', '', 0, '', '', ?, " & _incrementCount & ", 1, ?, '', '', '', 1, ?, ?, 'R', ?, '', '', '', ?," +
+                    " ?, ?, ?, '', ?, ?, ?, ?, '', ?, 0, 0, 0, 0, 0, 0, 0, " &
                         Val(RemarksTextBox.Text) & "," & Val(LimitTextBox.Text) & "," & IIf(ShowHiddenCheckBox.Checked = True, 1, 0) & "," & IIf(ActiveCheckBox.Checked = True, 1, 0) &
-                        ",'" & _accountNumber & "','" & _weekStartDay & "'," & Val(Me.SearchTextBox.Text) & ") "
-            _dbConnection.Execute(_commandText)
+                        ", ?, ?, " & Val(Me.SearchTextBox.Text) & ") "
+            _dbConnection.Execute(_commandText, _divisionCode, _employeeCode.Trim, SearchBox.Text.ToUpper.Trim, _categoryCode.Trim, _departmentCode, TotalInput.Text.ToUpper.Trim,
+                NameTextBox2.Text.ToUpper.Trim, _gender.Trim, Format(ExpiryDatePicker.Value, "yyyy/MM/dd"), Format(BirthDatePicker.Value, "yyyy/MM/dd"), NotesTextBox.Text.Trim,
+                EmailInput.Text.ToUpper.Trim, _employeeCodeText, _bankCode, _bloodGroup, ReferenceCodeInput.Text.ToUpper.Trim, NameInput.Text.Trim, ZipCodeInput.Text.Trim(),
+                _branchCode2, CityInput.Text.Trim, DiscountTextBox.Text.Trim, _cadre.Trim, _filterText.Trim, _attendanceCalcType, _accountNumber, _weekStartDay)
             _commandText = "insert into BbPAGen..PrEmpPer(cEmpCode, cAdd1, cAdd2, cAdd3, cCityName, cPinCode, cStateName, cQual," +
                 " cBlood, nExpYear, nExpMonth, cConPerson, cPerMail, cPerMobile, cComAdd1, cComAdd2, cComAdd3, cComCity, cComState, cComPin)" +
-                " values('" + _employeeCode.Trim + "','" + CountryInput.Text.ToUpper.Trim + "','" + MobileInput.Text.ToUpper.ToUpper + "','" +
-                    WebsiteInput.Text.ToUpper.Trim + "','" + CompanyInput.Text.ToUpper.Trim + "','" + FaxInput.Text.Trim + "','" + StateInput.Text.ToUpper.Trim + "','" +
-                    TotalCodeInput.Text.ToUpper.Trim + "','" + SearchTextBox3.Text.Trim + "'," & QuantityPicker.Value & "," & AmountPicker.Value & ",'" + AddressInput.Text.ToUpper.Trim + "','" +
-                    OptionalInput.Text.Trim + "','" + ExtraInput.Text.Trim + "','" + RemarksInput.Text.ToUpper.Trim + "','" + DetailsInput.Text.ToUpper.Trim + "','" + ContactInput.Text.ToUpper.Trim + "','" +
-                    CommentInput.Text.ToUpper.Trim + "','" + ReferenceInput.Text.ToUpper.Trim + "','" + SummaryInput.Text.Trim + "') "
-            _dbConnection.Execute(_commandText)
+                " values(?, ?, ?, ?, ?, ?, ?, ?, ?, " & QuantityPicker.Value & "," & AmountPicker.Value & ", ?, ?, ?, ?, ?, ?, ?, ?, ?) "
+            _dbConnection.Execute(_commandText, _employeeCode.Trim, CountryInput.Text.ToUpper.Trim, MobileInput.Text.ToUpper.ToUpper, WebsiteInput.Text.ToUpper.Trim,
+                CompanyInput.Text.ToUpper.Trim, FaxInput.Text.Trim, StateInput.Text.ToUpper.Trim, TotalCodeInput.Text.ToUpper.Trim, SearchTextBox3.Text.Trim, AddressInput.Text.ToUpper.Trim,
+                OptionalInput.Text.Trim, ExtraInput.Text.Trim, RemarksInput.Text.ToUpper.Trim, DetailsInput.Text.ToUpper.Trim, ContactInput.Text.ToUpper.Trim,
+                CommentInput.Text.ToUpper.Trim, ReferenceInput.Text.ToUpper.Trim, SummaryInput.Text.Trim)
             DeletePhoto()
             ResetForm()
             SaveIncrementDetails()
 
         ElseIf _formMode = "MOD" Then
             If Not SubscribeCheckBox.Checked Then
-                _commandText = "update BbPAGen..PrEmpMas set cEmpName='" + SearchBox.Text.Trim +
-                    "',ccatg = '" + _categoryCode.Trim +
-                    "', cDeptCode = '" + _departmentCode +
-                    "', cfhname = '" + TotalInput.Text.ToUpper.Trim +
-                    "',cDesgName ='" + NameTextBox2.Text.ToUpper.Trim +
-                    "', csex = '" + _gender + "',lbirthdate='" + Format(ExpiryDatePicker.Value, "yyyy/MM/dd") +
-                    "', ljoindate = '" + Format(BirthDatePicker.Value, "yyyy/MM/dd") + "', nweekoff = " & _incrementCount &
-                    ", cTickNo = '" + EmailInput.Text.ToUpper.Trim +
-                    "', cPayType = '" + _employeeCodeText +
-                    "', cBankCode = '" + _bankCode +
-                    "', cGenCode = '" + _bloodGroup +
-                    "', cBranCode = '" + _branchCode2 +
-                    "', cPanNo = '" + ReferenceCodeInput.Text.Trim +
-                    "', cCardNo = '" + NameInput.Text.Trim +
-                    "', cMailId = '" + ZipCodeInput.Text.Trim() +
-                    "', cMobile = '" + CityInput.Text.Trim +
-                    "', cbkacno = '" + NotesTextBox.Text.Trim +
-                    "', cBankAcNm = '" + DiscountTextBox.Text.Trim +
-                    "',  cCadre = '" + _cadre.Trim +
-                    "', cNatWrk = '" + _filterText.Trim +
-                    "', cAttnFrom = '" + _attendanceCalcType +
-                    "', cSalIssue = '" + _accountNumber +
-                    "', cWeekStart = '" + _weekStartDay +
-                    "', nLunchBrk = " & Val(RemarksTextBox.Text) &
+                _commandText = "update BbPAGen..PrEmpMas set cEmpName = ?" +
+                    ", ccatg = ?" +
+                    ", cDeptCode = ?" +
+                    ", cfhname = ?" +
+                    ", cDesgName = ?" +
+                    ", csex = ?, lbirthdate = ?" +
+                    ", ljoindate = ?, nweekoff = " & _incrementCount &
+                    ", cTickNo = ?" +
+                    ", cPayType = ?" +
+                    ", cBankCode = ?" +
+                    ", cGenCode = ?" +
+                    ", cBranCode = ?" +
+                    ", cPanNo = ?" +
+                    ", cCardNo = ?" +
+                    ", cMailId = ?" +
+                    ", cMobile = ?" +
+                    ", cbkacno = ?" +
+                    ", cBankAcNm = ?" +
+                    ",  cCadre = ?" +
+                    ", cNatWrk = ?" +
+                    ", cAttnFrom = ?" +
+                    ", cSalIssue = ?" +
+                    ", cWeekStart = ?" +
+                    ", nLunchBrk = " & Val(RemarksTextBox.Text) &
                     ",  nOtMin = " & Val(LimitTextBox.Text) &
                     ", nOtFact = " & Val(SearchTextBox.Text) &
                     ", bOtSalCalc = " & IIf(ShowHiddenCheckBox.Checked = True, 1, 0) &
                     ", bLunchDedu = " & IIf(ActiveCheckBox.Checked = True, 1, 0) &
-                    ", lresigndate = '', cReason = '', bWorking = 1 where cEmpCode='" & _employeeCode.Trim & "'"
-                _dbConnection.Execute(_commandText)
+                    ", lresigndate = '', cReason = '', bWorking = 1 where cEmpCode = ?"
+                _dbConnection.Execute(_commandText, SearchBox.Text.Trim, _categoryCode.Trim, _departmentCode, TotalInput.Text.ToUpper.Trim, NameTextBox2.Text.ToUpper.Trim,
+                    _gender, Format(ExpiryDatePicker.Value, "yyyy/MM/dd"), Format(BirthDatePicker.Value, "yyyy/MM/dd"), EmailInput.Text.ToUpper.Trim, _employeeCodeText, _bankCode,
+                    _bloodGroup, _branchCode2, ReferenceCodeInput.Text.Trim, NameInput.Text.Trim, ZipCodeInput.Text.Trim(), CityInput.Text.Trim, NotesTextBox.Text.Trim,
+                    DiscountTextBox.Text.Trim, _cadre.Trim, _filterText.Trim, _attendanceCalcType, _accountNumber, _weekStartDay, _employeeCode.Trim)
 
 
                 _commandText = "delete from  BbPAGen..PrEmpPer  where cEmpCode = '" + _employeeCode.Trim + "'"
                 _dbConnection.Execute(_commandText)
                 _commandText = "insert into BbPAGen..PrEmpPer(cEmpCode, cAdd1, cAdd2, cAdd3, cCityName, cPinCode, cStateName, cQual," +
                     " cBlood, nExpYear, nExpMonth, cConPerson, cPerMail, cPerMobile, cComAdd1, cComAdd2, cComAdd3, cComCity, cComState, cComPin)" +
-                    " values('" + _employeeCode.Trim + "','" + CountryInput.Text.ToUpper.Trim + "','" + MobileInput.Text.ToUpper.ToUpper + "','" +
-                        WebsiteInput.Text.ToUpper.Trim + "','" + CompanyInput.Text.ToUpper.Trim + "','" + FaxInput.Text.Trim + "','" + StateInput.Text.ToUpper.Trim + "','" +
-                        TotalCodeInput.Text.ToUpper.Trim + "','" + SearchTextBox3.Text.Trim + "'," & QuantityPicker.Value & "," & AmountPicker.Value & ",'" + AddressInput.Text.ToUpper.Trim + "','" +
-                        OptionalInput.Text.Trim + "','" + ExtraInput.Text.Trim + "','" + RemarksInput.Text.ToUpper.Trim + "','" + DetailsInput.Text.ToUpper.Trim + "','" + ContactInput.Text.ToUpper.Trim + "','" +
-                        CommentInput.Text.ToUpper.Trim + "','" + ReferenceInput.Text.ToUpper.Trim + "','" + SummaryInput.Text.Trim + "') "
-                _dbConnection.Execute(_commandText)
+                    " values(?, ?, ?, ?, ?, ?, ?, ?, ?, " & QuantityPicker.Value & "," & AmountPicker.Value & ", ?, ?, ?, ?, ?, ?, ?, ?, ?) "
+                _dbConnection.Execute(_commandText, _employeeCode.Trim, CountryInput.Text.ToUpper.Trim, MobileInput.Text.ToUpper.ToUpper, WebsiteInput.Text.ToUpper.Trim,
+                    CompanyInput.Text.ToUpper.Trim, FaxInput.Text.Trim, StateInput.Text.ToUpper.Trim, TotalCodeInput.Text.ToUpper.Trim, SearchTextBox3.Text.Trim, AddressInput.Text.ToUpper.Trim,
+                    OptionalInput.Text.Trim, ExtraInput.Text.Trim, RemarksInput.Text.ToUpper.Trim, DetailsInput.Text.ToUpper.Trim, ContactInput.Text.ToUpper.Trim,
+                    CommentInput.Text.ToUpper.Trim, ReferenceInput.Text.ToUpper.Trim, SummaryInput.Text.Trim)
                 DeletePhoto()
                 ResetForm()
             Else
-                _commandText = "update BbPAGen..PrEmpMas set lresigndate = '" + Format(StartDatePicker.Value, "yyyy/MM/dd") +
-                    "', cReason = '" + PhoneInput.Text.Trim + "', bWorking = 0 where cEmpCode='" + _employeeCode.Trim + "'"
-                _dbConnection.Execute(_commandText)
+                _commandText = "update BbPAGen..PrEmpMas set lresigndate = ?, cReason = ?, bWorking = 0 where cEmpCode = ?"
+                _dbConnection.Execute(_commandText, Format(StartDatePicker.Value, "yyyy/MM/dd"), PhoneInput.Text.Trim, _employeeCode.Trim)
             End If
             SaveIncrementDetails()
 

@@ -22,17 +22,13 @@ Partial Public Class EmployeeForm
                         "nCurrRate, nOthers, " & _
                         "cPrevDesgName, cCurrDesgName, cPrevDeptCode, cCurrDeptCode, cPrevCatg, cCurrCatg, " & _
                         "cPfFlag, cEsiFlag) " & _
-                        "values('" & _employeeCode & "'," & _incrementDocNo & ",'" & Format(DatePicker.Value, "yyyy/MM/dd") & "'," & _
+                        "values(?," & _incrementDocNo & ",?," & _
                         Val(InvoiceNumberTextBox.Text) & "," & _
                         Val(CustomerTextBox.Text) & "," & _
                         Val(SupplierTextBox.Text) & "," & _
-                        Val(CommentTextBox.Text) & ",'" & _
-                        NameTextBox2.Text & "','" & NameTextBox2.Text & "','" & _
-                        _departmentCode & "','" & _departmentCode & "','" & _
-                        _categoryCode & "','" & _categoryCode & "','" & _
-                        IIf(SelectAllCheckBox.Checked = True, "C", "A") & "','" & _
-                        IIf(EditModeCheckBox.Checked = True, "Y", "N") & "')"
-            _dbConnection.Execute(_commandText)
+                        Val(CommentTextBox.Text) & ",?, ?, ?, ?, ?, ?, ?, ?)"
+            _dbConnection.Execute(_commandText, _employeeCode, Format(DatePicker.Value, "yyyy/MM/dd"), NameTextBox2.Text, NameTextBox2.Text, _departmentCode, _departmentCode,
+                                  _categoryCode, _categoryCode, IIf(SelectAllCheckBox.Checked = True, "C", "A"), IIf(EditModeCheckBox.Checked = True, "Y", "N"))
 
             For Each earnRow As DataRow In _earningsTable.Rows
                 If earnRow.Item("EarnAmt") > 0 Then
@@ -72,26 +68,26 @@ Partial Public Class EmployeeForm
 
             If SelectAllCheckBox.Checked = True Then
                 _commandText = "update BbPAGen..PrEmpMas set " & _
-                            "cPfFlag = 'C', cPfNo = '" & BreakDeduTextBox.Text.Trim & "', " & _
-                            "lPfDate = '" & Format(ToDatePicker.Value, "yyyy/MM/dd") & "', " & _
+                            "cPfFlag = 'C', cPfNo = ?, " & _
+                            "lPfDate = ?, " & _
                             "nEePfCeil = " & Val(CadreTextBox.Text) & ", " & _
                             "nEePfPer = " & Val(CatgTextBox.Text) & ", " & _
                             "nErPfCeil = " & Val(ShiftTextBox.Text) & ", " & _
                             "nErPfPer = " & Val(OtMinTextBox.Text) & ", " & _
                             "nErFpfPer = " & Val(BreakTimeTextBox.Text) & " " & _
-                            "where cEmpCode = '" & _employeeCode & "' "
-                _dbConnection.Execute(_commandText)
+                            "where cEmpCode = ? "
+                _dbConnection.Execute(_commandText, BreakDeduTextBox.Text.Trim, Format(ToDatePicker.Value, "yyyy/MM/dd"), _employeeCode)
             End If
 
             If EditModeCheckBox.Checked = True Then
                 _commandText = "update BbPAGen..PrEmpMas set " & _
-                            "bEsiElig = 1, cEsiNo = '" & DeptTextBox.Text.Trim & "', " & _
-                            "cEsiLocat = '" & DesgTextBox.Text.Trim & "', " & _
-                            "lEsiDate = '" & Format(FromDatePicker.Value, "yyyy/MM/dd") & "', " & _
+                            "bEsiElig = 1, cEsiNo = ?, " & _
+                            "cEsiLocat = ?, " & _
+                            "lEsiDate = ?, " & _
                             "nEeEsiPer = " & Val(CodeTextBox.Text) & ", " & _
                             "nErEsiPer = " & Val(NameTextBox.Text) & " " & _
-                            "where cEmpCode = '" & _employeeCode & "' "
-                _dbConnection.Execute(_commandText)
+                            "where cEmpCode = ? "
+                _dbConnection.Execute(_commandText, DeptTextBox.Text.Trim, DesgTextBox.Text.Trim, Format(FromDatePicker.Value, "yyyy/MM/dd"), _employeeCode)
             End If
         ElseIf _formMode = "MOD" Then
             _incrementDocNo = _lunchCount
@@ -103,18 +99,19 @@ Partial Public Class EmployeeForm
             _dbConnection.Execute(_commandText)
 
             _commandText = "update BbPAGen..PrIncrement set " & _
-                        "lEffFrom = '" & Format(DatePicker.Value, "yyyy/MM/dd") & "', " & _
+                        "lEffFrom = ?, " & _
                         "nPrevRate = " & Val(InvoiceNumberTextBox.Text) & ", " & _
                         "nIncrement = " & Val(CustomerTextBox.Text) & ", " & _
                         "nCurrRate = " & Val(SupplierTextBox.Text) & ", " & _
                         "nOthers = " & Val(CommentTextBox.Text) & ", " & _
-                        "cPrevDesgName = '" & NameTextBox2.Text & "', cCurrDesgName = '" & NameTextBox2.Text & "', " & _
-                        "cPrevDeptCode = '" & _departmentCode & "', cCurrDeptCode = '" & _departmentCode & "', " & _
-                        "cPrevCatg = '" & _categoryCode & "', cCurrCatg = '" & _categoryCode & "', " & _
-                        "cPfFlag = '" & IIf(SelectAllCheckBox.Checked = True, "C", "A") & "', " & _
-                        "cEsiFlag = '" & IIf(EditModeCheckBox.Checked = True, "Y", "N") & "' " & _
-                        "where cEmpCode = '" & _employeeCode & "' and nIncDoc = " & _incrementDocNo
-            _dbConnection.Execute(_commandText)
+                        "cPrevDesgName = ?, cCurrDesgName = ?, " & _
+                        "cPrevDeptCode = ?, cCurrDeptCode = ?, " & _
+                        "cPrevCatg = ?, cCurrCatg = ?, " & _
+                        "cPfFlag = ?, " & _
+                        "cEsiFlag = ? " & _
+                        "where cEmpCode = ? and nIncDoc = " & _incrementDocNo
+            _dbConnection.Execute(_commandText, Format(DatePicker.Value, "yyyy/MM/dd"), NameTextBox2.Text, NameTextBox2.Text, _departmentCode, _departmentCode,
+                                  _categoryCode, _categoryCode, IIf(SelectAllCheckBox.Checked = True, "C", "A"), IIf(EditModeCheckBox.Checked = True, "Y", "N"), _employeeCode)
 
             For Each earnRow As DataRow In _earningsTable.Rows
                 If earnRow.Item("EarnAmt") > 0 Then
@@ -154,15 +151,15 @@ Partial Public Class EmployeeForm
 
             If SelectAllCheckBox.Checked = True Then
                 _commandText = "update BbPAGen..PrEmpMas set " & _
-                            "cPfFlag = 'C', cPfNo = '" & BreakDeduTextBox.Text.Trim & "', " & _
-                            "lPfDate = '" & Format(ToDatePicker.Value, "yyyy/MM/dd") & "', " & _
+                            "cPfFlag = 'C', cPfNo = ?, " & _
+                            "lPfDate = ?, " & _
                             "nEePfCeil = " & Val(CadreTextBox.Text) & ", " & _
                             "nEePfPer = " & Val(CatgTextBox.Text) & ", " & _
                             "nErPfCeil = " & Val(ShiftTextBox.Text) & ", " & _
                             "nErPfPer = " & Val(OtMinTextBox.Text) & ", " & _
                             "nErFpfPer = " & Val(BreakTimeTextBox.Text) & " " & _
-                            "where cEmpCode = '" & _employeeCode & "' "
-                _dbConnection.Execute(_commandText)
+                            "where cEmpCode = ? "
+                _dbConnection.Execute(_commandText, BreakDeduTextBox.Text.Trim, Format(ToDatePicker.Value, "yyyy/MM/dd"), _employeeCode)
             Else
                 _commandText = "update BbPAGen..PrEmpMas set " & _
                             "cPfFlag = 'A' " & _
@@ -172,13 +169,13 @@ Partial Public Class EmployeeForm
 
             If EditModeCheckBox.Checked = True Then
                 _commandText = "update BbPAGen..PrEmpMas set " & _
-                            "bEsiElig = 1, cEsiNo = '" & DeptTextBox.Text.Trim & "', " & _
-                            "cEsiLocat = '" & DesgTextBox.Text.Trim & "', " & _
-                            "lEsiDate = '" & Format(FromDatePicker.Value, "yyyy/MM/dd") & "', " & _
+                            "bEsiElig = 1, cEsiNo = ?, " & _
+                            "cEsiLocat = ?, " & _
+                            "lEsiDate = ?, " & _
                             "nEeEsiPer = " & Val(CodeTextBox.Text) & ", " & _
                             "nErEsiPer = " & Val(NameTextBox.Text) & " " & _
-                            "where cEmpCode = '" & _employeeCode & "' "
-                _dbConnection.Execute(_commandText)
+                            "where cEmpCode = ? "
+                _dbConnection.Execute(_commandText, DeptTextBox.Text.Trim, DesgTextBox.Text.Trim, Format(FromDatePicker.Value, "yyyy/MM/dd"), _employeeCode)
             Else
                 _commandText = "update BbPAGen..PrEmpMas set " & _
                             "bEsiElig = 0 " & _

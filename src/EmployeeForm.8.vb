@@ -266,7 +266,7 @@ Partial Public Class EmployeeForm
         Try
             Dim stream As New FileStream(FileDialog.FileName, FileMode.Open, FileAccess.Read)
             Dim reader As New BinaryReader(stream)
-            Dim photo() As Byte = New Byte(stream.Length) {}
+            Dim photo() As Byte = New Byte(stream.Length - 1) {}
             reader.Read(photo, 0, stream.Length)
             stream.Close()
             Dim sql As String = "insert into BbPAGen..PrEmpPhoto(cDivCode,cEmpCode,cPhoto)  values(?,?,?)"
@@ -285,6 +285,7 @@ Partial Public Class EmployeeForm
             If photo.Length > 0 Then
                 Dim stream As MemoryStream = New MemoryStream(photo, True)
                 stream.Write(photo, 0, photo.Length)
+                stream.Position = 0
                 ShowImage(New Bitmap(stream))
                 stream.Close()
             Else

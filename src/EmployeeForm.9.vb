@@ -392,7 +392,7 @@ Partial Public Class EmployeeForm
     End Sub
 
     Private Sub SetResignationMode(sender As System.Object, e As System.EventArgs) Handles ExitMenuItem.Click
-        temp_UpdCode = "REGN" : _filterCadre = "" : InputTextBox.Text = "" : ItemsGrid.Visible = False : FooterPanel2.Visible = True : ProgressLabel.Text = "Designation"
+        temp_UpdCode = "REGN" : _filterCadre = "" : InputTextBox.Text = "" : ItemsGrid.Visible = False : FooterPanel2.Visible = True : ProgressLabel.Text = "Exit Reason"
         ' The resignation reason is typed into InputTextBox, and no list is loaded.
         _salaryTable.Clear() : InputTextBox.Text = ""
     End Sub

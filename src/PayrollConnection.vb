@@ -44,15 +44,15 @@ Public Class PayrollConnection
             If named IsNot Nothing Then
                 command.Parameters.Add(New SqliteParameter(named.ParameterName, named.Value))
             Else
-                command.Parameters.Add(New SqliteParameter With {.Value = value})
+                command.Parameters.Add(New SqliteParameter With {.Value = If(value, "")})
             End If
         Next
         Return command
     End Function
 
     ''' <summary>
-    ''' Fills data with the rows of sql. Each value binds the next ? in order; a parameter binds
-    ''' its @-name.
+    ''' Fills data with the rows of sql. Each value binds the next ? in order (Nothing as an empty
+    ''' string, as it reads when joined into the SQL text); a parameter binds its @-name.
     ''' </summary>
     Public Sub Fill(ByVal data As DataSet, ByVal sql As String, ByVal ParamArray values() As Object)
         Using command As SqliteCommand = Open(sql, values), connection As SqliteConnection = command.Connection

@@ -98,7 +98,7 @@ insert into StoredProcedure values
      from CD_BINHBAU b join CD_DOANVIEN m on m.NV_Ma = b.CD_MANV where b.CD_NAM = @NAM order by m.NV_Ma'),
   ('LAYDL_QUYTLV_DOANVIEN', 'select NV_Ma, 0 as CD_CHON, NV_Ten, DV_MA, 0 as CD_SOTIEN, '''' as CD_GHICHU from CD_DOANVIEN order by NV_Ma'),
   ('SP_LOAD_DOANVIEN_THEOMA', 'select NV_Ma, NV_Ten, DV_MA, CD_CHUCVUDOAN from CD_DOANVIEN where NV_Ma = @NV_MA'),
-  ('SP_CD_HOANCACHDOANVIEN_D', 'delete from CD_HOANCANH where CD_MANV = @MANV');
+  ('SP_CD_HOANCACHDOANVIEN_D', 'delete from CD_HOANCANH where CD_MANV = @MANV and CD_NAM = @NAM');
 
 insert into CD_DOANVIEN values
   ('100001', 'Nguyễn Văn An', 'Phân xưởng 1', 'Tổ Trưởng', 0),

@@ -125,9 +125,10 @@ Public Class EmployeeDataFormTests
         Answer(DialogResult.No)
         ClickButton(_form.DeleteButton2)
         Assert.Equal(2, Query("select * from CD_HOANCANH").Rows.Count)
+        Call New PayrollConnection().Execute("insert into CD_HOANCANH (CD_MANV, CD_NAM) values ('100003', '2001')")
         Answer(DialogResult.Yes)
         ClickButton(_form.DeleteButton2)
-        Assert.Equal(0, Query("select * from CD_HOANCANH where CD_MANV = '100003'").Rows.Count)
+        Assert.Equal({"2001"}, Query("select CD_NAM from CD_HOANCANH where CD_MANV = '100003'").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 
     <Fact>

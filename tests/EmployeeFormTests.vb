@@ -60,6 +60,7 @@ Public Class EmployeeFormTests
     <Fact>
     Public Sub NewEmployeeIsSavedUnderTheNextCodeOfItsLetterWithItsSalaryDetails()
         FillNewEmployee("ARUN PRAKASH")
+        _form.NameTextBox2.Text = "CLERK (INT'L)"
         Assert.Equal({"STORES", "NORTH UNIT", "MONTHLY STAFF", "NIGHT", "45", "90", "O +ve", "SUNDAY", "REGULAR", "MONTHLY", "CITY BANK", "ARUN PRAKASH"},
                      {_form.EmailTextBox.Text, _form.PhoneTextBox.Text, _form.FilterTextBox.Text, _form.CityTextBox.Text, _form.RemarksTextBox.Text, _form.LimitTextBox.Text,
                       _form.SearchTextBox3.Text, _form.AddressTextBox.Text, _form.ReferenceTextBox.Text, _form.CodeTextBox2.Text, _form.SortTextBox.Text, _form.DiscountTextBox.Text})
@@ -76,8 +77,8 @@ Public Class EmployeeFormTests
         Assert.Contains(Messages, Function(m) m.Contains("Father Name is empty"))
 
         Dim master = Query("select * from PrEmpMas where cEmpName = 'ARUN PRAKASH'").Rows(0)
-        Assert.Equal({"A0002", "DP003", "BR002", "CT001", "NGTA", "BK002", "B", "S", "M", "R", "C", "PF77"},
-                     {"cEmpCode", "cDeptCode", "cBranCode", "cCatg", "cGenCode", "cBankCode", "cPayType", "cCadre", "cSex", "cAttnFrom", "cPfFlag", "cPfNo"}.Select(Function(c) master(c).ToString.Trim))
+        Assert.Equal({"A0002", "CLERK (INT'L)", "DP003", "BR002", "CT001", "NGTA", "BK002", "B", "S", "M", "R", "C", "PF77"},
+                     {"cEmpCode", "cDesgName", "cDeptCode", "cBranCode", "cCatg", "cGenCode", "cBankCode", "cPayType", "cCadre", "cSex", "cAttnFrom", "cPfFlag", "cPfNo"}.Select(Function(c) master(c).ToString.Trim))
         Assert.Equal(12D, master("nOtFact"))
         Assert.Equal("O +ve", Query("select cBlood from PrEmpPer where cEmpCode = 'A0002'").Rows(0)(0))
         Assert.Equal(15000D, Query("select nCurrRate from PrIncrement where cEmpCode = 'A0002' and nIncDoc = 1").Rows(0)(0))
@@ -121,7 +122,7 @@ Public Class EmployeeFormTests
                       _form.LinesGrid.Rows(0).Cells("EarnAmt").Value.ToString, _form.LinesGrid.Rows(1).Cells("EarnAmt").Value.ToString,
                       _form.SupplierTextBox.Text, _form.CommentTextBox.Text})
         Assert.Equal(1, _form.EmployeeGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
-        _form.NameTextBox2.Text = "SENIOR ACCOUNTANT"
+        _form.NameTextBox2.Text = "SR. ACCOUNTANT (INT'L)"
         Pick(_form.TreeContextMenu, "STORES")
         EditCell(_form.LinesGrid, 0, "EarnAmt", 13000)
         _form.EditModeCheckBox.Checked = True
@@ -131,7 +132,7 @@ Public Class EmployeeFormTests
         Command(_main, "Save")
 
         Dim master = Query("select * from PrEmpMas where cEmpCode = 'A0001'").Rows(0)
-        Assert.Equal({"SENIOR ACCOUNTANT", "DP003", "True", "ESI9"}, {"cDesgName", "cDeptCode", "bEsiElig", "cEsiNo"}.Select(Function(c) master(c).ToString))
+        Assert.Equal({"SR. ACCOUNTANT (INT'L)", "DP003", "True", "ESI9"}, {"cDesgName", "cDeptCode", "bEsiElig", "cEsiNo"}.Select(Function(c) master(c).ToString))
         Assert.Equal(19000D, Query("select nCurrRate from PrIncrement where cEmpCode = 'A0001' and nIncDoc = 1").Rows(0)(0))
         Assert.Equal(13000D, Query("select nEDAmt from PrEarnDedu where cEmpCode = 'A0001' and cVarCode = 'E001'").Rows(0)(0))
     End Sub
@@ -140,10 +141,10 @@ Public Class EmployeeFormTests
     Public Sub ResignedWithADateAndReasonMarksTheEmployeeNotWorking()
         OpenFromList("Modify", 1)
         _form.SubscribeCheckBox.Checked = True
-        _form.PhoneInput.Text = "RELOCATED"
+        _form.PhoneInput.Text = "JOINED HIS FATHER'S FIRM"
         Command(_main, "Save")
         Dim master = Query("select * from PrEmpMas where cEmpCode = 'B0001'").Rows(0)
-        Assert.Equal({"False", "RELOCATED", Format(Today, "yyyy/MM/dd")}, {"bWorking", "cReason", "lResignDate"}.Select(Function(c) master(c).ToString))
+        Assert.Equal({"False", "JOINED HIS FATHER'S FIRM", Format(Today, "yyyy/MM/dd")}, {"bWorking", "cReason", "lResignDate"}.Select(Function(c) master(c).ToString))
     End Sub
 
     <Fact>
