@@ -1,8 +1,6 @@
 Partial Public Class EmployeeForm
     Inherits System.Windows.Forms.Form
 
-    Dim _lookupType As String
-
     Private Sub LoadLookups()
 
         ' These are reset so that a run finding no parameter row leaves the ceilings at zero
@@ -138,11 +136,11 @@ Partial Public Class EmployeeForm
         ' ignored.
         If _formMode = "ADD" Or _formMode = "MOD" Then
             PhoneTextBox.Text = e.ClickedItem.Text.Trim
-            _branchCode2 = e.ClickedItem.Tag.ToString.Trim
+            _branchCode = e.ClickedItem.Tag.ToString.Trim
         End If
     End Sub
 
-    Private Sub SelectDepartment(sender As Object, e As ToolStripItemClickedEventArgs) Handles NotifyContextMenu.ItemClicked
+    Private Sub SelectCategory(sender As Object, e As ToolStripItemClickedEventArgs) Handles NotifyContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             FilterTextBox.Text = e.ClickedItem.Text.Trim
             _categoryCode = e.ClickedItem.Tag.ToString.Trim
@@ -173,7 +171,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub SelectMenuItem(sender As Object, e As ToolStripItemClickedEventArgs) Handles ToolbarContextMenu.ItemClicked
+    Private Sub SelectBloodGroup(sender As Object, e As ToolStripItemClickedEventArgs) Handles ToolbarContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             SearchTextBox3.Text = e.ClickedItem.Text.Trim
         End If
@@ -183,12 +181,12 @@ Partial Public Class EmployeeForm
         If _formMode = "ADD" Or _formMode = "MOD" Then
             CityTextBox.Text = e.ClickedItem.Text.Trim
             ' Break time and OT minimum are reloaded only when a different shift code is picked,
-            ' so picking the same shift again keeps any edited values. _bloodGroup must already
+            ' so picking the same shift again keeps any edited values. _shiftCode must already
             ' hold a string before the first click, because Trim is called on it.
-            If _bloodGroup.Trim <> e.ClickedItem.Tag.ToString.Trim Then
-                _bloodGroup = e.ClickedItem.Tag.ToString.Trim
+            If _shiftCode.Trim <> e.ClickedItem.Tag.ToString.Trim Then
+                _shiftCode = e.ClickedItem.Tag.ToString.Trim
                 ' Quotes are doubled so the shift code cannot end the literal.
-                _commandText = "select a.*from BbAtten..PrShiftMas a where a.cShift = '" & _bloodGroup.Replace("'", "''") & "' "
+                _commandText = "select a.*from BbAtten..PrShiftMas a where a.cShift = '" & _shiftCode.Replace("'", "''") & "' "
                 Dim dS201 As New DataSet
                 _dbConnection.Fill(dS201, _commandText)
                 ' If several rows match, the last one fills the boxes.
@@ -200,18 +198,18 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub SelectCategoryValue(sender As Object, e As ToolStripItemClickedEventArgs) Handles ItemContextMenu.ItemClicked
+    Private Sub SelectWeekOff(sender As Object, e As ToolStripItemClickedEventArgs) Handles ItemContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             AddressTextBox.Text = e.ClickedItem.Text.Trim
             ' Tag is converted to Integer, so it must hold a numeric value.
-            _incrementCount = e.ClickedItem.Tag
+            _weekOffDay = e.ClickedItem.Tag
         End If
     End Sub
 
-    Private Sub ShowCalcMode(sender As Object, e As EventArgs) Handles SaveMenuItem2.Click
+    Private Sub LoadAttendanceCalcLookup(sender As Object, e As EventArgs) Handles SaveMenuItem2.Click
 
-        temp_UpdCode = "CALC"
-        _filterCadre = ""
+        _lookupType = "CALC"
+        _updateCode = ""
         InputTextBox.Text = ""
 
         ItemsGrid.Visible = False
@@ -221,34 +219,34 @@ Partial Public Class EmployeeForm
 
         ' The option list is rebuilt on every click. UpdCode holds the one-letter mode code, and
         ' UpdName holds the text that is shown and filtered.
-        _salaryTable.Clear()
+        _updateTable.Clear()
 
-        _currentRow2 = _salaryTable.NewRow
+        _currentRow2 = _updateTable.NewRow
         _currentRow2("UpdName") = "FINGER REGULAR"
         _currentRow2("UpdCode") = "R"
-        _salaryTable.Rows.Add(_currentRow2)
+        _updateTable.Rows.Add(_currentRow2)
 
-        _currentRow2 = _salaryTable.NewRow
+        _currentRow2 = _updateTable.NewRow
         _currentRow2("UpdName") = "FINGER HOUR MONTHLY"
         _currentRow2("UpdCode") = "H"
-        _salaryTable.Rows.Add(_currentRow2)
+        _updateTable.Rows.Add(_currentRow2)
 
-        _currentRow2 = _salaryTable.NewRow
+        _currentRow2 = _updateTable.NewRow
         _currentRow2("UpdName") = "FINGER HOUR WEEKLY"
         _currentRow2("UpdCode") = "W"
-        _salaryTable.Rows.Add(_currentRow2)
+        _updateTable.Rows.Add(_currentRow2)
 
-        _currentRow2 = _salaryTable.NewRow
+        _currentRow2 = _updateTable.NewRow
         _currentRow2("UpdName") = "MANUAL"
         _currentRow2("UpdCode") = "M"
-        _salaryTable.Rows.Add(_currentRow2)
+        _updateTable.Rows.Add(_currentRow2)
 
     End Sub
 
-    Private Sub ShowUpdatePanel(sender As Object, e As EventArgs) Handles InputTextBox.DoubleClick
+    Private Sub ShowUpdateOptions(sender As Object, e As EventArgs) Handles InputTextBox.DoubleClick
         If _formMode <> "" Then
             ' DESG and REGN lookups never open the option grid from here.
-            If temp_UpdCode = "DESG" Or temp_UpdCode = "REGN" Then
+            If _lookupType = "DESG" Or _lookupType = "REGN" Then
 
             Else
                 If FindPanel.Visible Then
@@ -263,15 +261,15 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub ShowUpdatePanelIfEmpty(sender As Object, e As EventArgs) Handles InputTextBox.GotFocus
+    Private Sub ShowUpdateOptionsIfEmpty(sender As Object, e As EventArgs) Handles InputTextBox.GotFocus
         If _formMode <> "" Then
-            If temp_UpdCode = "DESG" Or temp_UpdCode = "REGN" Then
+            If _lookupType = "DESG" Or _lookupType = "REGN" Then
 
             Else
                 If FindPanel.Visible Then
                     ' On focus, the grid reopens only while no name is shown or no code has been
                     ' picked.
-                    If InputTextBox.Text.Trim = "" Or _filterCadre.Trim = "" Then
+                    If InputTextBox.Text.Trim = "" Or _updateCode.Trim = "" Then
                         FooterPanel2.Height = FindPanel.Height - 100
                         ItemsGrid.Height = FooterPanel2.Height - 70
                         ItemsGrid.Visible = True
@@ -297,7 +295,7 @@ Partial Public Class EmployeeForm
             ItemsGrid.CurrentCell = Nothing
             ' Quotes are doubled so the typed text stays inside the literal. If the filter parser
             ' rejects the expression, it raises an exception, which is ignored here.
-            _salaryTable.DefaultView.RowFilter = "UpdName like '%" & InputTextBox.Text.Trim.Replace("'", "''") & "%'"
+            _updateTable.DefaultView.RowFilter = "UpdName like '%" & InputTextBox.Text.Trim.Replace("'", "''") & "%'"
         Catch EX As Exception
 
         End Try
@@ -310,9 +308,9 @@ Partial Public Class EmployeeForm
                     Exit Sub
                 End If
                 ItemsGrid.Visible = False
-                _filterCadre = ItemsGrid.CurrentRow.Cells("UpdCode").Value
+                _updateCode = ItemsGrid.CurrentRow.Cells("UpdCode").Value
                 ' Setting Text raises TextChanged, which narrows the option view to names
-                ' containing the picked name. _filterCadre keeps the code and the box shows the
+                ' containing the picked name. _updateCode keeps the code and the box shows the
                 ' name.
                 InputTextBox.Text = ItemsGrid.CurrentRow.Cells("UpdName").Value
                 InputTextBox.ReadOnly = True
@@ -328,7 +326,7 @@ Partial Public Class EmployeeForm
                         Exit Sub
                     End If
                     ItemsGrid.Visible = False
-                    _filterCadre = ItemsGrid.CurrentRow.Cells("UpdCode").Value
+                    _updateCode = ItemsGrid.CurrentRow.Cells("UpdCode").Value
                     InputTextBox.Text = ItemsGrid.CurrentRow.Cells("UpdName").Value
                     InputTextBox.ReadOnly = True
                 End If
@@ -405,7 +403,7 @@ Partial Public Class EmployeeForm
         End Try
     End Sub
 
-    Private Sub SelectCategoryCode(sender As Object, e As ToolStripItemClickedEventArgs) Handles GridContextMenu.ItemClicked
+    Private Sub SelectAttendanceCalcType(sender As Object, e As ToolStripItemClickedEventArgs) Handles GridContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             ReferenceTextBox.Text = e.ClickedItem.Text.Trim
             ' Tag is converted to String.
@@ -425,7 +423,7 @@ Partial Public Class EmployeeForm
     Private Sub SelectPeriodType(sender As Object, e As ToolStripItemClickedEventArgs) Handles HistoryContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             CodeTextBox2.Text = e.ClickedItem.Text.Trim
-            _accountNumber = e.ClickedItem.Tag
+            _salaryIssueType = e.ClickedItem.Tag
             ' Any period other than WEEKLY clears the week start day.
             If CodeTextBox2.Text.ToUpper.Trim <> "WEEKLY" Then
                 TaxTextBox.Text = ""

@@ -4,33 +4,33 @@ Partial Public Class EmployeeForm
     Private Sub RecalculateTotals(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles LinesGrid.CellEndEdit
         If _formMode = "ADD" Or _formMode = "MOD" Then
             ' Both totals restart at zero on every edit, so each pass recounts all rows.
-            _overtimeAmount = 0.0
-            _bonusAmount = 0
+            _grossTotal = 0.0
+            _othersTotal = 0
             Dim m As Integer
             For m = 0 To LinesGrid.Rows.Count - 1
                 If IsDBNull(LinesGrid.Rows.Item(m).Cells("EarnAmt").Value) = False Then
                     If LinesGrid.Rows.Item(m).Cells("SalOth").Value = "S" Then
                         ' Rows whose ET is "C" count toward neither total.
                         If LinesGrid.Rows(m).Cells("ET").Value <> "C" Then
-                            _overtimeAmount = _overtimeAmount + Val((LinesGrid.Rows.Item(m).Cells("EarnAmt").Value))
+                            _grossTotal = _grossTotal + Val((LinesGrid.Rows.Item(m).Cells("EarnAmt").Value))
                         End If
                     Else
                         If LinesGrid.Rows(m).Cells("ET").Value <> "C" Then
-                            _bonusAmount = _bonusAmount + Val(LinesGrid.Rows.Item(m).Cells("EarnAmt").Value)
+                            _othersTotal = _othersTotal + Val(LinesGrid.Rows.Item(m).Cells("EarnAmt").Value)
                         End If
                     End If
                 End If
             Next
             ' A zero total formats as ".00", which Val still reads as 0 for the net below.
-            SupplierTextBox.Text = Format(_overtimeAmount, "#.00")
-            CommentTextBox.Text = Format(_bonusAmount, "#.00")
+            SupplierTextBox.Text = Format(_grossTotal, "#.00")
+            CommentTextBox.Text = Format(_othersTotal, "#.00")
             ' Net is the salary total minus InvoiceNumberTextBox, both read back from the
             ' two-decimal text (1500.50 - 200 = 1300.50).
             CustomerTextBox.Text = Format(Val(SupplierTextBox.Text) - Val(InvoiceNumberTextBox.Text), "#.00")
         End If
     End Sub
 
-    Private Sub OnFlagCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditModeCheckBox.CheckedChanged
+    Private Sub ToggleEsiPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditModeCheckBox.CheckedChanged
         If EditModeCheckBox.Checked = True Then
             ButtonPanel2.Enabled = True
         Else
@@ -38,7 +38,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub ToggleBonusEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllCheckBox.CheckedChanged
+    Private Sub TogglePfPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllCheckBox.CheckedChanged
         If SelectAllCheckBox.Checked = True Then
             FilterPanel.Enabled = True
         Else
@@ -46,13 +46,13 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub OnMenuItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles RowContextMenu2.ItemClicked
+    Private Sub SelectOvertimeFactor(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles RowContextMenu2.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             SearchTextBox.Text = e.ClickedItem.Text.Trim
         End If
     End Sub
 
-    Private Sub ResetDaysField(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHiddenCheckBox.CheckedChanged
+    Private Sub OnOvertimeAllowedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHiddenCheckBox.CheckedChanged
         If _formMode = "ADD" Or _formMode = "MOD" Then
             If ShowHiddenCheckBox.Checked = True Then
                 ' Blank, non-numeric or non-positive text reads as 0 and gets the default of 60.

@@ -52,10 +52,10 @@ Partial Public Class EmployeeForm
     Friend WithEvents PrintMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     Public Sub EnterNewMode()
-        _cachedSelection.ToolStripLabel3.Text = "NEW"
+        _mainForm.ToolStripLabel3.Text = "NEW"
         _formMode = "ADD"
-        ' AgreeCheckBox follows _allowEdit, and only the exact value "Y" ticks it.
-        If _allowEdit = "Y" Then AgreeCheckBox.Checked = True Else AgreeCheckBox.Checked = False
+        ' AgreeCheckBox follows _showResigned, and only the exact value "Y" ticks it.
+        If _showResigned = "Y" Then AgreeCheckBox.Checked = True Else AgreeCheckBox.Checked = False
         FindPanel.Visible = False
         SearchBox.ReadOnly = False
         ' Emptying the table means new mode never starts with rows left over from a modify
@@ -72,7 +72,7 @@ Partial Public Class EmployeeForm
         EnableLoggingCheckBox.Checked = False
         ' The grid's row menu is removed in this mode.
         ResultsGrid.ContextMenuStrip = Nothing
-        _cachedSelection.ToolStrip.Items(7).Enabled = True
+        _mainForm.ToolStrip.Items(7).Enabled = True
         SearchBox.ReadOnly = False
         ReferenceTextBox.ReadOnly = True
         NotesTextBox.ReadOnly = True
@@ -87,9 +87,9 @@ Partial Public Class EmployeeForm
         SearchBox.Focus()
     End Sub
     Public Sub EnterModifyMode()
-        _cachedSelection.ToolStripLabel3.Text = "MODIFY"
+        _mainForm.ToolStripLabel3.Text = "MODIFY"
         _formMode = "MOD"
-        If _allowEdit = "Y" Then AgreeCheckBox.Checked = True Else AgreeCheckBox.Checked = False
+        If _showResigned = "Y" Then AgreeCheckBox.Checked = True Else AgreeCheckBox.Checked = False
         FindPanel.Visible = True
         EmailTextBox.ReadOnly = True
         PhoneTextBox.ReadOnly = True
@@ -109,7 +109,7 @@ Partial Public Class EmployeeForm
         _commandText = "select a.cEmpName, a.cEmpCode, a.cDesgName, a.cCardNo, a.cTickNo, a.cCadre, a.bWorking, a.cAttnFrom, b.cDeptName, isnull((select max(cShiftName) from BbAtten..PrShiftMas where cShift = a.cGenCode),'NONE') as cShiftName, c.cBranName, a.nLunchBrk, a.nOtMin, a.bOtSalCalc, a.bLunchDedu, isnull((select max(cCatgName) from BbPAGen..PrCategory where cCatg = a.cCatg),'NONE') as cCatgName from BbPAGen..PrEmpMas a, BbPAGen..PrDeptMas b, BbPAGen..PrBranMas c " & _
           " where a.cDivCode = '" & _divisionCode & "' and b.cDeptCode = a.cDeptCode and c.cBranCode = a.cBranCode "
         ' Unless AgreeCheckBox is ticked, the list holds only employees still flagged as working.
-        ' Its state is set from _allowEdit before this point.
+        ' Its state is set from _showResigned before this point.
         If AgreeCheckBox.Checked = False Then _commandText = _commandText & " and a.bWorking = 1  "
         ' The ORDER BY is appended last so it follows the optional working filter. The trailing
         ' spaces on the earlier fragments keep the clauses apart.

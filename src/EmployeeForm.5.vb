@@ -10,11 +10,11 @@ Partial Public Class EmployeeForm
     ''' _employeeTable with the division's employees.
     ''' </summary>
     Public Sub ShowBrowseMode()
-        ' _cachedSelection is declared as Object, so ToolStripLabel3 is resolved by late binding
+        ' _mainForm is declared as Object, so ToolStripLabel3 is resolved by late binding
         ' at run time.
-        _cachedSelection.ToolStripLabel3.Text = "DELETE"
+        _mainForm.ToolStripLabel3.Text = "DELETE"
         _formMode = "DEL"
-        If _allowEdit = "Y" Then
+        If _showResigned = "Y" Then
             AgreeCheckBox.Checked = True
         Else
             AgreeCheckBox.Checked = False
@@ -44,7 +44,7 @@ Partial Public Class EmployeeForm
                 "and cEmpCode not in (select cEmpCode from BbAtten..PrGenPunch group by cEmpCode having " & _
                 "count(*) > 4) and b.cDeptCode = a.cDeptCode and c.cBranCode = a.cBranCode "
 
-        ' AgreeCheckBox mirrors _allowEdit. "Y" lists every employee, and any other value lists
+        ' AgreeCheckBox mirrors _showResigned. "Y" lists every employee, and any other value lists
         ' only working ones (bWorking = 1).
         If Not AgreeCheckBox.Checked Then
             _commandText = _commandText & " and a.bWorking = 1  "
@@ -118,12 +118,12 @@ Partial Public Class EmployeeForm
     ''' Clears the form, reloads division parameters and default rates, and resets navigation to the
     ''' first record.
     ''' </summary>
-    Public Sub ResetForm2()
-        _cachedSelection.ToolStripLabel3.Text = ""
+    Public Sub ReloadForm()
+        _mainForm.ToolStripLabel3.Text = ""
 
         FindPanel.Dock = DockStyle.Fill
 
-        If _allowEdit = "Y" Then
+        If _showResigned = "Y" Then
             AgreeCheckBox.Checked = True
         Else
             AgreeCheckBox.Checked = False
@@ -217,7 +217,7 @@ Partial Public Class EmployeeForm
         ResultsGrid.ContextMenuStrip = Nothing
         SearchBox.ReadOnly = True
 
-        _salaryTable.Clear()
+        _updateTable.Clear()
 
         ' The footer is kept 120 pixels shorter than the header, which fills its container. For
         ' example, a 500-pixel header gives a 380-pixel footer.
@@ -225,11 +225,11 @@ Partial Public Class EmployeeForm
 
         _designationCode = ""
         _departmentCode = ""
-        _branchCode2 = ""
+        _branchCode = ""
         _categoryCode = ""
         _bankCode = ""
-        _bloodGroup = ""
-        _filterCadre = ""
+        _shiftCode = ""
+        _updateCode = ""
         _formMode = ""
         _attendanceCalcType = ""
 
@@ -277,12 +277,12 @@ Partial Public Class EmployeeForm
     ''' </summary>
     Public Sub ShowFindMode()
 
-        ResetForm2()
-        _cachedSelection.ToolStripLabel3.Text = "FIND"
+        ReloadForm()
+        _mainForm.ToolStripLabel3.Text = "FIND"
         _formMode = "FIND"
 
 
-        If _allowEdit = "Y" Then
+        If _showResigned = "Y" Then
             AgreeCheckBox.Checked = True
         Else
             AgreeCheckBox.Checked = False
@@ -377,17 +377,17 @@ Partial Public Class EmployeeForm
     End Sub
 
     ''' <summary>
-    ''' lcVar is "FIRST", "PREVIOUS", "NEXT" or "LAST". Any other value keeps the index and reloads
+    ''' direction is "FIRST", "PREVIOUS", "NEXT" or "LAST". Any other value keeps the index and reloads
     ''' the current employee.
     ''' </summary>
-    Public Sub NavigateRecord(ByVal lcVar As String)
+    Public Sub NavigateRecord(ByVal direction As String)
 
         ' With no rows there is nothing to load, so the index is left as it is.
         If _dataSet.Tables(0).Rows.Count = 0 Then
             Exit Sub
         End If
 
-        Select Case lcVar
+        Select Case direction
             Case "FIRST"
                 _currentIndex = 0
             Case "PREVIOUS"

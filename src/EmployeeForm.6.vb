@@ -26,7 +26,7 @@ Partial Public Class EmployeeForm
                     Exit Sub
                 End If
 
-                If PhoneTextBox.Text.Trim = "" Or _branchCode2.Trim = "" Then
+                If PhoneTextBox.Text.Trim = "" Or _branchCode.Trim = "" Then
                     MessageBox.Show("Should be Select Employee Working Branch ...")
                     Exit Sub
                 End If
@@ -36,7 +36,7 @@ Partial Public Class EmployeeForm
                     Exit Sub
                 End If
 
-                If CityTextBox.Text.Trim = "" Or _bloodGroup.Trim = "" Then
+                If CityTextBox.Text.Trim = "" Or _shiftCode.Trim = "" Then
                     MessageBox.Show("Should be Select Shift Group ...")
                     Exit Sub
                 End If
@@ -110,10 +110,10 @@ Partial Public Class EmployeeForm
                 End If
 
                 If SortTextBox.Text = "" Or _bankCode.Trim = "" Then
-                    _employeeCodeText = "C"
+                    _payType = "C"
                     _bankCode = ""
                 Else
-                    _employeeCodeText = "B"
+                    _payType = "B"
                 End If
             Else
                 If Format(StartDatePicker.Value, "yyyy/MM/dd") <= Format(BirthDatePicker.Value, "yyyy/MM/dd") Then
@@ -128,7 +128,7 @@ Partial Public Class EmployeeForm
 
             _gender = IIf(Me.FirstOptionRadio.Checked = True, "M", "F")
             _cadre = IIf(Me.FourthOptionRadio.Checked = True, "W", "S")
-            _filterText = "B"
+            _natureOfWork = "B"
             _grossEarnings = 0
             For Each drow As DataRow In _earningsTable.Rows
                 If Strings.Left(drow("SalOth"), 1) = "S" And drow("ET") <> "C" Then
@@ -161,14 +161,14 @@ Partial Public Class EmployeeForm
                 " lEsiDate, cPanNo, cCardNo, cMailId, cBranCode, cPhone, cMobile, cBankAcNm, cCadre, cNatWrk, cWrkCnCode," +
                 " cAttnFrom, nEePfPer, nErPfper, nErFpfPer, nEeEsiPer, nErEsiPer, nEePfCeil, nErPfCeil, nLunchBrk, nOtMin," +
                 " bOtSalCalc, bLunchDedu, cSalIssue, cWeekStart, nOtFact) values (?, ?, ?, ?, ?, ?, ?, ?, ?, ?," +
-                    " 'A', '', 0, '', '', ?, " & _incrementCount & ", 1, ?, '', '', '', 1, ?, ?, 'R', ?, '', '', '', ?," +
+                    " 'A', '', 0, '', '', ?, " & _weekOffDay & ", 1, ?, '', '', '', 1, ?, ?, 'R', ?, '', '', '', ?," +
                     " ?, ?, ?, '', ?, ?, ?, ?, '', ?, 0, 0, 0, 0, 0, 0, 0, " &
                         Val(RemarksTextBox.Text) & "," & Val(LimitTextBox.Text) & "," & IIf(ShowHiddenCheckBox.Checked = True, 1, 0) & "," & IIf(ActiveCheckBox.Checked = True, 1, 0) &
                         ", ?, ?, " & Val(Me.SearchTextBox.Text) & ") "
             _dbConnection.Execute(_commandText, _divisionCode, _employeeCode.Trim, SearchBox.Text.ToUpper.Trim, _categoryCode.Trim, _departmentCode, TotalInput.Text.ToUpper.Trim,
                 NameTextBox2.Text.ToUpper.Trim, _gender.Trim, Format(ExpiryDatePicker.Value, "yyyy/MM/dd"), Format(BirthDatePicker.Value, "yyyy/MM/dd"), NotesTextBox.Text.Trim,
-                EmailInput.Text.ToUpper.Trim, _employeeCodeText, _bankCode, _bloodGroup, ReferenceCodeInput.Text.ToUpper.Trim, NameInput.Text.Trim, ZipCodeInput.Text.Trim(),
-                _branchCode2, CityInput.Text.Trim, DiscountTextBox.Text.Trim, _cadre.Trim, _filterText.Trim, _attendanceCalcType, _accountNumber, _weekStartDay)
+                EmailInput.Text.ToUpper.Trim, _payType, _bankCode, _shiftCode, ReferenceCodeInput.Text.ToUpper.Trim, NameInput.Text.Trim, ZipCodeInput.Text.Trim(),
+                _branchCode, CityInput.Text.Trim, DiscountTextBox.Text.Trim, _cadre.Trim, _natureOfWork.Trim, _attendanceCalcType, _salaryIssueType, _weekStartDay)
             _commandText = "insert into BbPAGen..PrEmpPer(cEmpCode, cAdd1, cAdd2, cAdd3, cCityName, cPinCode, cStateName, cQual," +
                 " cBlood, nExpYear, nExpMonth, cConPerson, cPerMail, cPerMobile, cComAdd1, cComAdd2, cComAdd3, cComCity, cComState, cComPin)" +
                 " values(?, ?, ?, ?, ?, ?, ?, ?, ?, " & QuantityPicker.Value & "," & AmountPicker.Value & ", ?, ?, ?, ?, ?, ?, ?, ?, ?) "
@@ -176,7 +176,7 @@ Partial Public Class EmployeeForm
                 CompanyInput.Text.ToUpper.Trim, FaxInput.Text.Trim, StateInput.Text.ToUpper.Trim, TotalCodeInput.Text.ToUpper.Trim, SearchTextBox3.Text.Trim, AddressInput.Text.ToUpper.Trim,
                 OptionalInput.Text.Trim, ExtraInput.Text.Trim, RemarksInput.Text.ToUpper.Trim, DetailsInput.Text.ToUpper.Trim, ContactInput.Text.ToUpper.Trim,
                 CommentInput.Text.ToUpper.Trim, ReferenceInput.Text.ToUpper.Trim, SummaryInput.Text.Trim)
-            DeletePhoto()
+            ReplacePhoto()
             ResetForm()
             SaveIncrementDetails()
 
@@ -188,7 +188,7 @@ Partial Public Class EmployeeForm
                     ", cfhname = ?" +
                     ", cDesgName = ?" +
                     ", csex = ?, lbirthdate = ?" +
-                    ", ljoindate = ?, nweekoff = " & _incrementCount &
+                    ", ljoindate = ?, nweekoff = " & _weekOffDay &
                     ", cTickNo = ?" +
                     ", cPayType = ?" +
                     ", cBankCode = ?" +
@@ -212,9 +212,9 @@ Partial Public Class EmployeeForm
                     ", bLunchDedu = " & IIf(ActiveCheckBox.Checked = True, 1, 0) &
                     ", lresigndate = '', cReason = '', bWorking = 1 where cEmpCode = ?"
                 _dbConnection.Execute(_commandText, SearchBox.Text.Trim, _categoryCode.Trim, _departmentCode, TotalInput.Text.ToUpper.Trim, NameTextBox2.Text.ToUpper.Trim,
-                    _gender, Format(ExpiryDatePicker.Value, "yyyy/MM/dd"), Format(BirthDatePicker.Value, "yyyy/MM/dd"), EmailInput.Text.ToUpper.Trim, _employeeCodeText, _bankCode,
-                    _bloodGroup, _branchCode2, ReferenceCodeInput.Text.Trim, NameInput.Text.Trim, ZipCodeInput.Text.Trim(), CityInput.Text.Trim, NotesTextBox.Text.Trim,
-                    DiscountTextBox.Text.Trim, _cadre.Trim, _filterText.Trim, _attendanceCalcType, _accountNumber, _weekStartDay, _employeeCode.Trim)
+                    _gender, Format(ExpiryDatePicker.Value, "yyyy/MM/dd"), Format(BirthDatePicker.Value, "yyyy/MM/dd"), EmailInput.Text.ToUpper.Trim, _payType, _bankCode,
+                    _shiftCode, _branchCode, ReferenceCodeInput.Text.Trim, NameInput.Text.Trim, ZipCodeInput.Text.Trim(), CityInput.Text.Trim, NotesTextBox.Text.Trim,
+                    DiscountTextBox.Text.Trim, _cadre.Trim, _natureOfWork.Trim, _attendanceCalcType, _salaryIssueType, _weekStartDay, _employeeCode.Trim)
 
 
                 _commandText = "delete from  BbPAGen..PrEmpPer  where cEmpCode = '" + _employeeCode.Trim + "'"
@@ -226,7 +226,7 @@ Partial Public Class EmployeeForm
                     CompanyInput.Text.ToUpper.Trim, FaxInput.Text.Trim, StateInput.Text.ToUpper.Trim, TotalCodeInput.Text.ToUpper.Trim, SearchTextBox3.Text.Trim, AddressInput.Text.ToUpper.Trim,
                     OptionalInput.Text.Trim, ExtraInput.Text.Trim, RemarksInput.Text.ToUpper.Trim, DetailsInput.Text.ToUpper.Trim, ContactInput.Text.ToUpper.Trim,
                     CommentInput.Text.ToUpper.Trim, ReferenceInput.Text.ToUpper.Trim, SummaryInput.Text.Trim)
-                DeletePhoto()
+                ReplacePhoto()
                 ResetForm()
             Else
                 _commandText = "update BbPAGen..PrEmpMas set lresigndate = ?, cReason = ?, bWorking = 0 where cEmpCode = ?"

@@ -48,7 +48,7 @@ Partial Public Class EmployeeForm
                 End If
             Next
 
-            For Each dr As DataRow In _branchTable.Rows
+            For Each dr As DataRow In _deductionsTable.Rows
                 If dr.Item("DeduAmt") > 0 Then
                     If dr.Item("DT") = "D" Then
                         _commandText = "insert into BbPAGen..PrEarnDedu(cEmpCode, cVarCode, nEDAmt) " & _
@@ -90,7 +90,7 @@ Partial Public Class EmployeeForm
                 _dbConnection.Execute(_commandText, DeptTextBox.Text.Trim, DesgTextBox.Text.Trim, Format(FromDatePicker.Value, "yyyy/MM/dd"), _employeeCode)
             End If
         ElseIf _formMode = "MOD" Then
-            _incrementDocNo = _lunchCount
+            _incrementDocNo = _lastIncrementDocNo
             _commandText = "delete from BbPAGen..PrEarnDedu where cEmpCode = '" & _employeeCode & "'"
             _dbConnection.Execute(_commandText)
             _commandText = "delete from BbPAGen..PrEarnPer where cEmpCode = '" & _employeeCode & "'"
@@ -131,7 +131,7 @@ Partial Public Class EmployeeForm
                 End If
             Next
 
-            For Each dr As DataRow In _branchTable.Rows
+            For Each dr As DataRow In _deductionsTable.Rows
                 If dr.Item("DeduAmt") > 0 Then
                     If dr.Item("DT") = "D" Then
                         _commandText = "insert into BbPAGen..PrEarnDedu(cEmpCode, cVarCode, nEDAmt) " & _
@@ -201,7 +201,7 @@ Partial Public Class EmployeeForm
                 earnRow.Item("EarnAmt") = amountOf("BbPAGen..PrEarnPer", "nDeduPer", earnRow.Item("EarnCode"))
             End If
         Next
-        For Each dr As DataRow In _branchTable.Rows
+        For Each dr As DataRow In _deductionsTable.Rows
             If dr.Item("DT") = "D" Then
                 dr.Item("DeduAmt") = amountOf("BbPAGen..PrEarnDedu", "nEDAmt", dr.Item("DeduCode"))
             Else
@@ -209,16 +209,16 @@ Partial Public Class EmployeeForm
             End If
         Next
 
-        _departmentTable.Clear()
-        _lunchCount = 0
+        _historyTable.Clear()
+        _lastIncrementDocNo = 0
         InvoiceNumberTextBox.Text = "" : CustomerTextBox.Text = "" : SupplierTextBox.Text = "" : CommentTextBox.Text = ""
         Dim increments As New DataSet
         _dbConnection.Fill(increments, "select * from BbPAGen..PrIncrement where cEmpCode = ? order by nIncDoc", code)
         ' Oldest first, so the fields end up holding the latest increment.
         For Each incRow As DataRow In increments.Tables(0).Rows
-            _departmentTable.Rows.Add(incRow("nIncDoc"), incRow("lEffFrom"), incRow("nPrevRate"), incRow("nIncrement"), incRow("nCurrRate"), incRow("nOthers"),
+            _historyTable.Rows.Add(incRow("nIncDoc"), incRow("lEffFrom"), incRow("nPrevRate"), incRow("nIncrement"), incRow("nCurrRate"), incRow("nOthers"),
                                       incRow("cPrevDesgName"), incRow("cCurrDesgName"), incRow("cPrevDeptCode"), incRow("cCurrDeptCode"), incRow("cPrevCatg"), incRow("cCurrCatg"))
-            _lunchCount = incRow("nIncDoc")
+            _lastIncrementDocNo = incRow("nIncDoc")
             DatePicker.Value = incRow("lEffFrom")
             InvoiceNumberTextBox.Text = incRow("nPrevRate")
             CustomerTextBox.Text = incRow("nIncrement")
@@ -251,14 +251,14 @@ Partial Public Class EmployeeForm
     End Sub
 
     Public Sub RefreshAll()
-        ResetForm2()
+        ReloadForm()
     End Sub
 
     Private Sub ApplyEmployeeCode(ByVal code As String)
 
     End Sub
 
-    Private Sub OnEffectiveFromToggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles SubscribeCheckBox.CheckedChanged
+    Private Sub OnResignedToggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles SubscribeCheckBox.CheckedChanged
         If _formMode = "MOD" Then
             If SubscribeCheckBox.Checked = True Then
                 If Year(StartDatePicker.Value) = 1900 Then
@@ -280,7 +280,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub OnEffectiveDateTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartDatePicker.ValueChanged
+    Private Sub OnLeaveDateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartDatePicker.ValueChanged
         If _formMode = "MOD" Then
             If StartDatePicker.Text = "" Then
                 PhoneInput.Enabled = False
@@ -292,17 +292,17 @@ Partial Public Class EmployeeForm
 
     Private Sub ResetMainToolbar(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         _formMode = ""
-        _cachedSelection.ToolStripLabel1.Text = ""
-        _cachedSelection.ToolStripLabel3.Text = ""
-        _cachedSelection.MenuStrip.Visible = True
+        _mainForm.ToolStripLabel1.Text = ""
+        _mainForm.ToolStripLabel3.Text = ""
+        _mainForm.MenuStrip.Visible = True
     End Sub
 
     Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.MdiParent = _cachedSelection
+        Me.MdiParent = _mainForm
         Me.Dock = DockStyle.Fill
-        _cachedSelection.ToolStripLabel1.Text = "EMPLOYEE MAST"
-        _cachedSelection.ToolStripLabel3.Text = ""
-        _cachedSelection.MenuStrip.Visible = False
+        _mainForm.ToolStripLabel1.Text = "EMPLOYEE MAST"
+        _mainForm.ToolStripLabel3.Text = ""
+        _mainForm.MenuStrip.Visible = False
 
         ToolbarContextMenu.Items.Clear()
         ToolbarContextMenu.Items.Add("!NONE!")
@@ -344,7 +344,7 @@ Partial Public Class EmployeeForm
 
         InitializeDataTables()
 
-        ResetForm2()
+        ReloadForm()
         LoadLookups()
 
         AgreeCheckBox.Checked = False

@@ -43,12 +43,12 @@ Partial Public Class EmployeeForm
                     If TabContextMenu.Items(bankIndex).Tag.ToString.Trim = _bankCode.Trim Then SortTextBox.Text = TabContextMenu.Items(bankIndex).Text
                 Next
             End If
-            _incrementCount = row("nweekoff")
-            AddressTextBox.Text = ItemContextMenu.Items(_incrementCount).Text
+            _weekOffDay = row("nweekoff")
+            AddressTextBox.Text = ItemContextMenu.Items(_weekOffDay).Text
             NameTextBox2.Text = row("cDesgName").ToString.Trim
-            _branchCode2 = row("cBranCode").ToString.Trim
+            _branchCode = row("cBranCode").ToString.Trim
             PhoneTextBox.Text = row("cBranName").ToString.Trim
-            _bloodGroup = row("cGenCode").ToString.Trim
+            _shiftCode = row("cGenCode").ToString.Trim
             CityTextBox.Text = row("cShiftName").ToString.Trim
 
             If row("csex").ToString.Trim = "M" Then
@@ -119,13 +119,13 @@ Partial Public Class EmployeeForm
             End If
 
 
-            _accountNumber = row("cSalIssue")
+            _salaryIssueType = row("cSalIssue")
             If row("cSalIssue") = "F" Then
                 CodeTextBox2.Text = "FORTNIGHT"
             ElseIf row("cSalIssue") = "W" Then
                 CodeTextBox2.Text = "WEEKLY"
             Else
-                CodeTextBox2.Text = "MONTHLY" : _accountNumber = "M"
+                CodeTextBox2.Text = "MONTHLY" : _salaryIssueType = "M"
             End If
 
             _weekStartDay = row("cWeekStart")
@@ -224,7 +224,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub DeletePhoto()
+    Private Sub ReplacePhoto()
         If FileDialog.FileName = "" Then Exit Sub
         _commandText = "Delete BbPAGen..PrEmpPhoto where cEmpCode = '" & _employeeCode & "' "
         _dbConnection.Execute(_commandText)
@@ -259,7 +259,7 @@ Partial Public Class EmployeeForm
     Sub New()
         InitializeComponent()
         _divisionCode = PayrollConnection.DivisionCode
-        _cachedSelection = Application.OpenForms("MainForm")
+        _mainForm = Application.OpenForms("MainForm")
     End Sub
 
     Public Sub InsertPhoto(ByVal employeeCode As String)

@@ -2,9 +2,9 @@ Partial Public Class EmployeeForm
     Inherits Form
 
     ''' <summary>
-    ''' temp_UpdCode selects the branch in ApplyBulkUpdate: DEPT, BRAN, SHIFT, DESG, REGN or CALC.
+    ''' _lookupType selects the branch in ApplyBulkUpdate: DEPT, BRAN, SHIFT, DESG, REGN or CALC.
     ''' </summary>
-    Dim temp_UpdCode As String
+    Dim _lookupType As String
 
     Private Sub InitializeDataTables()
         _employeeTable = New DataTable("EmployeeMas")
@@ -31,10 +31,10 @@ Partial Public Class EmployeeForm
         ' Freezing column 1 also freezes the columns to its left. The FSel tick box and FUserId
         ' therefore stay in view during horizontal scrolling.
         ResultsGrid.Columns(1).Frozen = True
-        _salaryTable = New DataTable("Update")
-        _salaryTable.Columns.Add(New DataColumn("UpdName", GetType(String)))
-        _salaryTable.Columns.Add(New DataColumn("UpdCode", GetType(String)))
-        ItemsGrid.DataSource = _salaryTable
+        _updateTable = New DataTable("Update")
+        _updateTable.Columns.Add(New DataColumn("UpdName", GetType(String)))
+        _updateTable.Columns.Add(New DataColumn("UpdCode", GetType(String)))
+        ItemsGrid.DataSource = _updateTable
         ItemsGrid.Refresh()
         ItemsGrid.Refresh()
 
@@ -94,14 +94,14 @@ Partial Public Class EmployeeForm
 
         'Deduction
 
-        _branchTable = New DataTable
-        _branchTable.Columns.Add(New DataColumn("Sno2", GetType(Single)))
-        _branchTable.Columns.Add(New DataColumn("DeduHead", GetType(String)))
-        _branchTable.Columns.Add(New DataColumn("DeduCode", GetType(String)))
-        _branchTable.Columns.Add(New DataColumn("DeduAmt", GetType(Single)))
-        _branchTable.Columns.Add(New DataColumn("DeduType", GetType(String)))
-        _branchTable.Columns.Add(New DataColumn("DT", GetType(String)))
-        SummaryGrid.DataSource = _branchTable
+        _deductionsTable = New DataTable
+        _deductionsTable.Columns.Add(New DataColumn("Sno2", GetType(Single)))
+        _deductionsTable.Columns.Add(New DataColumn("DeduHead", GetType(String)))
+        _deductionsTable.Columns.Add(New DataColumn("DeduCode", GetType(String)))
+        _deductionsTable.Columns.Add(New DataColumn("DeduAmt", GetType(Single)))
+        _deductionsTable.Columns.Add(New DataColumn("DeduType", GetType(String)))
+        _deductionsTable.Columns.Add(New DataColumn("DT", GetType(String)))
+        SummaryGrid.DataSource = _deductionsTable
         SummaryGrid.Refresh()
         SummaryGrid.Columns("DeduHead").DefaultCellStyle.WrapMode = DataGridViewTriState.True
         SummaryGrid.AutoResizeRows()
@@ -112,7 +112,7 @@ Partial Public Class EmployeeForm
         Dim dst_Dedu As New DataSet
         _dbConnection.Fill(dst_Dedu, _commandText)
         For Each dr_Dedu1 As DataRow In dst_Dedu.Tables(0).Rows
-            _currentRow = _branchTable.NewRow
+            _currentRow = _deductionsTable.NewRow
             _currentRow.Item("Sno2") = dr_Dedu1.Item("nSeqNo")
             _currentRow.Item("DeduHead") = dr_Dedu1.Item("cVarName").ToString.Trim
             _currentRow.Item("DeduCode") = dr_Dedu1.Item("cVarCode")
@@ -129,23 +129,23 @@ Partial Public Class EmployeeForm
             End If
             _currentRow.Item("DT") = dr_Dedu1.Item("cDeduType")
             _currentRow.Item("DeduAmt") = 0
-            _branchTable.Rows.Add(_currentRow)
+            _deductionsTable.Rows.Add(_currentRow)
         Next
 
-        _departmentTable = New DataTable
-        _departmentTable.Columns.Add(New DataColumn("HDocNo", GetType(Single)))
-        _departmentTable.Columns.Add(New DataColumn("HEffFr", GetType(String)))
-        _departmentTable.Columns.Add(New DataColumn("HPrRate", GetType(Single)))
-        _departmentTable.Columns.Add(New DataColumn("HIncr", GetType(Single)))
-        _departmentTable.Columns.Add(New DataColumn("HCrRate", GetType(Single)))
-        _departmentTable.Columns.Add(New DataColumn("HOther", GetType(Single)))
-        _departmentTable.Columns.Add(New DataColumn("HPrDesg", GetType(String)))
-        _departmentTable.Columns.Add(New DataColumn("HCrDesg", GetType(String)))
-        _departmentTable.Columns.Add(New DataColumn("HPrDept", GetType(String)))
-        _departmentTable.Columns.Add(New DataColumn("HCrDept", GetType(String)))
-        _departmentTable.Columns.Add(New DataColumn("HPrCatg", GetType(String)))
-        _departmentTable.Columns.Add(New DataColumn("HCrCatg", GetType(String)))
-        EmployeeGrid.DataSource = _departmentTable
+        _historyTable = New DataTable
+        _historyTable.Columns.Add(New DataColumn("HDocNo", GetType(Single)))
+        _historyTable.Columns.Add(New DataColumn("HEffFr", GetType(String)))
+        _historyTable.Columns.Add(New DataColumn("HPrRate", GetType(Single)))
+        _historyTable.Columns.Add(New DataColumn("HIncr", GetType(Single)))
+        _historyTable.Columns.Add(New DataColumn("HCrRate", GetType(Single)))
+        _historyTable.Columns.Add(New DataColumn("HOther", GetType(Single)))
+        _historyTable.Columns.Add(New DataColumn("HPrDesg", GetType(String)))
+        _historyTable.Columns.Add(New DataColumn("HCrDesg", GetType(String)))
+        _historyTable.Columns.Add(New DataColumn("HPrDept", GetType(String)))
+        _historyTable.Columns.Add(New DataColumn("HCrDept", GetType(String)))
+        _historyTable.Columns.Add(New DataColumn("HPrCatg", GetType(String)))
+        _historyTable.Columns.Add(New DataColumn("HCrCatg", GetType(String)))
+        EmployeeGrid.DataSource = _historyTable
         EmployeeGrid.Refresh()
         EmployeeGrid.Refresh()
 
@@ -180,7 +180,7 @@ Partial Public Class EmployeeForm
     End Sub
 
 
-    Private Sub UpdateButtonStateOnClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchTextBox2.TextChanged
+    Private Sub FilterByFindName(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchTextBox2.TextChanged
         ' The list is filtered only in the modes that show the employee lookup grid. In ADD the
         ' typing has no effect.
         If _formMode = "MOD" Or _formMode = "DEL" Or _formMode = "FIND" Then
@@ -188,13 +188,13 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub UpdateButtonStateOnClickAlt(sender As System.Object, e As System.EventArgs) Handles FilterTextBox2.TextChanged
+    Private Sub FilterByFindCode(sender As System.Object, e As System.EventArgs) Handles FilterTextBox2.TextChanged
         If _formMode = "MOD" Or _formMode = "DEL" Or _formMode = "FIND" Then
             ApplyEmployeeFilter()
         End If
     End Sub
 
-    Private Sub HandleGridMouseDown(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ResultsGrid.CellMouseClick
+    Private Sub OnFindGridClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ResultsGrid.CellMouseClick
         If e.Button = Windows.Forms.MouseButtons.Left Then
             If _formMode = "MOD" Then
                 ' If the first and last selected cells lie on different rows, the selection spans
@@ -221,9 +221,9 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub SetCheckedFlag(sender As System.Object, e As System.EventArgs) Handles AgreeCheckBox.Click
-        ' _allowEdit is "Y" when the box is ticked and "N" otherwise.
-        If AgreeCheckBox.Checked Then : _allowEdit = "Y" : Else : _allowEdit = "N" : End If
+    Private Sub SetShowResigned(sender As System.Object, e As System.EventArgs) Handles AgreeCheckBox.Click
+        ' _showResigned is "Y" when the box is ticked and "N" otherwise.
+        If AgreeCheckBox.Checked Then : _showResigned = "Y" : Else : _showResigned = "N" : End If
     End Sub
 
     Private Sub ClearContextMenuOnClose(sender As System.Object, e As System.Windows.Forms.ToolStripDropDownClosedEventArgs) Handles GridContextMenu2.Closed
@@ -231,7 +231,7 @@ Partial Public Class EmployeeForm
         ' stops it from appearing on a later right-click that had no such click first.
         ResultsGrid.ContextMenuStrip = Nothing
     End Sub
-    Private Sub CloseLookupAndLoad(sender As System.Object, e As System.EventArgs) Handles OpenMenuItem.Click
+    Private Sub ViewSelectedEmployee(sender As System.Object, e As System.EventArgs) Handles OpenMenuItem.Click
         If _formMode = "MOD" Or _formMode = "DEL" Or _formMode = "FIND" Then
             FindPanel.Visible = False
             ' _employeeCode is empty after a multi-row click, but Open is disabled in that case.
@@ -242,17 +242,17 @@ Partial Public Class EmployeeForm
     Private Sub CheckSelectedRows(sender As System.Object, e As System.EventArgs) Handles SaveMenuItem.Click
         If _formMode = "MOD" Then
             If ResultsGrid.SelectedCells(0).RowIndex < ResultsGrid.SelectedCells(ResultsGrid.SelectedCells.Count - 1).RowIndex Then
-                _overtimeHours = ResultsGrid.SelectedCells(0).RowIndex
-                _breakMinutes = ResultsGrid.SelectedCells(ResultsGrid.SelectedCells.Count - 1).RowIndex
+                _firstSelectedRow = ResultsGrid.SelectedCells(0).RowIndex
+                _lastSelectedRow = ResultsGrid.SelectedCells(ResultsGrid.SelectedCells.Count - 1).RowIndex
             Else
-                _breakMinutes = ResultsGrid.SelectedCells(0).RowIndex
-                _overtimeHours = ResultsGrid.SelectedCells(ResultsGrid.SelectedCells.Count - 1).RowIndex
+                _lastSelectedRow = ResultsGrid.SelectedCells(0).RowIndex
+                _firstSelectedRow = ResultsGrid.SelectedCells(ResultsGrid.SelectedCells.Count - 1).RowIndex
             End If
             ' SelectedCells lists cells in the order they were selected, so the two ends can come
-            ' in either order. The swap above puts the lower row index in _overtimeHours so this
+            ' in either order. The swap above puts the lower row index in _firstSelectedRow so this
             ' loop runs upward. For example, dragging from row 7 up to row 3 still ticks rows 3 to
             ' 7. A single row gives equal bounds and ticks just that row.
-            For i As Integer = _overtimeHours To _breakMinutes
+            For i As Integer = _firstSelectedRow To _lastSelectedRow
                 ' Cells(0) is FSel, because the grid columns follow the table's column order.
                 ResultsGrid.Rows(i).Cells(0).Value = True
             Next
@@ -262,13 +262,13 @@ Partial Public Class EmployeeForm
     Private Sub UncheckSelectedRows(sender As System.Object, e As System.EventArgs) Handles ExportMenuItem2.Click
         If _formMode = "MOD" Then
             If ResultsGrid.SelectedCells(0).RowIndex < ResultsGrid.SelectedCells(ResultsGrid.SelectedCells.Count - 1).RowIndex Then
-                _overtimeHours = ResultsGrid.SelectedCells(0).RowIndex
-                _breakMinutes = ResultsGrid.SelectedCells(ResultsGrid.SelectedCells.Count - 1).RowIndex
+                _firstSelectedRow = ResultsGrid.SelectedCells(0).RowIndex
+                _lastSelectedRow = ResultsGrid.SelectedCells(ResultsGrid.SelectedCells.Count - 1).RowIndex
             Else
-                _breakMinutes = ResultsGrid.SelectedCells(0).RowIndex
-                _overtimeHours = ResultsGrid.SelectedCells(ResultsGrid.SelectedCells.Count - 1).RowIndex
+                _lastSelectedRow = ResultsGrid.SelectedCells(0).RowIndex
+                _firstSelectedRow = ResultsGrid.SelectedCells(ResultsGrid.SelectedCells.Count - 1).RowIndex
             End If
-            For i As Integer = _overtimeHours To _breakMinutes
+            For i As Integer = _firstSelectedRow To _lastSelectedRow
                 ResultsGrid.Rows(i).Cells(0).Value = False
             Next
         End If
@@ -277,21 +277,21 @@ Partial Public Class EmployeeForm
     Private Sub LoadDepartmentLookup(sender As System.Object, e As System.EventArgs) Handles PrintMenuItem2.Click
         ' Each lookup clears the previous choice and text, so a value picked for one kind of
         ' update cannot carry over to another.
-        temp_UpdCode = "DEPT" : _filterCadre = "" : InputTextBox.Text = "" : ItemsGrid.Visible = False : FooterPanel2.Visible = True : ProgressLabel.Text = "Department"
+        _lookupType = "DEPT" : _updateCode = "" : InputTextBox.Text = "" : ItemsGrid.Visible = False : FooterPanel2.Visible = True : ProgressLabel.Text = "Department"
         ItemsGrid.Columns("UpdName").HeaderText = "Department"
 
         ' The shared lookup table is emptied first, so lists from earlier lookups do not pile up.
-        _salaryTable.Clear()
+        _updateTable.Clear()
         _commandText = "Select * from BbPAGen..PrDeptMas order by cDeptName "
         Dim Ds_Dept As DataSet
         Dim dr_Emp As DataRow
         Ds_Dept = New DataSet
         _dbConnection.Fill(Ds_Dept, _commandText)
         For Each dr_Emp In Ds_Dept.Tables(0).Rows
-            _currentRow2 = _salaryTable.NewRow
+            _currentRow2 = _updateTable.NewRow
             _currentRow2("UpdName") = dr_Emp.Item("cDeptName")
             _currentRow2("UpdCode") = dr_Emp.Item("cDeptCode")
-            _salaryTable.Rows.Add(_currentRow2)
+            _updateTable.Rows.Add(_currentRow2)
         Next
     End Sub
 
@@ -305,31 +305,31 @@ Partial Public Class EmployeeForm
             Next
             ' The form is reset only when at least one employee is ticked. With none ticked, the
             ' panel closes and the current state is kept.
-            MessageBox.Show("Successfull Updated...") : FooterPanel2.Visible = False : ResetForm2()
+            MessageBox.Show("Successfull Updated...") : FooterPanel2.Visible = False : ReloadForm()
         Else : MessageBox.Show("Should be select Mimimum One Employee...") : FooterPanel2.Visible = False : End If
     End Sub
 
     Private Sub ApplyBulkUpdate(sender As System.Object, e As System.EventArgs) Handles OkButton.Click
-        If temp_UpdCode = "DEPT" Then
-            If _filterCadre.Trim <> "" Then
+        If _lookupType = "DEPT" Then
+            If _updateCode.Trim <> "" Then
                 ' Each statement stops right after "cEmpCode = '", so an employee code and a
                 ' closing quote must follow it. Doubling single quotes keeps the value inside one
                 ' SQL literal. For example, Men's Wear becomes Men''s Wear.
-                ExecuteBulkUpdate("update BbPAGen..PrEmpMas set cDeptCode = '" & _filterCadre.Replace("'", "''") & "' where cEmpCode = '")
+                ExecuteBulkUpdate("update BbPAGen..PrEmpMas set cDeptCode = '" & _updateCode.Replace("'", "''") & "' where cEmpCode = '")
             Else : MessageBox.Show("Should be Select Department...") : End If
-        ElseIf temp_UpdCode = "BRAN" Then
-            If _filterCadre.Trim <> "" Then
-                ExecuteBulkUpdate("update BbPAGen..PrEmpMas set cBranCode = '" & _filterCadre.Replace("'", "''") & "' where cEmpCode = '")
+        ElseIf _lookupType = "BRAN" Then
+            If _updateCode.Trim <> "" Then
+                ExecuteBulkUpdate("update BbPAGen..PrEmpMas set cBranCode = '" & _updateCode.Replace("'", "''") & "' where cEmpCode = '")
             Else : MessageBox.Show("Should be Select Branch...") : End If
-        ElseIf temp_UpdCode = "SHIFT" Then
-            If _filterCadre.Trim <> "" Then
-                ExecuteBulkUpdate("update BbPAGen..PrEmpMas set cGenCode = '" & _filterCadre.Replace("'", "''") & "' where cEmpCode = '")
+        ElseIf _lookupType = "SHIFT" Then
+            If _updateCode.Trim <> "" Then
+                ExecuteBulkUpdate("update BbPAGen..PrEmpMas set cGenCode = '" & _updateCode.Replace("'", "''") & "' where cEmpCode = '")
             Else : MessageBox.Show("Should be Select Shift Group...") : End If
-        ElseIf temp_UpdCode = "DESG" Then
+        ElseIf _lookupType = "DESG" Then
             If InputTextBox.Text.Trim <> "" Then
                 ExecuteBulkUpdate("update BbPAGen..PrEmpMas set cDesgName = '" & InputTextBox.Text.Replace("'", "''") & "' where cEmpCode = '")
             Else : MessageBox.Show("Should be Enter Designation...") : End If
-        ElseIf temp_UpdCode = "REGN" Then
+        ElseIf _lookupType = "REGN" Then
             If InputTextBox.Text <> "" Then
                 ' Resignation sets bWorking to 0 for every ticked employee, so it asks first.
                 ' Answering No leaves the panel open and changes nothing.
@@ -337,10 +337,10 @@ Partial Public Class EmployeeForm
                     ExecuteBulkUpdate("update BbPAGen..PrEmpMas set bWorking = 0, cReason = '" & InputTextBox.Text.Replace("'", "''") & "' where cEmpCode = '")
                 End If
             Else : MessageBox.Show("Should be Enter Resignation Reason...") : End If
-        ElseIf temp_UpdCode = "CALC" Then
-            If _filterCadre.Trim <> "" Then
+        ElseIf _lookupType = "CALC" Then
+            If _updateCode.Trim <> "" Then
                 ' _attnFlag is cleared before the attendance source is changed.
-                _attnFlag = False : ExecuteBulkUpdate("update BbPAGen..PrEmpMas set cAttnFrom = '" & _filterCadre.Replace("'", "''") & "' where cEmpCode = '")
+                _attnFlag = False : ExecuteBulkUpdate("update BbPAGen..PrEmpMas set cAttnFrom = '" & _updateCode.Replace("'", "''") & "' where cEmpCode = '")
             Else : MessageBox.Show("Should be Select Attendance Calculate Type...") : End If
         End If
     End Sub
@@ -350,26 +350,26 @@ Partial Public Class EmployeeForm
     End Sub
 
     Private Sub LoadBranchLookup(sender As System.Object, e As System.EventArgs) Handles HelpMenuItem.Click
-        temp_UpdCode = "BRAN" : _filterCadre = "" : InputTextBox.Text = "" : ItemsGrid.Visible = False : FooterPanel2.Visible = True : ProgressLabel.Text = "Branch"
+        _lookupType = "BRAN" : _updateCode = "" : InputTextBox.Text = "" : ItemsGrid.Visible = False : FooterPanel2.Visible = True : ProgressLabel.Text = "Branch"
         ItemsGrid.Columns("UpdName").HeaderText = "Branch"
-        _salaryTable.Clear()
+        _updateTable.Clear()
         _commandText = "Select * from BbPAGen..PrBranMas order by cBranName "
         Dim Ds_Dept As DataSet
         Dim dr_Emp As DataRow
         Ds_Dept = New DataSet
         _dbConnection.Fill(Ds_Dept, _commandText)
         For Each dr_Emp In Ds_Dept.Tables(0).Rows
-            _currentRow2 = _salaryTable.NewRow
+            _currentRow2 = _updateTable.NewRow
             _currentRow2("UpdName") = dr_Emp.Item("cBranName")
             _currentRow2("UpdCode") = dr_Emp.Item("cBranCode")
-            _salaryTable.Rows.Add(_currentRow2)
+            _updateTable.Rows.Add(_currentRow2)
         Next
     End Sub
 
     Private Sub LoadShiftLookup(sender As System.Object, e As System.EventArgs) Handles AboutMenuItem.Click
-        temp_UpdCode = "SHIFT" : _filterCadre = "" : InputTextBox.Text = "" : ItemsGrid.Visible = False : FooterPanel2.Visible = True : ProgressLabel.Text = "Shift Group"
+        _lookupType = "SHIFT" : _updateCode = "" : InputTextBox.Text = "" : ItemsGrid.Visible = False : FooterPanel2.Visible = True : ProgressLabel.Text = "Shift Group"
         ItemsGrid.Columns("UpdName").HeaderText = "Shift Group"
-        _salaryTable.Clear()
+        _updateTable.Clear()
         ' Only shift codes ending in A are offered as shift groups.
         _commandText = "Select cShift, cShiftName from BbAtten..PrShiftMas where right(cShift,1) = 'A' order by cShiftName "
 
@@ -378,26 +378,26 @@ Partial Public Class EmployeeForm
         Ds_Dept = New DataSet
         _dbConnection.Fill(Ds_Dept, _commandText)
         For Each dr_Emp In Ds_Dept.Tables(0).Rows
-            _currentRow2 = _salaryTable.NewRow
+            _currentRow2 = _updateTable.NewRow
             _currentRow2("UpdName") = dr_Emp.Item("cShiftName")
             _currentRow2("UpdCode") = dr_Emp.Item("cShift")
-            _salaryTable.Rows.Add(_currentRow2)
+            _updateTable.Rows.Add(_currentRow2)
         Next
     End Sub
 
     Private Sub SetDesignationMode(sender As System.Object, e As System.EventArgs) Handles CloseMenuItem.Click
-        temp_UpdCode = "DESG" : _filterCadre = "" : InputTextBox.Text = "" : ItemsGrid.Visible = False : FooterPanel2.Visible = True : ProgressLabel.Text = "Designation"
+        _lookupType = "DESG" : _updateCode = "" : InputTextBox.Text = "" : ItemsGrid.Visible = False : FooterPanel2.Visible = True : ProgressLabel.Text = "Designation"
         ' No list is loaded here; the designation is typed into InputTextBox.
-        _salaryTable.Clear() : InputTextBox.Text = ""
+        _updateTable.Clear() : InputTextBox.Text = ""
     End Sub
 
     Private Sub SetResignationMode(sender As System.Object, e As System.EventArgs) Handles ExitMenuItem.Click
-        temp_UpdCode = "REGN" : _filterCadre = "" : InputTextBox.Text = "" : ItemsGrid.Visible = False : FooterPanel2.Visible = True : ProgressLabel.Text = "Exit Reason"
+        _lookupType = "REGN" : _updateCode = "" : InputTextBox.Text = "" : ItemsGrid.Visible = False : FooterPanel2.Visible = True : ProgressLabel.Text = "Exit Reason"
         ' The resignation reason is typed into InputTextBox, and no list is loaded.
-        _salaryTable.Clear() : InputTextBox.Text = ""
+        _updateTable.Clear() : InputTextBox.Text = ""
     End Sub
 
-    Private Sub OnToolStripItemClicked(sender As System.Object, e As ToolStripItemClickedEventArgs) Handles TreeContextMenu.ItemClicked
+    Private Sub SelectDepartment(sender As System.Object, e As ToolStripItemClickedEventArgs) Handles TreeContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
             EmailTextBox.Text = e.ClickedItem.Text.Trim
             ' The menu text is shown, while the code comes from Tag. Every item must carry a

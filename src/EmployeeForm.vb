@@ -236,8 +236,8 @@ Partial Public Class EmployeeForm
     Private _pendingValue As Object
     Private _previousValue As Object
     Private _earningsTable As DataTable
-    Private _branchTable As DataTable
-    Private _departmentTable As DataTable
+    Private _deductionsTable As DataTable
+    Private _historyTable As DataTable
     Private _attendanceTable As DataTable
     ''' <summary>
     ''' Whole numbers are exact in a Single only up to 16,777,216, and a fractional value has to
@@ -245,7 +245,7 @@ Partial Public Class EmployeeForm
     ''' </summary>
     Private _currentIndex As Single
     Private _employeeTable As DataTable
-    Private _salaryTable As DataTable
+    Private _updateTable As DataTable
     ''' <summary>
     ''' This array stays Nothing until it is assigned, so reading Length or an element before
     ''' that throws.
@@ -262,7 +262,7 @@ Partial Public Class EmployeeForm
     ''' Nothing and "" as equal, but Length, Trim and other instance members throw on Nothing.
     ''' </summary>
     Private _employeeCode As String
-    Private _employeeCodeText As String
+    Private _payType As String
     ''' <summary>
     ''' These ages stay 0 until assigned, so a range check made before then accepts or rejects
     ''' every age against zero.
@@ -272,7 +272,7 @@ Partial Public Class EmployeeForm
     Private _columnIndex As Integer
     Private _gender As String
     Private _cadre As String
-    Private _filterText As String
+    Private _natureOfWork As String
     Private _salaryAmount As Double
     Private _itemIndex As Integer
     ''' <summary>
@@ -282,14 +282,13 @@ Partial Public Class EmployeeForm
     Private _absentDays As Integer
     Private _presentDays As Integer
     Private _branchCode As String
-    Private _allowEdit As String
+    Private _showResigned As String
     Private _designationCode As String
     Private _departmentCode As String
-    Private _branchCode2 As String
     Private _categoryCode As String
     Private _bankCode As String
-    Private _bloodGroup As String
-    Private _incrementCount As Integer
+    Private _shiftCode As String
+    Private _weekOffDay As Integer
     ''' <summary>
     ''' Values from 0.1 to 0.9 have no exact Single representation. Adding them up, for example
     ''' 0.1 added ten times, does not land exactly on 1.
@@ -299,14 +298,14 @@ Partial Public Class EmployeeForm
     Private _deduction As Single
     Private _bonusRate As Single
     Private _gratuityRate As Single
-    Private _overtimeHours As Integer
-    Private _breakMinutes As Integer
+    Private _firstSelectedRow As Integer
+    Private _lastSelectedRow As Integer
     Private _filterValue As String
-    Private _filterCadre As String
+    Private _updateCode As String
     Private _attnFlag As Boolean
     Private _employeeFilter As String
     Private _attendanceCalcType As String
-    Private _accountNumber As String
+    Private _salaryIssueType As String
     Private _weekStartDay As String
     ''' <summary>
     ''' This starts as False until something sets it.
@@ -317,10 +316,10 @@ Partial Public Class EmployeeForm
     Private _employeeEsiCeil As Double
     Private _companyPfNumber As String
     Private _lunchMinutes As Integer
-    Private _lunchCount As Integer
-    Private _overtimeAmount As Double
+    Private _lastIncrementDocNo As Integer
+    Private _grossTotal As Double
     Private _grossEarnings As Double
-    Private _bonusAmount As Double
+    Private _othersTotal As Double
     Private _actionMode As String
     Private _arrearsAmount As Double
     Private _advanceAmount As Double
@@ -330,7 +329,7 @@ Partial Public Class EmployeeForm
     ''' Past that, consecutive values can collapse to the same number.
     ''' </summary>
     Private _incrementDocNo As Single
-    Private _cachedSelection As Object
+    Private _mainForm As Object
     Private _commandText As Object
     Private _formMode As String
     ''' <summary>
