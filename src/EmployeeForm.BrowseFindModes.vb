@@ -21,9 +21,9 @@ Partial Public Class EmployeeForm
         End If
 
         FindPanel.Visible = True
-        EmailTextBox.ReadOnly = True
-        PhoneTextBox.ReadOnly = True
-        CityTextBox.ReadOnly = True
+        _departmentTextBox.ReadOnly = True
+        _branchNameTextBox.ReadOnly = True
+        _shiftGroupTextBox.ReadOnly = True
         AddressTextBox.ReadOnly = True
         CodeTextBox2.ReadOnly = True
         TaxTextBox.ReadOnly = True
@@ -192,7 +192,7 @@ Partial Public Class EmployeeForm
         ReferenceCodeInput.MaxLength = 20
 
         ' The string is converted to a Date when it is assigned.
-        StartDatePicker.Value = "1910/01/01"
+        _leaveDatePicker.Value = "1910/01/01"
 
         ThumbnailPicture.Image = ThumbnailPicture.InitialImage
         ImagePreview.Image = Nothing
@@ -200,9 +200,9 @@ Partial Public Class EmployeeForm
 
         _employeeTable.DefaultView.RowFilter = Nothing
 
-        EmailTextBox.ReadOnly = True
-        PhoneTextBox.ReadOnly = True
-        CityTextBox.ReadOnly = True
+        _departmentTextBox.ReadOnly = True
+        _branchNameTextBox.ReadOnly = True
+        _shiftGroupTextBox.ReadOnly = True
         AddressTextBox.ReadOnly = True
         SearchTextBox3.ReadOnly = True
         AgreeCheckBox.Enabled = True
@@ -289,9 +289,9 @@ Partial Public Class EmployeeForm
         End If
 
         FindPanel.Visible = True
-        EmailTextBox.ReadOnly = True
-        PhoneTextBox.ReadOnly = True
-        CityTextBox.ReadOnly = True
+        _departmentTextBox.ReadOnly = True
+        _branchNameTextBox.ReadOnly = True
+        _shiftGroupTextBox.ReadOnly = True
 
 
         AddressTextBox.ReadOnly = True

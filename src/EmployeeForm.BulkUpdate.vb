@@ -170,7 +170,7 @@ Partial Public Class EmployeeForm
         If e.KeyCode = Keys.Enter Then : System.Windows.Forms.SendKeys.Send("{TAB}") : End If
     End Sub
 
-    Private Sub SendTabOnEnterKeyAlt(sender As System.Object, e As KeyEventArgs) Handles TotalCodeInput.KeyDown, SearchTextBox3.KeyDown, CityTextBox.KeyDown, AddressTextBox.KeyDown, LimitTextBox.KeyDown _
+    Private Sub SendTabOnEnterKeyAlt(sender As System.Object, e As KeyEventArgs) Handles TotalCodeInput.KeyDown, SearchTextBox3.KeyDown, _shiftGroupTextBox.KeyDown, AddressTextBox.KeyDown, LimitTextBox.KeyDown _
                                                                             , CodeTextBox2.KeyDown, ReferenceTextBox.KeyDown, RemarksTextBox.KeyDown, NotesTextBox.KeyDown, DiscountTextBox.KeyDown
         If e.KeyCode = Keys.Enter Then : System.Windows.Forms.SendKeys.Send("{TAB}") : End If
     End Sub
@@ -399,7 +399,7 @@ Partial Public Class EmployeeForm
 
     Private Sub SelectDepartment(sender As System.Object, e As ToolStripItemClickedEventArgs) Handles TreeContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
-            EmailTextBox.Text = e.ClickedItem.Text.Trim
+            _departmentTextBox.Text = e.ClickedItem.Text.Trim
             ' The menu text is shown, while the code comes from Tag. Every item must carry a
             ' non-null Tag, or ToString fails.
             _departmentCode = e.ClickedItem.Tag.ToString.Trim

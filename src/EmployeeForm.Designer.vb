@@ -13,11 +13,9 @@ Partial Class EmployeeForm
     Friend WithEvents EmailLabel As System.Windows.Forms.Label
     Friend WithEvents PhoneLabel As System.Windows.Forms.Label
     Friend WithEvents AddressLabel As System.Windows.Forms.Label
-    Friend WithEvents BirthDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents BirthDateLabel As System.Windows.Forms.Label
     Friend WithEvents PhoneInput As System.Windows.Forms.TextBox
     Friend WithEvents JobTitleLabel As System.Windows.Forms.Label
-    Friend WithEvents StartDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents SubscribeCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents SubscribeLabel As System.Windows.Forms.Label
     Friend WithEvents AddressInput As System.Windows.Forms.TextBox
@@ -48,7 +46,7 @@ Partial Class EmployeeForm
     Friend WithEvents OptionalLabel As System.Windows.Forms.Label
     Friend WithEvents OptionalInput As System.Windows.Forms.TextBox
     Friend WithEvents ReferenceCodeInput As System.Windows.Forms.TextBox
-    Friend WithEvents ExpiryDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents _birthDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents QuantityPicker As System.Windows.Forms.NumericUpDown
     Friend WithEvents AmountPicker As System.Windows.Forms.NumericUpDown
     Friend WithEvents TotalCaptionLabel As System.Windows.Forms.Label

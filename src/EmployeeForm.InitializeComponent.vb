@@ -40,11 +40,11 @@ Partial Public Class EmployeeForm
         Me.PhoneLabel = New System.Windows.Forms.Label()
         Me.AddressLabel = New System.Windows.Forms.Label()
         Me.ThumbnailPicture = New System.Windows.Forms.PictureBox()
-        Me.BirthDatePicker = New System.Windows.Forms.DateTimePicker()
+        Me._joinDatePicker = New System.Windows.Forms.DateTimePicker()
         Me.BirthDateLabel = New System.Windows.Forms.Label()
         Me.PhoneInput = New System.Windows.Forms.TextBox()
         Me.JobTitleLabel = New System.Windows.Forms.Label()
-        Me.StartDatePicker = New System.Windows.Forms.DateTimePicker()
+        Me._leaveDatePicker = New System.Windows.Forms.DateTimePicker()
         Me.SubscribeCheckBox = New System.Windows.Forms.CheckBox()
         Me.SubscribeLabel = New System.Windows.Forms.Label()
         Me.AddressInput = New System.Windows.Forms.TextBox()
@@ -75,7 +75,7 @@ Partial Public Class EmployeeForm
         Me.OptionalLabel = New System.Windows.Forms.Label()
         Me.OptionalInput = New System.Windows.Forms.TextBox()
         Me.ReferenceCodeInput = New System.Windows.Forms.TextBox()
-        Me.ExpiryDatePicker = New System.Windows.Forms.DateTimePicker()
+        Me._birthDatePicker = New System.Windows.Forms.DateTimePicker()
         Me.QuantityPicker = New System.Windows.Forms.NumericUpDown()
         Me.AmountPicker = New System.Windows.Forms.NumericUpDown()
         Me.PanNoLabel = New System.Windows.Forms.Label()
@@ -188,17 +188,17 @@ Partial Public Class EmployeeForm
         Me.ActiveCheckBox = New System.Windows.Forms.CheckBox()
         Me.ShowHiddenCheckBox = New System.Windows.Forms.CheckBox()
         Me.HeaderPanel = New System.Windows.Forms.Panel()
-        Me.PhoneTextBox = New System.Windows.Forms.TextBox()
+        Me._branchNameTextBox = New System.Windows.Forms.TextBox()
         Me.ListContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.BankLabel = New System.Windows.Forms.Label()
-        Me.EmailTextBox = New System.Windows.Forms.TextBox()
+        Me._departmentTextBox = New System.Windows.Forms.TextBox()
         Me.TreeContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.SortTextBox = New System.Windows.Forms.TextBox()
         Me.TabContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.DateLabel2 = New System.Windows.Forms.Label()
         Me.SearchTextBox3 = New System.Windows.Forms.TextBox()
         Me.ToolbarContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.CityTextBox = New System.Windows.Forms.TextBox()
+        Me._shiftGroupTextBox = New System.Windows.Forms.TextBox()
         Me.StatusContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.FilterTextBox = New System.Windows.Forms.TextBox()
         Me.NotifyContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
@@ -403,14 +403,14 @@ Partial Public Class EmployeeForm
         '
         'DtpJoin
         '
-        Me.BirthDatePicker.CalendarTitleForeColor = System.Drawing.Color.FromArgb(CType(CType(53, Byte), Integer), CType(CType(123, Byte), Integer), CType(CType(118, Byte), Integer))
-        Me.BirthDatePicker.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BirthDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.BirthDatePicker.Location = New System.Drawing.Point(445, 173)
-        Me.BirthDatePicker.Margin = New System.Windows.Forms.Padding(0)
-        Me.BirthDatePicker.Name = "DtpJoin"
-        Me.BirthDatePicker.Size = New System.Drawing.Size(111, 20)
-        Me.BirthDatePicker.TabIndex = 29
+        Me._joinDatePicker.CalendarTitleForeColor = System.Drawing.Color.FromArgb(CType(CType(53, Byte), Integer), CType(CType(123, Byte), Integer), CType(CType(118, Byte), Integer))
+        Me._joinDatePicker.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._joinDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me._joinDatePicker.Location = New System.Drawing.Point(445, 173)
+        Me._joinDatePicker.Margin = New System.Windows.Forms.Padding(0)
+        Me._joinDatePicker.Name = "DtpJoin"
+        Me._joinDatePicker.Size = New System.Drawing.Size(111, 20)
+        Me._joinDatePicker.TabIndex = 29
         '
         'Label8
         '
@@ -447,13 +447,13 @@ Partial Public Class EmployeeForm
         '
         'dtpLeave
         '
-        Me.StartDatePicker.CalendarForeColor = System.Drawing.Color.OliveDrab
-        Me.StartDatePicker.CalendarMonthBackground = System.Drawing.Color.PeachPuff
-        Me.StartDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.StartDatePicker.Location = New System.Drawing.Point(802, 301)
-        Me.StartDatePicker.Name = "dtpLeave"
-        Me.StartDatePicker.Size = New System.Drawing.Size(87, 20)
-        Me.StartDatePicker.TabIndex = 54
+        Me._leaveDatePicker.CalendarForeColor = System.Drawing.Color.OliveDrab
+        Me._leaveDatePicker.CalendarMonthBackground = System.Drawing.Color.PeachPuff
+        Me._leaveDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me._leaveDatePicker.Location = New System.Drawing.Point(802, 301)
+        Me._leaveDatePicker.Name = "dtpLeave"
+        Me._leaveDatePicker.Size = New System.Drawing.Size(87, 20)
+        Me._leaveDatePicker.TabIndex = 54
         '
         'chkLiv
         '
@@ -801,11 +801,11 @@ Partial Public Class EmployeeForm
         '
         'DtpBirth
         '
-        Me.ExpiryDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.ExpiryDatePicker.Location = New System.Drawing.Point(445, 130)
-        Me.ExpiryDatePicker.Name = "DtpBirth"
-        Me.ExpiryDatePicker.Size = New System.Drawing.Size(111, 20)
-        Me.ExpiryDatePicker.TabIndex = 27
+        Me._birthDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me._birthDatePicker.Location = New System.Drawing.Point(445, 130)
+        Me._birthDatePicker.Name = "DtpBirth"
+        Me._birthDatePicker.Size = New System.Drawing.Size(111, 20)
+        Me._birthDatePicker.TabIndex = 27
         '
         'numYear
         '
@@ -995,7 +995,7 @@ Partial Public Class EmployeeForm
         Me.ToolbarPanel.Controls.Add(Me.EarnLabel)
         Me.ToolbarPanel.Controls.Add(Me.DeduLabel)
         Me.ToolbarPanel.Controls.Add(Me.ShiftInfoLabel)
-        Me.ToolbarPanel.Controls.Add(Me.StartDatePicker)
+        Me.ToolbarPanel.Controls.Add(Me._leaveDatePicker)
         Me.ToolbarPanel.Controls.Add(Me.PhoneInput)
         Me.ToolbarPanel.Controls.Add(Me.JobTitleLabel)
         Me.ToolbarPanel.Controls.Add(Me.ButtonPanel)
@@ -1006,8 +1006,8 @@ Partial Public Class EmployeeForm
         Me.ToolbarPanel.Controls.Add(Me.DiscountTextBox)
         Me.ToolbarPanel.Controls.Add(Me.TotalCodeInput)
         Me.ToolbarPanel.Controls.Add(Me.WarningLabel)
-        Me.ToolbarPanel.Controls.Add(Me.ExpiryDatePicker)
-        Me.ToolbarPanel.Controls.Add(Me.BirthDatePicker)
+        Me.ToolbarPanel.Controls.Add(Me._birthDatePicker)
+        Me.ToolbarPanel.Controls.Add(Me._joinDatePicker)
         Me.ToolbarPanel.Controls.Add(Me.CompanyInput)
         Me.ToolbarPanel.Controls.Add(Me.CustomerLabel)
         Me.ToolbarPanel.Controls.Add(Me.AddressTextBox)
@@ -1033,20 +1033,20 @@ Partial Public Class EmployeeForm
         Me.ToolbarPanel.Controls.Add(Me.HeaderPanel)
         Me.ToolbarPanel.Controls.Add(Me.NameLabel2)
         Me.ToolbarPanel.Controls.Add(Me.TotalLabel)
-        Me.ToolbarPanel.Controls.Add(Me.PhoneTextBox)
+        Me.ToolbarPanel.Controls.Add(Me._branchNameTextBox)
         Me.ToolbarPanel.Controls.Add(Me.OptionalInput)
         Me.ToolbarPanel.Controls.Add(Me.BankLabel)
         Me.ToolbarPanel.Controls.Add(Me.EmailLabel)
         Me.ToolbarPanel.Controls.Add(Me.NoteLabel)
         Me.ToolbarPanel.Controls.Add(Me.DescriptionLabel2)
-        Me.ToolbarPanel.Controls.Add(Me.EmailTextBox)
+        Me.ToolbarPanel.Controls.Add(Me._departmentTextBox)
         Me.ToolbarPanel.Controls.Add(Me.CompanyLabel)
         Me.ToolbarPanel.Controls.Add(Me.SortTextBox)
         Me.ToolbarPanel.Controls.Add(Me.HintLabel2)
         Me.ToolbarPanel.Controls.Add(Me.DateLabel2)
         Me.ToolbarPanel.Controls.Add(Me.CaptionLabel)
         Me.ToolbarPanel.Controls.Add(Me.SearchTextBox3)
-        Me.ToolbarPanel.Controls.Add(Me.CityTextBox)
+        Me.ToolbarPanel.Controls.Add(Me._shiftGroupTextBox)
         Me.ToolbarPanel.Controls.Add(Me.FilterTextBox)
         Me.ToolbarPanel.Controls.Add(Me.WebsiteInput)
         Me.ToolbarPanel.Controls.Add(Me.TotalLabel3)
@@ -2270,15 +2270,15 @@ Partial Public Class EmployeeForm
         '
         'txtBran
         '
-        Me.PhoneTextBox.BackColor = System.Drawing.Color.White
-        Me.PhoneTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PhoneTextBox.ContextMenuStrip = Me.ListContextMenu
-        Me.PhoneTextBox.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PhoneTextBox.ForeColor = System.Drawing.Color.Navy
-        Me.PhoneTextBox.Location = New System.Drawing.Point(105, 131)
-        Me.PhoneTextBox.Name = "txtBran"
-        Me.PhoneTextBox.Size = New System.Drawing.Size(220, 20)
-        Me.PhoneTextBox.TabIndex = 8
+        Me._branchNameTextBox.BackColor = System.Drawing.Color.White
+        Me._branchNameTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._branchNameTextBox.ContextMenuStrip = Me.ListContextMenu
+        Me._branchNameTextBox.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._branchNameTextBox.ForeColor = System.Drawing.Color.Navy
+        Me._branchNameTextBox.Location = New System.Drawing.Point(105, 131)
+        Me._branchNameTextBox.Name = "txtBran"
+        Me._branchNameTextBox.Size = New System.Drawing.Size(220, 20)
+        Me._branchNameTextBox.TabIndex = 8
         '
         'ConBranch
         '
@@ -2299,15 +2299,15 @@ Partial Public Class EmployeeForm
         '
         'txtDept
         '
-        Me.EmailTextBox.BackColor = System.Drawing.Color.White
-        Me.EmailTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.EmailTextBox.ContextMenuStrip = Me.TreeContextMenu
-        Me.EmailTextBox.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EmailTextBox.ForeColor = System.Drawing.Color.Navy
-        Me.EmailTextBox.Location = New System.Drawing.Point(105, 110)
-        Me.EmailTextBox.Name = "txtDept"
-        Me.EmailTextBox.Size = New System.Drawing.Size(220, 20)
-        Me.EmailTextBox.TabIndex = 7
+        Me._departmentTextBox.BackColor = System.Drawing.Color.White
+        Me._departmentTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._departmentTextBox.ContextMenuStrip = Me.TreeContextMenu
+        Me._departmentTextBox.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._departmentTextBox.ForeColor = System.Drawing.Color.Navy
+        Me._departmentTextBox.Location = New System.Drawing.Point(105, 110)
+        Me._departmentTextBox.Name = "txtDept"
+        Me._departmentTextBox.Size = New System.Drawing.Size(220, 20)
+        Me._departmentTextBox.TabIndex = 7
         '
         'ConDepartment
         '
@@ -2364,15 +2364,15 @@ Partial Public Class EmployeeForm
         '
         'txtShift
         '
-        Me.CityTextBox.BackColor = System.Drawing.Color.White
-        Me.CityTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CityTextBox.ContextMenuStrip = Me.StatusContextMenu
-        Me.CityTextBox.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CityTextBox.ForeColor = System.Drawing.Color.Navy
-        Me.CityTextBox.Location = New System.Drawing.Point(105, 173)
-        Me.CityTextBox.Name = "txtShift"
-        Me.CityTextBox.Size = New System.Drawing.Size(220, 20)
-        Me.CityTextBox.TabIndex = 10
+        Me._shiftGroupTextBox.BackColor = System.Drawing.Color.White
+        Me._shiftGroupTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me._shiftGroupTextBox.ContextMenuStrip = Me.StatusContextMenu
+        Me._shiftGroupTextBox.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._shiftGroupTextBox.ForeColor = System.Drawing.Color.Navy
+        Me._shiftGroupTextBox.Location = New System.Drawing.Point(105, 173)
+        Me._shiftGroupTextBox.Name = "txtShift"
+        Me._shiftGroupTextBox.Size = New System.Drawing.Size(220, 20)
+        Me._shiftGroupTextBox.TabIndex = 10
         '
         'ConShift
         '

@@ -9,9 +9,9 @@ Partial Public Class EmployeeForm
     Public Sub LoadEmployee(ByVal code As String)
 
 
-        EmailTextBox.ReadOnly = True
-        PhoneTextBox.ReadOnly = True
-        CityTextBox.ReadOnly = True
+        _departmentTextBox.ReadOnly = True
+        _branchNameTextBox.ReadOnly = True
+        _shiftGroupTextBox.ReadOnly = True
 
         AddressTextBox.ReadOnly = True
         ReferenceTextBox.ReadOnly = True
@@ -34,7 +34,7 @@ Partial Public Class EmployeeForm
 
             _categoryCode = row("ccatg").ToString.Trim
             _departmentCode = row("cDeptCode").ToString.Trim
-            EmailTextBox.Text = row("cDeptName").ToString.Trim
+            _departmentTextBox.Text = row("cDeptName").ToString.Trim
             _categoryCode = row("cCatg").ToString.Trim
             FilterTextBox.Text = row("cCatgName").ToString.Trim
             _bankCode = row("cBankCode").ToString.Trim
@@ -47,9 +47,9 @@ Partial Public Class EmployeeForm
             AddressTextBox.Text = ItemContextMenu.Items(_weekOffDay).Text
             NameTextBox2.Text = row("cDesgName").ToString.Trim
             _branchCode = row("cBranCode").ToString.Trim
-            PhoneTextBox.Text = row("cBranName").ToString.Trim
+            _branchNameTextBox.Text = row("cBranName").ToString.Trim
             _shiftCode = row("cGenCode").ToString.Trim
-            CityTextBox.Text = row("cShiftName").ToString.Trim
+            _shiftGroupTextBox.Text = row("cShiftName").ToString.Trim
 
             If row("csex").ToString.Trim = "M" Then
                 FirstOptionRadio.Checked = True
@@ -67,14 +67,14 @@ Partial Public Class EmployeeForm
             NameInput.Text = ""
             If Not IsDBNull(row("cCardNo")) Then NameInput.Text = Val(row("cCardNo"))
 
-            ExpiryDatePicker.Value = IIf(Not IsDBNull(row("lbirthdate")), row("lbirthdate"), ExpiryDatePicker.MinDate)
-            BirthDatePicker.Value = IIf(Not IsDBNull(row("ljoindate")), row("ljoindate"), BirthDatePicker.MinDate)
+            _birthDatePicker.Value = IIf(Not IsDBNull(row("lbirthdate")), row("lbirthdate"), _birthDatePicker.MinDate)
+            _joinDatePicker.Value = IIf(Not IsDBNull(row("ljoindate")), row("ljoindate"), _joinDatePicker.MinDate)
 
-            StartDatePicker.Value = CDate("1900/01/01")
+            _leaveDatePicker.Value = CDate("1900/01/01")
             SubscribeCheckBox.Checked = False
             If row("bWorking") = False Then
                 SubscribeCheckBox.Checked = True
-                If Year(row("lresigndate")) > 2007 Then StartDatePicker.Value = row("lresigndate")
+                If Year(row("lresigndate")) > 2007 Then _leaveDatePicker.Value = row("lresigndate")
             End If
             PhoneInput.Text = row("creason").ToString.Trim
             ReferenceCodeInput.Text = IIf(IsDBNull(row("cPanNo")) = True, "", row("cPanNo").ToString.Trim)
@@ -198,7 +198,7 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub MoveToNextFieldOnEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SearchBox.KeyDown, TotalInput.KeyDown, NameTextBox2.KeyDown, EmailTextBox.KeyDown, PhoneTextBox.KeyDown, FilterTextBox.KeyDown, SortTextBox.KeyDown
+    Private Sub MoveToNextFieldOnEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SearchBox.KeyDown, TotalInput.KeyDown, NameTextBox2.KeyDown, _departmentTextBox.KeyDown, _branchNameTextBox.KeyDown, FilterTextBox.KeyDown, SortTextBox.KeyDown
         If e.KeyCode = Keys.Enter Then SendKeys.Send("{TAB}")
     End Sub
 

@@ -12,10 +12,9 @@ Partial Class EmployeeForm
     Friend WithEvents CaptionLabel As System.Windows.Forms.Label
     Friend WithEvents NoteLabel As System.Windows.Forms.Label
     Friend WithEvents NameTextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents EmailTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents PhoneTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents _branchNameTextBox As System.Windows.Forms.TextBox
     Friend WithEvents AddressTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents CityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents _shiftGroupTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ThirdOptionRadio As System.Windows.Forms.RadioButton
     Friend WithEvents FourthOptionRadio As System.Windows.Forms.RadioButton
     Friend WithEvents ValueLabel As System.Windows.Forms.Label

@@ -135,7 +135,7 @@ Partial Public Class EmployeeForm
         ' Picks are accepted only while adding or modifying; in any other mode the click is
         ' ignored.
         If _formMode = "ADD" Or _formMode = "MOD" Then
-            PhoneTextBox.Text = e.ClickedItem.Text.Trim
+            _branchNameTextBox.Text = e.ClickedItem.Text.Trim
             _branchCode = e.ClickedItem.Tag.ToString.Trim
         End If
     End Sub
@@ -179,7 +179,7 @@ Partial Public Class EmployeeForm
 
     Private Sub SelectShift(sender As Object, e As ToolStripItemClickedEventArgs) Handles StatusContextMenu.ItemClicked
         If _formMode = "ADD" Or _formMode = "MOD" Then
-            CityTextBox.Text = e.ClickedItem.Text.Trim
+            _shiftGroupTextBox.Text = e.ClickedItem.Text.Trim
             ' Break time and OT minimum are reloaded only when a different shift code is picked,
             ' so picking the same shift again keeps any edited values. _shiftCode must already
             ' hold a string before the first click, because Trim is called on it.

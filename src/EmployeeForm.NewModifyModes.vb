@@ -63,9 +63,9 @@ Partial Public Class EmployeeForm
         _employeeTable.Clear()
         ResultsGrid.Refresh()
         SearchBox.Focus()
-        EmailTextBox.ReadOnly = True
-        PhoneTextBox.ReadOnly = True
-        CityTextBox.ReadOnly = True
+        _departmentTextBox.ReadOnly = True
+        _branchNameTextBox.ReadOnly = True
+        _shiftGroupTextBox.ReadOnly = True
         AddressTextBox.ReadOnly = True
         CodeTextBox2.ReadOnly = True
         TaxTextBox.ReadOnly = True
@@ -91,9 +91,9 @@ Partial Public Class EmployeeForm
         _formMode = "MOD"
         If _showResigned = "Y" Then AgreeCheckBox.Checked = True Else AgreeCheckBox.Checked = False
         FindPanel.Visible = True
-        EmailTextBox.ReadOnly = True
-        PhoneTextBox.ReadOnly = True
-        CityTextBox.ReadOnly = True
+        _departmentTextBox.ReadOnly = True
+        _branchNameTextBox.ReadOnly = True
+        _shiftGroupTextBox.ReadOnly = True
         AddressTextBox.ReadOnly = True
         CodeTextBox2.ReadOnly = True
         TaxTextBox.ReadOnly = True

@@ -261,14 +261,14 @@ Partial Public Class EmployeeForm
     Private Sub OnResignedToggled(ByVal sender As Object, ByVal e As System.EventArgs) Handles SubscribeCheckBox.CheckedChanged
         If _formMode = "MOD" Then
             If SubscribeCheckBox.Checked = True Then
-                If Year(StartDatePicker.Value) = 1900 Then
-                    StartDatePicker.Value = Format(Now, "yyyy/MM/dd")
+                If Year(_leaveDatePicker.Value) = 1900 Then
+                    _leaveDatePicker.Value = Format(Now, "yyyy/MM/dd")
                 End If
-                StartDatePicker.Enabled = True
+                _leaveDatePicker.Enabled = True
                 PhoneInput.Enabled = True
             Else
-                StartDatePicker.Value = "1900/01/01"
-                StartDatePicker.Enabled = False
+                _leaveDatePicker.Value = "1900/01/01"
+                _leaveDatePicker.Enabled = False
                 PhoneInput.Enabled = False
             End If
         End If
@@ -280,9 +280,9 @@ Partial Public Class EmployeeForm
         End If
     End Sub
 
-    Private Sub OnLeaveDateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartDatePicker.ValueChanged
+    Private Sub OnLeaveDateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _leaveDatePicker.ValueChanged
         If _formMode = "MOD" Then
-            If StartDatePicker.Text = "" Then
+            If _leaveDatePicker.Text = "" Then
                 PhoneInput.Enabled = False
             Else
                 PhoneInput.Enabled = True

@@ -21,12 +21,12 @@ Partial Public Class EmployeeForm
                     Exit Sub
                 End If
 
-                If EmailTextBox.Text.Trim = "" Or _departmentCode.Trim = "" Then
+                If _departmentTextBox.Text.Trim = "" Or _departmentCode.Trim = "" Then
                     MessageBox.Show("Should be Select Department ...")
                     Exit Sub
                 End If
 
-                If PhoneTextBox.Text.Trim = "" Or _branchCode.Trim = "" Then
+                If _branchNameTextBox.Text.Trim = "" Or _branchCode.Trim = "" Then
                     MessageBox.Show("Should be Select Employee Working Branch ...")
                     Exit Sub
                 End If
@@ -36,7 +36,7 @@ Partial Public Class EmployeeForm
                     Exit Sub
                 End If
 
-                If CityTextBox.Text.Trim = "" Or _shiftCode.Trim = "" Then
+                If _shiftGroupTextBox.Text.Trim = "" Or _shiftCode.Trim = "" Then
                     MessageBox.Show("Should be Select Shift Group ...")
                     Exit Sub
                 End If
@@ -116,7 +116,7 @@ Partial Public Class EmployeeForm
                     _payType = "B"
                 End If
             Else
-                If Format(StartDatePicker.Value, "yyyy/MM/dd") <= Format(BirthDatePicker.Value, "yyyy/MM/dd") Then
+                If Format(_leaveDatePicker.Value, "yyyy/MM/dd") <= Format(_joinDatePicker.Value, "yyyy/MM/dd") Then
                     MessageBox.Show("Should be enter Releived Date > Join Date ...")
                     Exit Sub
                 End If
@@ -166,7 +166,7 @@ Partial Public Class EmployeeForm
                         Val(RemarksTextBox.Text) & "," & Val(LimitTextBox.Text) & "," & IIf(ShowHiddenCheckBox.Checked = True, 1, 0) & "," & IIf(ActiveCheckBox.Checked = True, 1, 0) &
                         ", ?, ?, " & Val(Me.SearchTextBox.Text) & ") "
             _dbConnection.Execute(_commandText, _divisionCode, _employeeCode.Trim, SearchBox.Text.ToUpper.Trim, _categoryCode.Trim, _departmentCode, TotalInput.Text.ToUpper.Trim,
-                NameTextBox2.Text.ToUpper.Trim, _gender.Trim, Format(ExpiryDatePicker.Value, "yyyy/MM/dd"), Format(BirthDatePicker.Value, "yyyy/MM/dd"), NotesTextBox.Text.Trim,
+                NameTextBox2.Text.ToUpper.Trim, _gender.Trim, Format(_birthDatePicker.Value, "yyyy/MM/dd"), Format(_joinDatePicker.Value, "yyyy/MM/dd"), NotesTextBox.Text.Trim,
                 EmailInput.Text.ToUpper.Trim, _payType, _bankCode, _shiftCode, ReferenceCodeInput.Text.ToUpper.Trim, NameInput.Text.Trim, ZipCodeInput.Text.Trim(),
                 _branchCode, CityInput.Text.Trim, DiscountTextBox.Text.Trim, _cadre.Trim, _natureOfWork.Trim, _attendanceCalcType, _salaryIssueType, _weekStartDay)
             _commandText = "insert into BbPAGen..PrEmpPer(cEmpCode, cAdd1, cAdd2, cAdd3, cCityName, cPinCode, cStateName, cQual," +
@@ -212,7 +212,7 @@ Partial Public Class EmployeeForm
                     ", bLunchDedu = " & IIf(ActiveCheckBox.Checked = True, 1, 0) &
                     ", lresigndate = '', cReason = '', bWorking = 1 where cEmpCode = ?"
                 _dbConnection.Execute(_commandText, SearchBox.Text.Trim, _categoryCode.Trim, _departmentCode, TotalInput.Text.ToUpper.Trim, NameTextBox2.Text.ToUpper.Trim,
-                    _gender, Format(ExpiryDatePicker.Value, "yyyy/MM/dd"), Format(BirthDatePicker.Value, "yyyy/MM/dd"), EmailInput.Text.ToUpper.Trim, _payType, _bankCode,
+                    _gender, Format(_birthDatePicker.Value, "yyyy/MM/dd"), Format(_joinDatePicker.Value, "yyyy/MM/dd"), EmailInput.Text.ToUpper.Trim, _payType, _bankCode,
                     _shiftCode, _branchCode, ReferenceCodeInput.Text.Trim, NameInput.Text.Trim, ZipCodeInput.Text.Trim(), CityInput.Text.Trim, NotesTextBox.Text.Trim,
                     DiscountTextBox.Text.Trim, _cadre.Trim, _natureOfWork.Trim, _attendanceCalcType, _salaryIssueType, _weekStartDay, _employeeCode.Trim)
 
@@ -230,7 +230,7 @@ Partial Public Class EmployeeForm
                 ResetForm()
             Else
                 _commandText = "update BbPAGen..PrEmpMas set lresigndate = ?, cReason = ?, bWorking = 0 where cEmpCode = ?"
-                _dbConnection.Execute(_commandText, Format(StartDatePicker.Value, "yyyy/MM/dd"), PhoneInput.Text.Trim, _employeeCode.Trim)
+                _dbConnection.Execute(_commandText, Format(_leaveDatePicker.Value, "yyyy/MM/dd"), PhoneInput.Text.Trim, _employeeCode.Trim)
             End If
             SaveIncrementDetails()
 

@@ -62,7 +62,7 @@ Public Class EmployeeFormTests
         FillNewEmployee("ARUN PRAKASH")
         _form.NameTextBox2.Text = "CLERK (INT'L)"
         Assert.Equal({"STORES", "NORTH UNIT", "MONTHLY STAFF", "NIGHT", "45", "90", "O +ve", "SUNDAY", "REGULAR", "MONTHLY", "CITY BANK", "ARUN PRAKASH"},
-                     {_form.EmailTextBox.Text, _form.PhoneTextBox.Text, _form.FilterTextBox.Text, _form.CityTextBox.Text, _form.RemarksTextBox.Text, _form.LimitTextBox.Text,
+                     {_form._departmentTextBox.Text, _form._branchNameTextBox.Text, _form.FilterTextBox.Text, _form._shiftGroupTextBox.Text, _form.RemarksTextBox.Text, _form.LimitTextBox.Text,
                       _form.SearchTextBox3.Text, _form.AddressTextBox.Text, _form.ReferenceTextBox.Text, _form.CodeTextBox2.Text, _form.SortTextBox.Text, _form.DiscountTextBox.Text})
         EditCell(_form.LinesGrid, 0, "EarnAmt", 10000)
         EditCell(_form.LinesGrid, 1, "EarnAmt", 5000)
@@ -118,7 +118,7 @@ Public Class EmployeeFormTests
     Public Sub ModifyOpensTheChosenEmployeeWithItsSalaryDetailsAndSaveUpdatesIt()
         OpenFromList("Modify", 0)
         Assert.Equal({"ANAND KUMAR", "ACCOUNTS", "HEAD OFFICE", "GENERAL", "B +ve", "12000", "6000", "18000", "1000"},
-                     {_form.SearchBox.Text, _form.EmailTextBox.Text, _form.PhoneTextBox.Text, _form.CityTextBox.Text, _form.SearchTextBox3.Text,
+                     {_form.SearchBox.Text, _form._departmentTextBox.Text, _form._branchNameTextBox.Text, _form._shiftGroupTextBox.Text, _form.SearchTextBox3.Text,
                       _form.LinesGrid.Rows(0).Cells("EarnAmt").Value.ToString, _form.LinesGrid.Rows(1).Cells("EarnAmt").Value.ToString,
                       _form.SupplierTextBox.Text, _form.CommentTextBox.Text})
         Assert.Equal(1, _form.EmployeeGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
@@ -175,7 +175,7 @@ Public Class EmployeeFormTests
         Assert.Equal("BHAVANI S", _form.SearchBox.Text)
         Assert.True(_form.LinesGrid.Columns("EarnAmt").ReadOnly)
         Pick(_form.TreeContextMenu, "STORES")
-        Assert.Equal("PRODUCTION", _form.EmailTextBox.Text)
+        Assert.Equal("PRODUCTION", _form._departmentTextBox.Text)
     End Sub
 
     <Fact>
@@ -191,7 +191,7 @@ Public Class EmployeeFormTests
         Command(_main, "Next")
         Assert.Contains(Messages, Function(m) m.Contains("Last Record Reached.."))
         Pick(_form.TreeContextMenu, "ACCOUNTS")
-        Assert.Equal("ACCOUNTS", _form.EmailTextBox.Text)
+        Assert.Equal("ACCOUNTS", _form._departmentTextBox.Text)
     End Sub
 
     <Fact>
@@ -283,7 +283,7 @@ Public Class EmployeeFormTests
         Assert.Equal(0, _form.ResultsGrid.Rows.Count)
         Assert.Equal("", _main.ToolStripLabel3.Text)
         Pick(_form.TreeContextMenu, "STORES")
-        Assert.Equal("", _form.EmailTextBox.Text)
+        Assert.Equal("", _form._departmentTextBox.Text)
     End Sub
 
 End Class
