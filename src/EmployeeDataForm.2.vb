@@ -57,8 +57,8 @@ Partial Class EmployeeDataForm
         Me.DetailLabel = New System.Windows.Forms.Label
         Me.OptionsGroup5 = New System.Windows.Forms.GroupBox
         Me.AllRadioButton = New System.Windows.Forms.RadioButton
-        Me.CsvOptionButton = New System.Windows.Forms.RadioButton
-        Me.PdfOptionButton = New System.Windows.Forms.RadioButton
+        Me.PoorRadio = New System.Windows.Forms.RadioButton
+        Me.NearPoorRadio = New System.Windows.Forms.RadioButton
         Me.ContentLayoutPanel = New System.Windows.Forms.TableLayoutPanel
         Me.NoteBox = New TextEditor
         Me.IssueDatePicker = New System.Windows.Forms.DateTimePicker
@@ -103,17 +103,17 @@ Partial Class EmployeeDataForm
         Me.StateValue1 = New CollapsibleSplitter
         Me.SidePanel = New System.Windows.Forms.Panel
         Me.StateValue4 = New ButtonToolBar
-        Me.StateValue11 = New ToolButton
-        Me.StateValue12 = New ToolButton
-        Me.StateValue13 = New ToolButton
+        Me.SaveButton = New ToolButton
+        Me.ViewButton = New ToolButton
+        Me.ExcelButton = New ToolButton
         Me.StateValue28 = New ToolButton
         Me.StateValue29 = New ToolButton
         Me.StateValue30 = New ToolButton
-        Me.DeleteButton2 = New ToolButton
+        Me.DeleteButton = New ToolButton
         Me.IconList = New System.Windows.Forms.ImageList(Me._components)
         Me.StateValue3 = New CaptionBar
-        Me.StateValue2 = New ResultGrid
-        Me.StateValue14 = New GridExporter
+        Me.ReportGrid = New ResultGrid
+        Me.ExcelExporter = New GridExporter
         Me.SaveDialog = New System.Windows.Forms.SaveFileDialog
         Me.HelpToolTip = New System.Windows.Forms.ToolTip(Me._components)
         Me.StateValue8.SuspendLayout()
@@ -160,7 +160,7 @@ Partial Class EmployeeDataForm
         CType(Me.StateValue6, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.StateValue6.SuspendLayout()
         Me.SidePanel.SuspendLayout()
-        CType(Me.StateValue2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'StateValue8
@@ -523,8 +523,8 @@ Partial Class EmployeeDataForm
         'OptionsGroup5
         '
         Me.OptionsGroup5.Controls.Add(Me.AllRadioButton)
-        Me.OptionsGroup5.Controls.Add(Me.CsvOptionButton)
-        Me.OptionsGroup5.Controls.Add(Me.PdfOptionButton)
+        Me.OptionsGroup5.Controls.Add(Me.PoorRadio)
+        Me.OptionsGroup5.Controls.Add(Me.NearPoorRadio)
         Me.OptionsGroup5.Location = New System.Drawing.Point(2, 73)
         Me.OptionsGroup5.Name = "GroupBox3"
         Me.OptionsGroup5.Size = New System.Drawing.Size(235, 28)
@@ -544,33 +544,33 @@ Partial Class EmployeeDataForm
         Me.AllRadioButton.Text = "Tất Cả"
         Me.AllRadioButton.UseVisualStyleBackColor = True
         '
-        'CsvOptionButton
+        'PoorRadio
         '
-        Me.CsvOptionButton.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.CsvOptionButton.AutoSize = True
-        Me.CsvOptionButton.Checked = True
-        Me.CsvOptionButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CsvOptionButton.ForeColor = System.Drawing.Color.Blue
-        Me.CsvOptionButton.Location = New System.Drawing.Point(9, 7)
-        Me.CsvOptionButton.Name = "radNgheo"
-        Me.CsvOptionButton.Size = New System.Drawing.Size(62, 19)
-        Me.CsvOptionButton.TabIndex = 24
-        Me.CsvOptionButton.TabStop = True
-        Me.CsvOptionButton.Text = "Nghèo"
-        Me.CsvOptionButton.UseVisualStyleBackColor = True
+        Me.PoorRadio.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.PoorRadio.AutoSize = True
+        Me.PoorRadio.Checked = True
+        Me.PoorRadio.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PoorRadio.ForeColor = System.Drawing.Color.Blue
+        Me.PoorRadio.Location = New System.Drawing.Point(9, 7)
+        Me.PoorRadio.Name = "radNgheo"
+        Me.PoorRadio.Size = New System.Drawing.Size(62, 19)
+        Me.PoorRadio.TabIndex = 24
+        Me.PoorRadio.TabStop = True
+        Me.PoorRadio.Text = "Nghèo"
+        Me.PoorRadio.UseVisualStyleBackColor = True
         '
-        'PdfOptionButton
+        'NearPoorRadio
         '
-        Me.PdfOptionButton.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.PdfOptionButton.AutoSize = True
-        Me.PdfOptionButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PdfOptionButton.ForeColor = System.Drawing.Color.Blue
-        Me.PdfOptionButton.Location = New System.Drawing.Point(76, 7)
-        Me.PdfOptionButton.Name = "radCanNgheo"
-        Me.PdfOptionButton.Size = New System.Drawing.Size(87, 19)
-        Me.PdfOptionButton.TabIndex = 25
-        Me.PdfOptionButton.Text = "Cận Nghèo"
-        Me.PdfOptionButton.UseVisualStyleBackColor = True
+        Me.NearPoorRadio.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.NearPoorRadio.AutoSize = True
+        Me.NearPoorRadio.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NearPoorRadio.ForeColor = System.Drawing.Color.Blue
+        Me.NearPoorRadio.Location = New System.Drawing.Point(76, 7)
+        Me.NearPoorRadio.Name = "radCanNgheo"
+        Me.NearPoorRadio.Size = New System.Drawing.Size(87, 19)
+        Me.NearPoorRadio.TabIndex = 25
+        Me.NearPoorRadio.Text = "Cận Nghèo"
+        Me.NearPoorRadio.UseVisualStyleBackColor = True
         '
         'ContentLayoutPanel
         '
@@ -1091,7 +1091,7 @@ Partial Class EmployeeDataForm
         '
         Me.SidePanel.Controls.Add(Me.StateValue4)
         Me.SidePanel.Controls.Add(Me.StateValue3)
-        Me.SidePanel.Controls.Add(Me.StateValue2)
+        Me.SidePanel.Controls.Add(Me.ReportGrid)
         Me.SidePanel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SidePanel.Location = New System.Drawing.Point(0, 200)
         Me.SidePanel.Name = "Panel2"
@@ -1111,12 +1111,12 @@ Partial Class EmployeeDataForm
         Me.StateValue4.Size = New System.Drawing.Size(811, 27)
         Me.StateValue4.TabIndex = 24
         Me.StateValue4.Text = "ToolBar1"
-        Me.StateValue11.ImageIndex = 4
-        Me.StateValue11.Text = "Lưu"
-        Me.StateValue12.ImageIndex = 2
-        Me.StateValue12.Text = "Xem"
-        Me.StateValue13.ImageIndex = 6
-        Me.StateValue13.Text = "Xuất Excel"
+        Me.SaveButton.ImageIndex = 4
+        Me.SaveButton.Text = "Lưu"
+        Me.ViewButton.ImageIndex = 2
+        Me.ViewButton.Text = "Xem"
+        Me.ExcelButton.ImageIndex = 6
+        Me.ExcelButton.Text = "Xuất Excel"
         Me.StateValue28.ImageIndex = 2
         Me.StateValue28.Text = "Lấy Dữ Liệu"
         Me.StateValue29.Enabled = False
@@ -1125,9 +1125,9 @@ Partial Class EmployeeDataForm
         Me.StateValue30.Enabled = False
         Me.StateValue30.ImageIndex = 5
         Me.StateValue30.Text = "Toàn Bộ"
-        Me.DeleteButton2.ImageIndex = 1
-        Me.DeleteButton2.Text = "Xóa"
-        Me.StateValue4.Buttons.AddRange(New System.Windows.Forms.ToolBarButton() {Me.StateValue11, Me.StateValue12, Me.StateValue13, Me.StateValue28, Me.StateValue29, Me.StateValue30, Me.DeleteButton2})
+        Me.DeleteButton.ImageIndex = 1
+        Me.DeleteButton.Text = "Xóa"
+        Me.StateValue4.Buttons.AddRange(New System.Windows.Forms.ToolBarButton() {Me.SaveButton, Me.ViewButton, Me.ExcelButton, Me.StateValue28, Me.StateValue29, Me.StateValue30, Me.DeleteButton})
         '
         'IconList
         '
@@ -1157,53 +1157,53 @@ Partial Class EmployeeDataForm
         Me.StateValue3.TabIndex = 23
         Me.StateValue3.Text = "Danh Sách"
         '
-        'StateValue2
+        'ReportGrid
         '
-        Me.StateValue2.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.ReportGrid.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Appearance1.BackColor = System.Drawing.SystemColors.Window
         Appearance1.BorderColor = System.Drawing.SystemColors.InactiveCaption
-        Me.StateValue2.DisplayLayout.Appearance = Appearance1
+        Me.ReportGrid.DisplayLayout.Appearance = Appearance1
         Appearance2.BackColor = System.Drawing.SystemColors.ActiveBorder
         Appearance2.BackColor2 = System.Drawing.SystemColors.ControlDark
         Appearance2.BorderColor = System.Drawing.SystemColors.Window
-        Me.StateValue2.DisplayLayout.GroupByBox.Appearance = Appearance2
+        Me.ReportGrid.DisplayLayout.GroupByBox.Appearance = Appearance2
         Appearance3.ForeColor = System.Drawing.SystemColors.GrayText
-        Me.StateValue2.DisplayLayout.GroupByBox.BandLabelAppearance = Appearance3
+        Me.ReportGrid.DisplayLayout.GroupByBox.BandLabelAppearance = Appearance3
         Appearance4.BackColor = System.Drawing.SystemColors.ControlLightLight
         Appearance4.BackColor2 = System.Drawing.SystemColors.Control
         Appearance4.ForeColor = System.Drawing.SystemColors.GrayText
-        Me.StateValue2.DisplayLayout.GroupByBox.PromptAppearance = Appearance4
-        Me.StateValue2.DisplayLayout.MaxColScrollRegions = 1
-        Me.StateValue2.DisplayLayout.MaxRowScrollRegions = 1
+        Me.ReportGrid.DisplayLayout.GroupByBox.PromptAppearance = Appearance4
+        Me.ReportGrid.DisplayLayout.MaxColScrollRegions = 1
+        Me.ReportGrid.DisplayLayout.MaxRowScrollRegions = 1
         Appearance5.BackColor = System.Drawing.SystemColors.Window
         Appearance5.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.StateValue2.DisplayLayout.Override.ActiveCellAppearance = Appearance5
+        Me.ReportGrid.DisplayLayout.Override.ActiveCellAppearance = Appearance5
         Appearance6.BackColor = System.Drawing.SystemColors.Highlight
         Appearance6.ForeColor = System.Drawing.SystemColors.HighlightText
-        Me.StateValue2.DisplayLayout.Override.ActiveRowAppearance = Appearance6
+        Me.ReportGrid.DisplayLayout.Override.ActiveRowAppearance = Appearance6
         Appearance7.BackColor = System.Drawing.SystemColors.Window
-        Me.StateValue2.DisplayLayout.Override.CardAreaAppearance = Appearance7
+        Me.ReportGrid.DisplayLayout.Override.CardAreaAppearance = Appearance7
         Appearance8.BorderColor = System.Drawing.Color.Silver
-        Me.StateValue2.DisplayLayout.Override.CellAppearance = Appearance8
-        Me.StateValue2.DisplayLayout.Override.CellPadding = 0
+        Me.ReportGrid.DisplayLayout.Override.CellAppearance = Appearance8
+        Me.ReportGrid.DisplayLayout.Override.CellPadding = 0
         Appearance9.BackColor = System.Drawing.SystemColors.Control
         Appearance9.BackColor2 = System.Drawing.SystemColors.ControlDark
         Appearance9.BorderColor = System.Drawing.SystemColors.Window
-        Me.StateValue2.DisplayLayout.Override.GroupByRowAppearance = Appearance9
+        Me.ReportGrid.DisplayLayout.Override.GroupByRowAppearance = Appearance9
         Appearance10.TextHAlignAsString = "Left"
-        Me.StateValue2.DisplayLayout.Override.HeaderAppearance = Appearance10
+        Me.ReportGrid.DisplayLayout.Override.HeaderAppearance = Appearance10
         Appearance11.BackColor = System.Drawing.SystemColors.Window
         Appearance11.BorderColor = System.Drawing.Color.Silver
-        Me.StateValue2.DisplayLayout.Override.RowAppearance = Appearance11
+        Me.ReportGrid.DisplayLayout.Override.RowAppearance = Appearance11
         Appearance12.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.StateValue2.DisplayLayout.Override.TemplateAddRowAppearance = Appearance12
-        Me.StateValue2.Location = New System.Drawing.Point(0, 19)
-        Me.StateValue2.Name = "dgrBC"
-        Me.StateValue2.Size = New System.Drawing.Size(812, 409)
-        Me.StateValue2.TabIndex = 0
-        Me.StateValue2.Text = "UltraGrid1"
+        Me.ReportGrid.DisplayLayout.Override.TemplateAddRowAppearance = Appearance12
+        Me.ReportGrid.Location = New System.Drawing.Point(0, 19)
+        Me.ReportGrid.Name = "dgrBC"
+        Me.ReportGrid.Size = New System.Drawing.Size(812, 409)
+        Me.ReportGrid.TabIndex = 0
+        Me.ReportGrid.Text = "UltraGrid1"
         '
         'EmployeeDataForm
         '
@@ -1269,7 +1269,7 @@ Partial Class EmployeeDataForm
         CType(Me.StateValue6, System.ComponentModel.ISupportInitialize).EndInit()
         Me.StateValue6.ResumeLayout(False)
         Me.SidePanel.ResumeLayout(False)
-        CType(Me.StateValue2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub

@@ -18,12 +18,12 @@ Partial Public Class EmployeeDataForm
     Friend WithEvents AmountLabel As System.Windows.Forms.Label
     Friend WithEvents NoteLabel2 As System.Windows.Forms.Label
     Friend WithEvents NoteBox As TextEditor
-    Friend WithEvents DeleteButton2 As ToolButton
+    Friend WithEvents DeleteButton As ToolButton
     Friend WithEvents PrimaryControl As Object
     Friend WithEvents DataAccessor As Object
     Dim db As DataTable
 
-    Private Sub OnTabChangedSaveAndLoad(ByVal s As Object, ByVal e As EventArgs) Handles StateValue11.Click
+    Private Sub OnTabChangedSaveAndLoad(ByVal s As Object, ByVal e As EventArgs) Handles SaveButton.Click
         ' Only tabs 0 to 2 are handled here; any other index saves and reloads nothing.
         Select Case StateValue6.SelectedTab.Index
             Case 0
@@ -43,7 +43,7 @@ Partial Public Class EmployeeDataForm
                 ThamGiaBaoHiem()
         End Select
     End Sub
-    Private Sub OnTabChangedUpdateButtons(ByVal s As Object, ByVal e As EventArgs) Handles StateValue12.Click
+    Private Sub OnTabChangedUpdateButtons(ByVal s As Object, ByVal e As EventArgs) Handles ViewButton.Click
         ' Only tab 2 re-enables the two extra controls.
         Select Case StateValue6.SelectedTab.Index
             Case 0
@@ -62,9 +62,9 @@ Partial Public Class EmployeeDataForm
                 LichSuHopDong_1()
         End Select
     End Sub
-    Private Sub ExportGridToExcel(ByVal s As Object, ByVal ex As EventArgs) Handles StateValue13.Click
+    Private Sub ExportGridToExcel(ByVal s As Object, ByVal ex As EventArgs) Handles ExcelButton.Click
         ' An empty grid exits before the save dialog is shown.
-        If StateValue2.Rows.Count = 0 Then Exit Sub
+        If ReportGrid.Rows.Count = 0 Then Exit Sub
         SaveDialog.Filter = "Excell Files(*.xls)|*.xls|All Files(*.*)|*.*"
         If SaveDialog.ShowDialog = DialogResult.OK Then
             ' Tab 0 has its own export routine; tabs 1 to 3 write the grid straight to the chosen
@@ -73,17 +73,17 @@ Partial Public Class EmployeeDataForm
                 Case 0
                     XuatExcel()
                 Case 1
-                    Call StateValue14.Export(StateValue2, SaveDialog.FileName)
+                    Call ExcelExporter.Export(ReportGrid, SaveDialog.FileName)
                 Case 2
-                    Call StateValue14.Export(StateValue2, SaveDialog.FileName)
+                    Call ExcelExporter.Export(ReportGrid, SaveDialog.FileName)
                 Case 3
-                    Call StateValue14.Export(StateValue2, SaveDialog.FileName)
+                    Call ExcelExporter.Export(ReportGrid, SaveDialog.FileName)
             End Select
         End If
     End Sub
     Private Sub SaveRecordAndReload()
         ' Pending grid edits are committed before the dialog opens.
-        StateValue2.UpdateData()
+        ReportGrid.UpdateData()
         Dim f As New Form1
         f.ShowDialog()
         f.Dispose()

@@ -11,12 +11,12 @@ Partial Public Class EmployeeDataForm
         ' THANG receives the year as a string, so each member has at most one matching record per
         ' year.
         _dataSource.THANG = CDate(CircumstanceDatePicker2.Value).Year.ToString
-        If (CsvOptionButton.Checked = True) Then
+        If (PoorRadio.Checked = True) Then
             _dataSource.NGHEO = 1
         Else
             _dataSource.NGHEO = 0
         End If
-        If (PdfOptionButton.Checked = True) Then
+        If (NearPoorRadio.Checked = True) Then
             _dataSource.CANNGHEO = 1
         Else
             _dataSource.CANNGHEO = 0
@@ -76,7 +76,7 @@ Partial Public Class EmployeeDataForm
         args(0).Value = TUNGAY
         args(1).Value = DENNGAY
 
-        StateValue2.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_THAMHOI_DOANVIEN", args)
+        ReportGrid.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_THAMHOI_DOANVIEN", args)
     End Sub
     Sub LoadHouseholdStatistics()
         DataAccessor = New UnionMemberData()
@@ -90,11 +90,11 @@ Partial Public Class EmployeeDataForm
        }
         args(0).Value = _dataSource.THANG
         ' Exactly one of the three bits is set. With neither option checked, @ALL is 1.
-        If (CsvOptionButton.Checked = True) Then
+        If (PoorRadio.Checked = True) Then
             args(1).Value = 1
             args(2).Value = 0
             args(3).Value = 0
-        ElseIf (PdfOptionButton.Checked = True) Then
+        ElseIf (NearPoorRadio.Checked = True) Then
             args(1).Value = 0
             args(2).Value = 1
             args(3).Value = 0
@@ -108,10 +108,10 @@ Partial Public Class EmployeeDataForm
 
         ' The same choice is copied into _dataSource so the counter query matches the grid's
         ' filter. With neither option checked, both flags are False.
-        If (CsvOptionButton.Checked = True) Then
+        If (PoorRadio.Checked = True) Then
             _dataSource.NGHEO = True
             _dataSource.CANNGHEO = False
-        ElseIf (PdfOptionButton.Checked = True) Then
+        ElseIf (NearPoorRadio.Checked = True) Then
             _dataSource.CANNGHEO = True
             _dataSource.NGHEO = False
         Else
@@ -127,7 +127,7 @@ Partial Public Class EmployeeDataForm
             StateValue38.Text = dt.Rows(0)("CANNGHEO").ToString
             StateValue37.Text = dt.Rows(0)("KHOME").ToString
         End If
-        StateValue2.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_HOANCANH_DOANVIEN", args)
+        ReportGrid.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_HOANCANH_DOANVIEN", args)
     End Sub
     Sub LoadYearlyRecords()
         DataAccessor = New UnionMemberData()
@@ -139,7 +139,7 @@ Partial Public Class EmployeeDataForm
       }
         args(0).Value = _dataSource.THANG
 
-        StateValue2.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_QUYTLV_DOANVIEN", args)
+        ReportGrid.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_QUYTLV_DOANVIEN", args)
     End Sub
     Sub LoadElectionRecords()
         DataAccessor = New UnionMemberData()
@@ -151,13 +151,13 @@ Partial Public Class EmployeeDataForm
       }
         args(0).Value = _dataSource.THANG
 
-        StateValue2.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_BINHBAU_DOANVIEN", args)
+        ReportGrid.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_BINHBAU_DOANVIEN", args)
     End Sub
     Sub LoadDataSourceOrInitialize()
         DataAccessor = New UnionMemberData()
-        StateValue2.DataSource = DataAccessor.getTableProcedure("LAYDL_QUYTLV_DOANVIEN")
+        ReportGrid.DataSource = DataAccessor.getTableProcedure("LAYDL_QUYTLV_DOANVIEN")
         ' FormatGrid runs only when the grid has at least one row.
-        If (StateValue2.Rows.Count <= 0) Then Exit Sub
+        If (ReportGrid.Rows.Count <= 0) Then Exit Sub
         FormatGrid()
     End Sub
 

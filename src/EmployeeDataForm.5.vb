@@ -2,7 +2,7 @@ Partial Public Class EmployeeDataForm
     Inherits Form
 
     Sub FillSelectedRowFields()
-        Dim row As Object = StateValue2.ActiveRow
+        Dim row As Object = ReportGrid.ActiveRow
         ' Skips when no row is active or the active row's Index is -1.
         If row IsNot Nothing AndAlso row.Index <> -1 Then
             StateValue17.Text = row.Cells.Item("CD_MANV").Value.ToString
@@ -16,7 +16,7 @@ Partial Public Class EmployeeDataForm
 
 
     Sub LoadPoorHouseholdStats()
-        Dim row As Object = StateValue2.ActiveRow
+        Dim row As Object = ReportGrid.ActiveRow
         If row IsNot Nothing AndAlso row.Index <> -1 Then
             EmployeeCodeBox.Text = row.Cells.Item("NV_Ma").Value.ToString
             EmployeeNameBox.Text = row.Cells.Item("NV_Ten").Value.ToString
@@ -24,9 +24,9 @@ Partial Public Class EmployeeDataForm
             ' Sets at most one of the two flags, from whichever option button is checked; with
             ' neither checked, only CHONBANG is changed here.
             _dataSource.CHONBANG = 5
-            If CsvOptionButton.Checked Then
+            If PoorRadio.Checked Then
                 _dataSource.NGHEO = True
-            ElseIf PdfOptionButton.Checked Then
+            ElseIf NearPoorRadio.Checked Then
                 _dataSource.CANNGHEO = True
             End If
 
@@ -45,7 +45,7 @@ Partial Public Class EmployeeDataForm
 
 
     Sub LoadRowTotals()
-        Dim row As Object = StateValue2.ActiveRow
+        Dim row As Object = ReportGrid.ActiveRow
         If row IsNot Nothing AndAlso row.Index <> -1 Then
             StateValue24.Text = row.Cells.Item("NV_Ma").Value.ToString
             StateValue23.Text = row.Cells.Item("NV_Ten").Value.ToString
@@ -92,7 +92,7 @@ Partial Public Class EmployeeDataForm
         StateValue31.Text = ""
     End Sub
 
-    Private Sub OnSelectedTabChanged(sender As Object, e As EventArgs) Handles StateValue2.CellClick
+    Private Sub OnSelectedTabChanged(sender As Object, e As EventArgs) Handles ReportGrid.CellClick
         ' Maps each tab index to its loader; tab 3 has no loader.
         Select Case StateValue6.SelectedTab.Index
             Case 0
@@ -117,37 +117,37 @@ Partial Public Class EmployeeDataForm
 
     ''' <summary>
     ''' Each case unbinds the grid and resets only that tab's date picker to now. Tab 2 alone shows
-    ''' StateValue28 to StateValue30, and tab 3 hides StateValue11 and clears no fields.
+    ''' StateValue28 to StateValue30, and tab 3 hides SaveButton and clears no fields.
     ''' </summary>
     Private Sub ApplyTabLayout(sender As Object, e As Object) Handles StateValue6.SelectedIndexChanged, Me.Load
         Select Case StateValue6.SelectedTab.Index
             Case 0
                 ClearPrimaryFields()
-                StateValue2.DataSource = Nothing
-                StateValue11.Visible = True
+                ReportGrid.DataSource = Nothing
+                SaveButton.Visible = True
                 StateValue28.Visible = False
                 StateValue29.Visible = False
                 StateValue30.Visible = False
                 StateValue18.Value = DateTime.Now
             Case 1
                 ClearSecondaryFields()
-                StateValue2.DataSource = Nothing
-                StateValue11.Visible = True
+                ReportGrid.DataSource = Nothing
+                SaveButton.Visible = True
                 StateValue28.Visible = False
                 StateValue29.Visible = False
                 StateValue30.Visible = False
                 CircumstanceDatePicker2.Value = DateTime.Now
             Case 2
                 ClearDetailFields()
-                StateValue2.DataSource = Nothing
-                StateValue11.Visible = True
+                ReportGrid.DataSource = Nothing
+                SaveButton.Visible = True
                 StateValue28.Visible = True
                 StateValue29.Visible = True
                 StateValue30.Visible = True
                 StateValue25.Value = DateTime.Now
             Case 3
-                StateValue2.DataSource = Nothing
-                StateValue11.Visible = False
+                ReportGrid.DataSource = Nothing
+                SaveButton.Visible = False
                 StateValue28.Visible = False
                 StateValue29.Visible = False
                 StateValue30.Visible = False

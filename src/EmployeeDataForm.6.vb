@@ -146,13 +146,13 @@ Partial Public Class EmployeeDataForm
     End Sub
 #End Region
     Private Sub InitializeForm(sender As Object, e As EventArgs) Handles StateValue28.Click
-        StateValue2.DataSource = Nothing
+        ReportGrid.DataSource = Nothing
         LoadDataSourceOrInitialize()
         StateValue29.Enabled = True
         StateValue30.Enabled = True
     End Sub
     Private Sub SaveMonthlyDues(sender As Object, e As EventArgs) Handles StateValue29.Click
-        StateValue2.UpdateData()
+        ReportGrid.UpdateData()
         Dim frm As Object = New FundAmountForm
         frm.ShowDialog()
         frm.Dispose()
@@ -160,11 +160,11 @@ Partial Public Class EmployeeDataForm
         ' ticked row.
         If frm.flag = True Then
 
-            For i As Integer = 0 To StateValue2.Rows.Count - 1
+            For i As Integer = 0 To ReportGrid.Rows.Count - 1
                 ' Column 1 is the tick box, and unticked rows are skipped.
-                If StateValue2.Rows(i).Cells(1).Value = True Then
+                If ReportGrid.Rows(i).Cells(1).Value = True Then
                     _dataSource.CHONBANG = 3
-                    _dataSource.MANV = StateValue2.Rows(i).Cells("NV_Ma").Value.ToString
+                    _dataSource.MANV = ReportGrid.Rows(i).Cells("NV_Ma").Value.ToString
                     ' Only the year of the chosen date is stored, as four-digit text, even though
                     ' the field is THANG.
                     _dataSource.THANG = CType(StateValue25.Value, Date).Year.ToString
@@ -193,13 +193,13 @@ Partial Public Class EmployeeDataForm
     ''' pairs of column name and caption.
     ''' </summary>
     Private Sub LayOutGrid(ByVal ParamArray captions() As String)
-        For Each column As DataGridViewColumn In StateValue2.Columns
+        For Each column As DataGridViewColumn In ReportGrid.Columns
             column.ReadOnly = True
         Next
         For i As Integer = 0 To captions.Length - 1 Step 2
-            If StateValue2.Columns.Contains(captions(i)) Then StateValue2.Columns(captions(i)).HeaderText = captions(i + 1)
+            If ReportGrid.Columns.Contains(captions(i)) Then ReportGrid.Columns(captions(i)).HeaderText = captions(i + 1)
         Next
-        StateValue2.AutoResizeColumns()
+        ReportGrid.AutoResizeColumns()
     End Sub
 
     ''' <summary>The visits list.</summary>
@@ -229,7 +229,7 @@ Partial Public Class EmployeeDataForm
     ''' edited, which Nhóm reads.
     ''' </summary>
     Sub FormatGrid()
-        Dim table As DataTable = StateValue2.DataSource
+        Dim table As DataTable = ReportGrid.DataSource
         If table Is Nothing Then Exit Sub
         If table.Columns(1).DataType IsNot GetType(Boolean) Then
             Dim ticks As DataTable = table.Clone()
@@ -237,20 +237,20 @@ Partial Public Class EmployeeDataForm
             For Each row As DataRow In table.Rows
                 ticks.ImportRow(row)
             Next
-            StateValue2.DataSource = ticks
+            ReportGrid.DataSource = ticks
         End If
         LayOutGrid("NV_Ma", "Mã NV", "CD_CHON", "Chọn", "NV_Ten", "Tên NV", "DV_MA", "Đơn Vị", "CD_SOTIEN", "Số Tiền", "CD_GHICHU", "Ghi Chú")
-        StateValue2.Columns(1).ReadOnly = False
+        ReportGrid.Columns(1).ReadOnly = False
     End Sub
 
     ''' <summary>The visits list to the file chosen in SaveDialog.</summary>
     Sub XuatExcel()
-        StateValue14.Export(StateValue2, SaveDialog.FileName)
+        ExcelExporter.Export(ReportGrid, SaveDialog.FileName)
     End Sub
 
     ''' <summary>The visits tab's buttons, as ApplyTabLayout sets them.</summary>
     Sub EnableButtons()
-        StateValue11.Visible = True
+        SaveButton.Visible = True
         StateValue28.Visible = False
         StateValue29.Visible = False
         StateValue30.Visible = False
@@ -258,7 +258,7 @@ Partial Public Class EmployeeDataForm
 
     ''' <summary>The fund tab's buttons, as ApplyTabLayout and InitializeForm set them.</summary>
     Sub RestoreButtons()
-        StateValue11.Visible = True
+        SaveButton.Visible = True
         StateValue28.Visible = True
         StateValue29.Visible = True
         StateValue30.Visible = True

@@ -12,7 +12,7 @@ Partial Public Class EmployeeDataForm
 
     'lưu
     Private Sub SaveEmployeeData(ByVal sender As Object, ByVal e As System.EventArgs) Handles StateValue30.Click
-        StateValue2.UpdateData()
+        ReportGrid.UpdateData()
         Dim form As Object = New FundAmountForm()
         form.ShowDialog()
         form.Dispose()
@@ -22,10 +22,10 @@ Partial Public Class EmployeeDataForm
             Dim I As Integer = 0
             ' Every grid row gets the same amount and note; only the employee code differs per
             ' row.
-            Do While I <= StateValue2.Rows.Count - 1
+            Do While I <= ReportGrid.Rows.Count - 1
 
                 _dataSource.CHONBANG = 3
-                _dataSource.MANV = StateValue2.Rows(I).Cells("NV_Ma").Value.ToString()
+                _dataSource.MANV = ReportGrid.Rows(I).Cells("NV_Ma").Value.ToString()
                 ' Only the year is stored, so a picked date in March 2024 gives "2024".
                 _dataSource.THANG = CDate(StateValue25.Value).Year.ToString()
                 _dataSource.SOTIEN = form.TienTVL
@@ -59,7 +59,7 @@ Partial Public Class EmployeeDataForm
     End Sub
 
 
-    Private Sub DeleteEmployeeData(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteButton2.Click
+    Private Sub DeleteEmployeeData(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteButton.Click
         _dataSource.MANV = EmployeeCodeBox.Text.Trim()
         Dim parameters = New ArrayList(1)
         parameters.Add(New SqlParameter("@MANV", _dataSource.MANV))

@@ -4,7 +4,7 @@ Partial Class EmployeeDataForm
     Friend WithEvents MainPanel As System.Windows.Forms.Panel
     Friend WithEvents StateValue1 As CollapsibleSplitter
     Friend WithEvents SidePanel As System.Windows.Forms.Panel
-    Friend WithEvents StateValue2 As ResultGrid
+    Friend WithEvents ReportGrid As ResultGrid
     Friend WithEvents StateValue3 As CaptionBar
     Friend WithEvents StateValue4 As ButtonToolBar
     Friend WithEvents StateValue5 As CaptionBar
@@ -13,10 +13,10 @@ Partial Class EmployeeDataForm
     Friend WithEvents StateValue8 As TabPageControl
     Friend WithEvents StateValue9 As TabPageControl
     Friend WithEvents StateValue10 As TabPageControl
-    Friend WithEvents StateValue11 As ToolButton
-    Friend WithEvents StateValue12 As ToolButton
-    Friend WithEvents StateValue13 As ToolButton
-    Friend WithEvents StateValue14 As GridExporter
+    Friend WithEvents SaveButton As ToolButton
+    Friend WithEvents ViewButton As ToolButton
+    Friend WithEvents ExcelButton As ToolButton
+    Friend WithEvents ExcelExporter As GridExporter
     Friend WithEvents SaveDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents HelpToolTip As System.Windows.Forms.ToolTip
     Friend WithEvents InfoLabel1 As System.Windows.Forms.Label
@@ -30,8 +30,6 @@ Partial Class EmployeeDataForm
     Friend WithEvents InfoLabel4 As System.Windows.Forms.Label
     Friend WithEvents StateValue19 As TextEditor
     Friend WithEvents OptionsGroup2 As System.Windows.Forms.GroupBox
-    Friend WithEvents PdfOptionButton As System.Windows.Forms.RadioButton
-    Friend WithEvents CsvOptionButton As System.Windows.Forms.RadioButton
     Friend WithEvents OptionsGroup3 As System.Windows.Forms.GroupBox
     Friend WithEvents StateValue20 As TextEditor
     Friend WithEvents StateValue21 As TextEditor

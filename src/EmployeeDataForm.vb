@@ -12,7 +12,6 @@ Partial Public Class EmployeeDataForm
     Friend WithEvents MainPanel2 As System.Windows.Forms.Panel
     Friend WithEvents ResizeSplitter As Object
     Friend WithEvents ContentPanel As System.Windows.Forms.Panel
-    Friend WithEvents ReportGrid As Object
     Friend WithEvents HeaderCaption As Object
     Friend WithEvents ToolBar As Object
     Friend WithEvents FooterCaption As Object
@@ -21,10 +20,6 @@ Partial Public Class EmployeeDataForm
     Friend WithEvents FirstTabPage As Object
     Friend WithEvents SecondTabPage As Object
     Friend WithEvents ThirdTabPage As Object
-    Friend WithEvents SaveButton As Object
-    Friend WithEvents ViewButton As Object
-    Friend WithEvents ExcelButton As Object
-    Friend WithEvents ExcelExporter As Object
     Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
     Friend WithEvents TitleLabel As System.Windows.Forms.Label
@@ -100,7 +95,6 @@ Partial Public Class EmployeeDataForm
     Friend WithEvents NoteLabel As System.Windows.Forms.Label
     Friend WithEvents NoteCaptionLabel As System.Windows.Forms.Label
     Friend WithEvents CommentTextBox As Object
-    Friend WithEvents DeleteButton As Object
     Friend WithEvents SecondaryPanel As Object
     Friend WithEvents PrimaryPanel As Object
 

@@ -27,7 +27,7 @@ Public Class EmployeeDataFormTests
         ShowTab(2)
         Assert.True(_form.StateValue28.Visible)
         ShowTab(3)
-        Assert.False(_form.StateValue11.Visible)
+        Assert.False(_form.SaveButton.Visible)
     End Sub
 
     Private Function Amounts(ByVal ParamArray values() As Decimal) As Action(Of Form)
@@ -51,41 +51,41 @@ Public Class EmployeeDataFormTests
         Assert.Equal("Nguyễn Văn An", _form.StateValue33.Text)
         _form.StateValue36.Value = New Date(2026, 3, 5)
         AnswerAfter(Amounts(500000, 0, 0, 0, 0, 0, 0, 0, 0, 200000), DialogResult.OK)
-        ClickButton(_form.StateValue11)
+        ClickButton(_form.SaveButton)
         Assert.Equal({"100001", "500000", "200000"}, Query("select CD_MA_TTCD, cast(CD_TIENKH as int), cast(CD_TIENKHOKHAN as int) from CD_THAMHOI where CD_MANV = '100002' and CD_NGAY = '2026/03/05'").Rows(0).ItemArray.Select(Function(v) v.ToString))
 
         TypeCode(_form.StateValue17, "100002")
         TypeCode(_form.StateValue19, "100004")
         AnswerAfter(Amounts(700000), DialogResult.OK)
-        ClickButton(_form.StateValue11)
+        ClickButton(_form.SaveButton)
         Assert.Equal({"100004", "700000"}, Query("select CD_MA_TTCD, cast(CD_TIENKH as int) from CD_THAMHOI where CD_MANV = '100002'").Rows.Cast(Of DataRow).Single().ItemArray.Select(Function(v) v.ToString))
 
         TypeCode(_form.StateValue17, "100005")
         TypeCode(_form.StateValue19, "100001")
         AnswerAfter(Amounts(1), DialogResult.Cancel)
-        ClickButton(_form.StateValue11)
+        ClickButton(_form.SaveButton)
         Assert.Equal(1, Query("select * from CD_THAMHOI").Rows.Count)
 
         _form.StateValue18.Value = New Date(2026, 1, 1)
         _form.StateValue35.Value = New Date(2026, 12, 31)
-        ClickButton(_form.StateValue12)
-        Assert.Equal(1, _form.StateValue2.Rows.Count)
+        ClickButton(_form.ViewButton)
+        Assert.Equal(1, _form.ReportGrid.Rows.Count)
         _form.StateValue18.Value = New Date(2026, 3, 6)
-        ClickButton(_form.StateValue12)
-        Assert.Equal(0, _form.StateValue2.Rows.Count)
+        ClickButton(_form.ViewButton)
+        Assert.Equal(0, _form.ReportGrid.Rows.Count)
     End Sub
 
     <Fact>
     Public Sub ClickingAVisitFillsItsFieldsAndExcelGetsTheList()
         Call New PayrollConnection().Execute("insert into CD_THAMHOI (CD_MANV, CD_NGAY, CD_MA_TTCD, CD_TEN_TTCD, CD_DV_TTCD) values ('100003', '2026/05/01', '100004', 'Lê Văn Cường', 'Phân xưởng 2')")
         _form.StateValue18.Value = New Date(2026, 1, 1)
-        ClickButton(_form.StateValue12)
-        ClickCell(_form.StateValue2, 0)
+        ClickButton(_form.ViewButton)
+        ClickCell(_form.ReportGrid, 0)
         Assert.Equal({"100003", "Thạch Sa Rên", "100004", "Lê Văn Cường"}, {_form.StateValue17.Text, _form.StateValue16.Text, _form.StateValue19.Text, _form.StateValue33.Text})
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "visits.xls")
         IO.File.Delete(file)
         _form.SaveDialog.FileName = file
-        ClickButton(_form.StateValue13)
+        ClickButton(_form.ExcelButton)
         Dim sheet = IO.File.ReadAllText(file)
         Assert.Contains("Số Thẻ ĐV", sheet)
         Assert.Contains("Thạch Sa Rên", sheet)
@@ -99,35 +99,35 @@ Public Class EmployeeDataFormTests
         Assert.Equal("Thạch Sa Rên", _form.EmployeeNameBox.Text)
         Assert.True(_form.NoteBox.Enabled)
         _form.NoteBox.Text = "Nhà dột"
-        ClickButton(_form.StateValue11)
+        ClickButton(_form.SaveButton)
         TypeCode(_form.EmployeeCodeBox, "100002")
-        _form.PdfOptionButton.Checked = True
-        ClickButton(_form.StateValue11)
+        _form.NearPoorRadio.Checked = True
+        ClickButton(_form.SaveButton)
         Assert.Equal({"True", "False", "Nhà dột"}, Query("select CD_NGHEO, CD_CANNGHEO, CD_GHICHU from CD_HOANCANH where CD_MANV = '100003'").Rows(0).ItemArray.Select(Function(v) v.ToString))
 
         TypeCode(_form.EmployeeCodeBox, "100003")
-        _form.PdfOptionButton.Checked = True
+        _form.NearPoorRadio.Checked = True
         Answer(DialogResult.No)
-        ClickButton(_form.StateValue11)
+        ClickButton(_form.SaveButton)
         Assert.Contains(Messages, Function(m) m.Contains("Đoàn Viên Đã Được Thêm!"))
         Assert.Equal(True, Query("select CD_NGHEO from CD_HOANCANH where CD_MANV = '100003'").Rows(0)(0))
 
         _form.AllRadioButton.Checked = True
-        ClickButton(_form.StateValue12)
-        Assert.Equal(2, _form.StateValue2.Rows.Count)
+        ClickButton(_form.ViewButton)
+        Assert.Equal(2, _form.ReportGrid.Rows.Count)
         Assert.Equal({"2", "1", "1", "1"}, {_form.StateValue40.Text, _form.StateValue39.Text, _form.StateValue38.Text, _form.StateValue37.Text})
-        _form.CsvOptionButton.Checked = True
-        ClickButton(_form.StateValue12)
-        Assert.Equal(1, _form.StateValue2.Rows.Count)
-        ClickCell(_form.StateValue2, 0)
+        _form.PoorRadio.Checked = True
+        ClickButton(_form.ViewButton)
+        Assert.Equal(1, _form.ReportGrid.Rows.Count)
+        ClickCell(_form.ReportGrid, 0)
         Assert.Equal({"100003", "Thạch Sa Rên", "1", "1"}, {_form.EmployeeCodeBox.Text, _form.EmployeeNameBox.Text, _form.StateValue40.Text, _form.StateValue37.Text})
 
         Answer(DialogResult.No)
-        ClickButton(_form.DeleteButton2)
+        ClickButton(_form.DeleteButton)
         Assert.Equal(2, Query("select * from CD_HOANCANH").Rows.Count)
         Call New PayrollConnection().Execute("insert into CD_HOANCANH (CD_MANV, CD_NAM) values ('100003', '2001')")
         Answer(DialogResult.Yes)
-        ClickButton(_form.DeleteButton2)
+        ClickButton(_form.DeleteButton)
         Assert.Equal({"2001"}, Query("select CD_NAM from CD_HOANCANH where CD_MANV = '100003'").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 
@@ -137,23 +137,23 @@ Public Class EmployeeDataFormTests
         TypeCode(_form.StateValue24, "100001")
         _form.StateValue21.Text = "50000"
         _form.StateValue20.Text = "Tháng 1"
-        ClickButton(_form.StateValue11)
+        ClickButton(_form.SaveButton)
         Assert.Equal(1, Query("select * from CD_QUYTLV where CD_MANV = '100001' and CD_GHICHU = 'Tháng 1'").Rows.Count)
 
         ClickButton(_form.StateValue28)
-        Assert.Equal(5, _form.StateValue2.Rows.Count)
-        ClickCell(_form.StateValue2, 1, 1)
+        Assert.Equal(5, _form.ReportGrid.Rows.Count)
+        ClickCell(_form.ReportGrid, 1, 1)
         Assert.Equal("Trần Thị Bình", _form.StateValue23.Text)
-        _form.StateValue2.Rows(1).Cells(1).Value = True
-        _form.StateValue2.Rows(2).Cells(1).Value = True
+        _form.ReportGrid.Rows(1).Cells(1).Value = True
+        _form.ReportGrid.Rows(2).Cells(1).Value = True
         AnswerAfter(Amounts(20000), DialogResult.OK)
         ClickButton(_form.StateValue29)
         Assert.Equal({"100001 50000", "100002 20000", "100003 20000"},
                      Query("select CD_MANV || ' ' || cast(CD_SOTIEN as int) from CD_QUYTLV order by CD_MANV").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
 
-        ClickButton(_form.StateValue12)
-        Assert.Equal(3, _form.StateValue2.Rows.Count)
-        ClickCell(_form.StateValue2, 1)
+        ClickButton(_form.ViewButton)
+        Assert.Equal(3, _form.ReportGrid.Rows.Count)
+        ClickCell(_form.ReportGrid, 1)
         Assert.Equal({"100002", "20000", "3", "90000"}, {_form.StateValue24.Text, Val(_form.StateValue21.Text).ToString, _form.StateValue32.Text, Val(_form.StateValue31.Text).ToString})
 
         ClickButton(_form.StateValue28)
@@ -167,12 +167,12 @@ Public Class EmployeeDataFormTests
     Public Sub EvaluationsAreListedForTheYearAndTheAmountBoxTakesDigitsOnly()
         ShowTab(3)
         _form.StateValue27.Value = New Date(2026, 6, 1)
-        ClickButton(_form.StateValue12)
-        Assert.Equal({"Xuất sắc", "Khá", "Tốt"}, _form.StateValue2.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("CD_XEPLOAI").Value))
+        ClickButton(_form.ViewButton)
+        Assert.Equal({"Xuất sắc", "Khá", "Tốt"}, _form.ReportGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("CD_XEPLOAI").Value))
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "evaluations.xls")
         IO.File.Delete(file)
         _form.SaveDialog.FileName = file
-        ClickButton(_form.StateValue13)
+        ClickButton(_form.ExcelButton)
         Assert.Contains("Xuất sắc", IO.File.ReadAllText(file))
         Dim letter As New KeyPressEventArgs("a"c)
         Raise(_form.StateValue21, "OnKeyPress", letter)
