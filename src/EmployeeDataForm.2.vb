@@ -97,7 +97,7 @@ Partial Class EmployeeDataForm
         Me.StateValue27 = New DateEditor
         Me.InfoLabel11 = New System.Windows.Forms.Label
         Me.MainPanel = New System.Windows.Forms.Panel
-        Me.StateValue6 = New TabbedPanel
+        Me.TabControl = New TabbedPanel
         Me.StateValue7 = New TabPageControl
         Me.StateValue5 = New CaptionBar
         Me.StateValue1 = New CollapsibleSplitter
@@ -106,9 +106,9 @@ Partial Class EmployeeDataForm
         Me.SaveButton = New ToolButton
         Me.ViewButton = New ToolButton
         Me.ExcelButton = New ToolButton
-        Me.StateValue28 = New ToolButton
-        Me.StateValue29 = New ToolButton
-        Me.StateValue30 = New ToolButton
+        Me.FetchDataButton = New ToolButton
+        Me.GroupButton = New ToolButton
+        Me.AllButton = New ToolButton
         Me.DeleteButton = New ToolButton
         Me.IconList = New System.Windows.Forms.ImageList(Me._components)
         Me.StateValue3 = New CaptionBar
@@ -157,8 +157,8 @@ Partial Class EmployeeDataForm
         Me.LayoutPanel3.SuspendLayout()
         CType(Me.StateValue27, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MainPanel.SuspendLayout()
-        CType(Me.StateValue6, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.StateValue6.SuspendLayout()
+        CType(Me.TabControl, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabControl.SuspendLayout()
         Me.SidePanel.SuspendLayout()
         CType(Me.ReportGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -1025,7 +1025,7 @@ Partial Class EmployeeDataForm
         '
         'MainPanel
         '
-        Me.MainPanel.Controls.Add(Me.StateValue6)
+        Me.MainPanel.Controls.Add(Me.TabControl)
         Me.MainPanel.Controls.Add(Me.StateValue5)
         Me.MainPanel.Dock = System.Windows.Forms.DockStyle.Top
         Me.MainPanel.Location = New System.Drawing.Point(0, 0)
@@ -1033,19 +1033,19 @@ Partial Class EmployeeDataForm
         Me.MainPanel.Size = New System.Drawing.Size(812, 192)
         Me.MainPanel.TabIndex = 0
         '
-        'StateValue6
+        'TabControl
         '
-        Me.StateValue6.Controls.Add(Me.StateValue7)
-        Me.StateValue6.Controls.Add(Me.StateValue8)
-        Me.StateValue6.Controls.Add(Me.StateValue9)
-        Me.StateValue6.Controls.Add(Me.StateValue10)
-        Me.StateValue6.Controls.Add(Me.StateValue26)
-        Me.StateValue6.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.StateValue6.Location = New System.Drawing.Point(0, 30)
-        Me.StateValue6.Name = "UltraTabControl1"
-        Me.StateValue6.SharedControlsPage = Me.StateValue7
-        Me.StateValue6.Size = New System.Drawing.Size(812, 162)
-        Me.StateValue6.TabIndex = 25
+        Me.TabControl.Controls.Add(Me.StateValue7)
+        Me.TabControl.Controls.Add(Me.StateValue8)
+        Me.TabControl.Controls.Add(Me.StateValue9)
+        Me.TabControl.Controls.Add(Me.StateValue10)
+        Me.TabControl.Controls.Add(Me.StateValue26)
+        Me.TabControl.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TabControl.Location = New System.Drawing.Point(0, 30)
+        Me.TabControl.Name = "UltraTabControl1"
+        Me.TabControl.SharedControlsPage = Me.StateValue7
+        Me.TabControl.Size = New System.Drawing.Size(812, 162)
+        Me.TabControl.TabIndex = 25
         UltraTab1.TabPage = Me.StateValue8
         UltraTab1.Text = "Thăm Hỏi Đoàn Viên"
         UltraTab2.TabPage = Me.StateValue9
@@ -1117,17 +1117,17 @@ Partial Class EmployeeDataForm
         Me.ViewButton.Text = "Xem"
         Me.ExcelButton.ImageIndex = 6
         Me.ExcelButton.Text = "Xuất Excel"
-        Me.StateValue28.ImageIndex = 2
-        Me.StateValue28.Text = "Lấy Dữ Liệu"
-        Me.StateValue29.Enabled = False
-        Me.StateValue29.ImageIndex = 5
-        Me.StateValue29.Text = "Nhóm"
-        Me.StateValue30.Enabled = False
-        Me.StateValue30.ImageIndex = 5
-        Me.StateValue30.Text = "Toàn Bộ"
+        Me.FetchDataButton.ImageIndex = 2
+        Me.FetchDataButton.Text = "Lấy Dữ Liệu"
+        Me.GroupButton.Enabled = False
+        Me.GroupButton.ImageIndex = 5
+        Me.GroupButton.Text = "Nhóm"
+        Me.AllButton.Enabled = False
+        Me.AllButton.ImageIndex = 5
+        Me.AllButton.Text = "Toàn Bộ"
         Me.DeleteButton.ImageIndex = 1
         Me.DeleteButton.Text = "Xóa"
-        Me.StateValue4.Buttons.AddRange(New System.Windows.Forms.ToolBarButton() {Me.SaveButton, Me.ViewButton, Me.ExcelButton, Me.StateValue28, Me.StateValue29, Me.StateValue30, Me.DeleteButton})
+        Me.StateValue4.Buttons.AddRange(New System.Windows.Forms.ToolBarButton() {Me.SaveButton, Me.ViewButton, Me.ExcelButton, Me.FetchDataButton, Me.GroupButton, Me.AllButton, Me.DeleteButton})
         '
         'IconList
         '
@@ -1266,8 +1266,8 @@ Partial Class EmployeeDataForm
         Me.LayoutPanel3.PerformLayout()
         CType(Me.StateValue27, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MainPanel.ResumeLayout(False)
-        CType(Me.StateValue6, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.StateValue6.ResumeLayout(False)
+        CType(Me.TabControl, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabControl.ResumeLayout(False)
         Me.SidePanel.ResumeLayout(False)
         CType(Me.ReportGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

@@ -23,43 +23,43 @@ Partial Public Class EmployeeDataForm
     Friend WithEvents DataAccessor As Object
     Dim db As DataTable
 
-    Private Sub OnTabChangedSaveAndLoad(ByVal s As Object, ByVal e As EventArgs) Handles SaveButton.Click
+    Private Sub SaveAndReload(ByVal s As Object, ByVal e As EventArgs) Handles SaveButton.Click
         ' Only tabs 0 to 2 are handled here; any other index saves and reloads nothing.
-        Select Case StateValue6.SelectedTab.Index
+        Select Case TabControl.SelectedTab.Index
             Case 0
                 SaveRecordAndReload()
                 ClearPrimaryFields()
                 LoadVisitsByDateRange()
-                CaNhan()
+                LayOutVisitList()
             Case 1
                 SaveMember()
                 ClearSecondaryFields()
                 LoadHouseholdStatistics()
-                ThietBi()
+                LayOutCircumstanceList()
             Case 2
                 SaveMemberAmount()
                 ClearDetailFields()
-                LoadDataSourceOrInitialize()
-                ThamGiaBaoHiem()
+                LoadFundMembers()
+                LayOutFundList()
         End Select
     End Sub
-    Private Sub OnTabChangedUpdateButtons(ByVal s As Object, ByVal e As EventArgs) Handles ViewButton.Click
+    Private Sub ShowList(ByVal s As Object, ByVal e As EventArgs) Handles ViewButton.Click
         ' Only tab 2 re-enables the two extra controls.
-        Select Case StateValue6.SelectedTab.Index
+        Select Case TabControl.SelectedTab.Index
             Case 0
                 LoadVisitsByDateRange()
-                CaNhan()
+                LayOutVisitList()
             Case 1
                 LoadHouseholdStatistics()
-                ThietBi()
+                LayOutCircumstanceList()
             Case 2
                 LoadYearlyRecords()
-                ThamGiaBaoHiem()
-                StateValue29.Enabled = True
-                StateValue30.Enabled = True
+                LayOutFundList()
+                GroupButton.Enabled = True
+                AllButton.Enabled = True
             Case 3
                 LoadElectionRecords()
-                LichSuHopDong_1()
+                LayOutEvaluationList()
         End Select
     End Sub
     Private Sub ExportGridToExcel(ByVal s As Object, ByVal ex As EventArgs) Handles ExcelButton.Click
@@ -69,7 +69,7 @@ Partial Public Class EmployeeDataForm
         If SaveDialog.ShowDialog = DialogResult.OK Then
             ' Tab 0 has its own export routine; tabs 1 to 3 write the grid straight to the chosen
             ' file.
-            Select Case StateValue6.SelectedTab.Index
+            Select Case TabControl.SelectedTab.Index
                 Case 0
                     XuatExcel()
                 Case 1

@@ -153,7 +153,7 @@ Partial Public Class EmployeeDataForm
 
         ReportGrid.DataSource = DataAccessor.getTableProcedure_CoThamSo("LOADDS_BINHBAU_DOANVIEN", args)
     End Sub
-    Sub LoadDataSourceOrInitialize()
+    Sub LoadFundMembers()
         DataAccessor = New UnionMemberData()
         ReportGrid.DataSource = DataAccessor.getTableProcedure("LAYDL_QUYTLV_DOANVIEN")
         ' FormatGrid runs only when the grid has at least one row.

@@ -92,9 +92,9 @@ Partial Public Class EmployeeDataForm
         StateValue31.Text = ""
     End Sub
 
-    Private Sub OnSelectedTabChanged(sender As Object, e As EventArgs) Handles ReportGrid.CellClick
+    Private Sub FillFieldsFromActiveRow(sender As Object, e As EventArgs) Handles ReportGrid.CellClick
         ' Maps each tab index to its loader; tab 3 has no loader.
-        Select Case StateValue6.SelectedTab.Index
+        Select Case TabControl.SelectedTab.Index
             Case 0
                 FillSelectedRowFields()
             Case 1
@@ -104,8 +104,8 @@ Partial Public Class EmployeeDataForm
         End Select
     End Sub
 
-    Private Sub ClearFieldsOnTabChange(sender As Object, e As EventArgs) Handles StateValue6.Deselected
-        Select Case StateValue6.SelectedTab.Index
+    Private Sub ClearFieldsOnTabChange(sender As Object, e As EventArgs) Handles TabControl.Deselected
+        Select Case TabControl.SelectedTab.Index
             Case 0
                 ClearPrimaryFields()
             Case 1
@@ -117,40 +117,40 @@ Partial Public Class EmployeeDataForm
 
     ''' <summary>
     ''' Each case unbinds the grid and resets only that tab's date picker to now. Tab 2 alone shows
-    ''' StateValue28 to StateValue30, and tab 3 hides SaveButton and clears no fields.
+    ''' FetchDataButton to AllButton, and tab 3 hides SaveButton and clears no fields.
     ''' </summary>
-    Private Sub ApplyTabLayout(sender As Object, e As Object) Handles StateValue6.SelectedIndexChanged, Me.Load
-        Select Case StateValue6.SelectedTab.Index
+    Private Sub ApplyTabLayout(sender As Object, e As Object) Handles TabControl.SelectedIndexChanged, Me.Load
+        Select Case TabControl.SelectedTab.Index
             Case 0
                 ClearPrimaryFields()
                 ReportGrid.DataSource = Nothing
                 SaveButton.Visible = True
-                StateValue28.Visible = False
-                StateValue29.Visible = False
-                StateValue30.Visible = False
+                FetchDataButton.Visible = False
+                GroupButton.Visible = False
+                AllButton.Visible = False
                 StateValue18.Value = DateTime.Now
             Case 1
                 ClearSecondaryFields()
                 ReportGrid.DataSource = Nothing
                 SaveButton.Visible = True
-                StateValue28.Visible = False
-                StateValue29.Visible = False
-                StateValue30.Visible = False
+                FetchDataButton.Visible = False
+                GroupButton.Visible = False
+                AllButton.Visible = False
                 CircumstanceDatePicker2.Value = DateTime.Now
             Case 2
                 ClearDetailFields()
                 ReportGrid.DataSource = Nothing
                 SaveButton.Visible = True
-                StateValue28.Visible = True
-                StateValue29.Visible = True
-                StateValue30.Visible = True
+                FetchDataButton.Visible = True
+                GroupButton.Visible = True
+                AllButton.Visible = True
                 StateValue25.Value = DateTime.Now
             Case 3
                 ReportGrid.DataSource = Nothing
                 SaveButton.Visible = False
-                StateValue28.Visible = False
-                StateValue29.Visible = False
-                StateValue30.Visible = False
+                FetchDataButton.Visible = False
+                GroupButton.Visible = False
+                AllButton.Visible = False
                 StateValue27.Value = DateTime.Now
 
         End Select

@@ -44,7 +44,7 @@ Partial Public Class EmployeeDataForm
         If StateValue19.TextLength = 0 Then
             ClearPrimaryFields()
             LoadVisitsByDateRange()
-            EnableButtons()
+            ShowVisitButtons()
         End If
     End Sub
     ''' <summary>
@@ -76,14 +76,14 @@ Partial Public Class EmployeeDataForm
         If StateValue17.TextLength = 0 Then
             ClearPrimaryFields()
             LoadVisitsByDateRange()
-            EnableButtons()
+            ShowVisitButtons()
         End If
     End Sub
     ''' <summary>
     ''' Same lookup for the employee code, name and unit boxes. An empty box reloads
     ''' LoadHouseholdStatistics instead.
     ''' </summary>
-    Private Sub HandleTeamCodeKeyUp(sender As Object, e As KeyEventArgs) Handles EmployeeCodeBox.KeyUp
+    Private Sub HandleCircumstanceCodeKeyUp(sender As Object, e As KeyEventArgs) Handles EmployeeCodeBox.KeyUp
         If EmployeeCodeBox.TextLength > 6 Then
             EmployeeCodeBox.Text = ""
         End If
@@ -115,7 +115,7 @@ Partial Public Class EmployeeDataForm
     ''' <summary>
     ''' Same lookup for StateValue24. An empty box reloads the yearly records.
     ''' </summary>
-    Private Sub HandleCodeKeyUp(s As Object, e As KeyEventArgs) Handles StateValue24.KeyUp
+    Private Sub HandleFundCodeKeyUp(s As Object, e As KeyEventArgs) Handles StateValue24.KeyUp
         If StateValue24.TextLength > 6 Then
             StateValue24.Text = ""
         End If
@@ -141,17 +141,17 @@ Partial Public Class EmployeeDataForm
         If StateValue24.TextLength = 0 Then
             ClearDetailFields()
             LoadYearlyRecords()
-            RestoreButtons()
+            ShowFundButtons()
         End If
     End Sub
 #End Region
-    Private Sub InitializeForm(sender As Object, e As EventArgs) Handles StateValue28.Click
+    Private Sub FetchFundMembers(sender As Object, e As EventArgs) Handles FetchDataButton.Click
         ReportGrid.DataSource = Nothing
-        LoadDataSourceOrInitialize()
-        StateValue29.Enabled = True
-        StateValue30.Enabled = True
+        LoadFundMembers()
+        GroupButton.Enabled = True
+        AllButton.Enabled = True
     End Sub
-    Private Sub SaveMonthlyDues(sender As Object, e As EventArgs) Handles StateValue29.Click
+    Private Sub SaveAmountForTicked(sender As Object, e As EventArgs) Handles GroupButton.Click
         ReportGrid.UpdateData()
         Dim frm As Object = New FundAmountForm
         frm.ShowDialog()
@@ -183,8 +183,8 @@ Partial Public Class EmployeeDataForm
             Next
             ' Fields are cleared and the data reloaded only after every ticked row is written.
             ClearDetailFields()
-            LoadDataSourceOrInitialize()
-            RestoreButtons()
+            LoadFundMembers()
+            ShowFundButtons()
         End If
     End Sub
 #Region "Grid layout and buttons"
@@ -203,24 +203,24 @@ Partial Public Class EmployeeDataForm
     End Sub
 
     ''' <summary>The visits list.</summary>
-    Sub CaNhan()
+    Sub LayOutVisitList()
         LayOutGrid("CD_MANV", "Số Thẻ ĐV", "NV_Ten", "Tên ĐV", "DV_MA", "Đơn Vị", "CD_MA_TTCD", "Số Thẻ TTCĐ",
                    "CD_TEN_TTCD", "Tên TTCĐ", "CD_DV_TTCD", "Đơn Vị TTCĐ", "CD_NGAY", "Ngày")
     End Sub
 
     ''' <summary>The circumstances list.</summary>
-    Sub ThietBi()
+    Sub LayOutCircumstanceList()
         LayOutGrid("NV_Ma", "Mã NV", "NV_Ten", "Tên NV", "DV_MA", "Đơn Vị", "CD_NGHEO", "Nghèo", "CD_CANNGHEO", "Cận Nghèo",
                    "CD_GHICHU", "Ghi chú", "CD_NGAYPHATQUA", "Ngày phát quà")
     End Sub
 
     ''' <summary>The fund's lists, with their tick column.</summary>
-    Sub ThamGiaBaoHiem()
+    Sub LayOutFundList()
         FormatGrid()
     End Sub
 
     ''' <summary>The evaluations list.</summary>
-    Sub LichSuHopDong_1()
+    Sub LayOutEvaluationList()
         LayOutGrid("NV_Ma", "Mã NV", "NV_Ten", "Tên NV", "DV_MA", "Đơn Vị", "CD_XEPLOAI", "Xếp Loại", "CD_GHICHU", "Ghi Chú")
     End Sub
 
@@ -249,21 +249,21 @@ Partial Public Class EmployeeDataForm
     End Sub
 
     ''' <summary>The visits tab's buttons, as ApplyTabLayout sets them.</summary>
-    Sub EnableButtons()
+    Sub ShowVisitButtons()
         SaveButton.Visible = True
-        StateValue28.Visible = False
-        StateValue29.Visible = False
-        StateValue30.Visible = False
+        FetchDataButton.Visible = False
+        GroupButton.Visible = False
+        AllButton.Visible = False
     End Sub
 
-    ''' <summary>The fund tab's buttons, as ApplyTabLayout and InitializeForm set them.</summary>
-    Sub RestoreButtons()
+    ''' <summary>The fund tab's buttons, as ApplyTabLayout and FetchFundMembers set them.</summary>
+    Sub ShowFundButtons()
         SaveButton.Visible = True
-        StateValue28.Visible = True
-        StateValue29.Visible = True
-        StateValue30.Visible = True
-        StateValue29.Enabled = True
-        StateValue30.Enabled = True
+        FetchDataButton.Visible = True
+        GroupButton.Visible = True
+        AllButton.Visible = True
+        GroupButton.Enabled = True
+        AllButton.Enabled = True
     End Sub
 
     ''' <summary>The circumstance details that the member's code does not fill.</summary>
@@ -285,7 +285,7 @@ Partial Public Class EmployeeDataForm
 
     ''' <summary>The circumstances list after a delete: laid out, the deleted member's fields cleared.</summary>
     Sub LoadEmployeeList()
-        ThietBi()
+        LayOutCircumstanceList()
         EmployeeCodeBox.Text = ""
         EmployeeNameBox.Text = ""
         UnitBox.Text = ""

@@ -11,7 +11,7 @@ Partial Public Class EmployeeDataForm
 #Region "Sự kiện"
 
     'lưu
-    Private Sub SaveEmployeeData(ByVal sender As Object, ByVal e As System.EventArgs) Handles StateValue30.Click
+    Private Sub SaveAmountForAll(ByVal sender As Object, ByVal e As System.EventArgs) Handles AllButton.Click
         ReportGrid.UpdateData()
         Dim form As Object = New FundAmountForm()
         form.ShowDialog()
@@ -46,7 +46,7 @@ Partial Public Class EmployeeDataForm
             Loop
             ' The view reloads once, after all rows are written.
             ClearDetailFields()
-            LoadDataSourceOrInitialize()
+            LoadFundMembers()
             RefreshSummary()
         End If
     End Sub
@@ -54,12 +54,12 @@ Partial Public Class EmployeeDataForm
     End Sub
 
     'bắt sự kiện click button xóa
-    Private Sub EnableControl(ByVal sender As Object, ByVal e As EventArgs) Handles EmployeeCodeBox.TextChanged
+    Private Sub EnableNoteBox(ByVal sender As Object, ByVal e As EventArgs) Handles EmployeeCodeBox.TextChanged
         NoteBox.Enabled = True
     End Sub
 
 
-    Private Sub DeleteEmployeeData(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteButton.Click
+    Private Sub DeleteCircumstance(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteButton.Click
         _dataSource.MANV = EmployeeCodeBox.Text.Trim()
         Dim parameters = New ArrayList(1)
         parameters.Add(New SqlParameter("@MANV", _dataSource.MANV))

@@ -8,7 +8,7 @@ Partial Class EmployeeDataForm
     Friend WithEvents StateValue3 As CaptionBar
     Friend WithEvents StateValue4 As ButtonToolBar
     Friend WithEvents StateValue5 As CaptionBar
-    Friend WithEvents StateValue6 As TabbedPanel
+    Friend WithEvents TabControl As TabbedPanel
     Friend WithEvents StateValue7 As TabPageControl
     Friend WithEvents StateValue8 As TabPageControl
     Friend WithEvents StateValue9 As TabPageControl
@@ -52,9 +52,9 @@ Partial Class EmployeeDataForm
     Friend WithEvents LayoutPanel2 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents LayoutPanel3 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents OptionsGroup5 As System.Windows.Forms.GroupBox
-    Friend WithEvents StateValue28 As ToolButton
-    Friend WithEvents StateValue29 As ToolButton
-    Friend WithEvents StateValue30 As ToolButton
+    Friend WithEvents FetchDataButton As ToolButton
+    Friend WithEvents GroupButton As ToolButton
+    Friend WithEvents AllButton As ToolButton
     Friend WithEvents StateValue31 As TextEditor
     Friend WithEvents InfoLabel12 As System.Windows.Forms.Label
     Friend WithEvents StateValue32 As TextEditor

@@ -15,7 +15,6 @@ Partial Public Class EmployeeDataForm
     Friend WithEvents HeaderCaption As Object
     Friend WithEvents ToolBar As Object
     Friend WithEvents FooterCaption As Object
-    Friend WithEvents TabControl As Object
     Friend WithEvents SharedTabControlsPage As Object
     Friend WithEvents FirstTabPage As Object
     Friend WithEvents SecondTabPage As Object
@@ -57,9 +56,6 @@ Partial Public Class EmployeeDataForm
     Friend WithEvents FilterLayout As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents DetailLayout As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents FilterGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents FetchDataButton As Object
-    Friend WithEvents GroupButton As Object
-    Friend WithEvents AllButton As Object
     Friend WithEvents TotalAmountTextBox As Object
     Friend WithEvents TotalAmountLabel As System.Windows.Forms.Label
     Friend WithEvents TotalServiceCountTextBox As Object

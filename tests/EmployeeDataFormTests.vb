@@ -8,7 +8,7 @@ Public Class EmployeeDataFormTests
     End Sub
 
     Private Sub ShowTab(ByVal index As Integer)
-        _form.StateValue6.SelectedIndex = index
+        _form.TabControl.SelectedIndex = index
         Application.DoEvents()
     End Sub
 
@@ -20,12 +20,12 @@ Public Class EmployeeDataFormTests
     <Fact>
     Public Sub OpeningTheFormShowsItsFourTabsAndSwitchingLaysEachOut()
         Assert.Equal({"Thăm Hỏi Đoàn Viên", "Hoàn Cảnh Đoàn Viên", "Quỹ Tấm Lòng Vàng", "Bình Bầu Đoàn Viên"},
-                     _form.StateValue6.TabPages.Cast(Of TabPage).Select(Function(p) p.Text))
+                     _form.TabControl.TabPages.Cast(Of TabPage).Select(Function(p) p.Text))
         Assert.Equal(7, _form.StateValue4.Buttons.Count)
         Assert.Equal(11, _form.IconList.Images.Count)
-        Assert.False(_form.StateValue28.Visible)
+        Assert.False(_form.FetchDataButton.Visible)
         ShowTab(2)
-        Assert.True(_form.StateValue28.Visible)
+        Assert.True(_form.FetchDataButton.Visible)
         ShowTab(3)
         Assert.False(_form.SaveButton.Visible)
     End Sub
@@ -140,14 +140,14 @@ Public Class EmployeeDataFormTests
         ClickButton(_form.SaveButton)
         Assert.Equal(1, Query("select * from CD_QUYTLV where CD_MANV = '100001' and CD_GHICHU = 'Tháng 1'").Rows.Count)
 
-        ClickButton(_form.StateValue28)
+        ClickButton(_form.FetchDataButton)
         Assert.Equal(5, _form.ReportGrid.Rows.Count)
         ClickCell(_form.ReportGrid, 1, 1)
         Assert.Equal("Trần Thị Bình", _form.StateValue23.Text)
         _form.ReportGrid.Rows(1).Cells(1).Value = True
         _form.ReportGrid.Rows(2).Cells(1).Value = True
         AnswerAfter(Amounts(20000), DialogResult.OK)
-        ClickButton(_form.StateValue29)
+        ClickButton(_form.GroupButton)
         Assert.Equal({"100001 50000", "100002 20000", "100003 20000"},
                      Query("select CD_MANV || ' ' || cast(CD_SOTIEN as int) from CD_QUYTLV order by CD_MANV").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
 
@@ -156,9 +156,9 @@ Public Class EmployeeDataFormTests
         ClickCell(_form.ReportGrid, 1)
         Assert.Equal({"100002", "20000", "3", "90000"}, {_form.StateValue24.Text, Val(_form.StateValue21.Text).ToString, _form.StateValue32.Text, Val(_form.StateValue31.Text).ToString})
 
-        ClickButton(_form.StateValue28)
+        ClickButton(_form.FetchDataButton)
         AnswerAfter(Amounts(10000), DialogResult.OK)
-        ClickButton(_form.StateValue30)
+        ClickButton(_form.AllButton)
         Assert.Equal(50000D, Query("select sum(CD_SOTIEN) from CD_QUYTLV").Rows(0)(0))
         Assert.Equal({"5", "50000"}, {_form.StateValue32.Text, Val(_form.StateValue31.Text).ToString})
     End Sub
