@@ -1,5 +1,5 @@
 ''' <summary>The visit-amounts dialog of the union-member care form.</summary>
-Public Class Form1
+Public Class VisitAmountForm
     Inherits AmountDialog
 
     Public TienKH, TienTSL1, TienTSL2, TienBHXH, TienST, TienNamVien, TienPhauThuat, TienKHHGD, TienDamTang, TienKhoKhan As Decimal

@@ -53,12 +53,12 @@ Partial Public Class EmployeeDataForm
     Private Sub HandlePlaceholder(ByVal sender As Object, ByVal e As Object)
     End Sub
 
-    'bắt sự kiện click button xóa
     Private Sub EnableNoteBox(ByVal sender As Object, ByVal e As EventArgs) Handles EmployeeCodeBox.TextChanged
         NoteBox.Enabled = True
     End Sub
 
 
+    'bắt sự kiện click button xóa
     Private Sub DeleteCircumstance(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteButton.Click
         _dataSource.MANV = EmployeeCodeBox.Text.Trim()
         Dim parameters = New ArrayList(1)

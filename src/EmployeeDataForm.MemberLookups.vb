@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Partial Public Class EmployeeDataForm
     Inherits Form
 
-    Dim _resultTable As DataTable ' ds table
+    Dim _resultTable As DataTable
 #Region "Textbox change Event"
     ''' <summary>
     ''' Looks up a team leader once exactly six characters are typed.

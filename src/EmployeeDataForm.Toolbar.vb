@@ -21,7 +21,7 @@ Partial Public Class EmployeeDataForm
     Friend WithEvents DeleteButton As ToolButton
     Friend WithEvents PrimaryControl As Object
     Friend WithEvents DataAccessor As Object
-    Dim db As DataTable
+    Dim _existingVisits As DataTable
 
     Private Sub SaveAndReload(ByVal s As Object, ByVal e As EventArgs) Handles SaveButton.Click
         ' Only tabs 0 to 2 are handled here; any other index saves and reloads nothing.
@@ -84,7 +84,7 @@ Partial Public Class EmployeeDataForm
     Private Sub SaveRecordAndReload()
         ' Pending grid edits are committed before the dialog opens.
         ReportGrid.UpdateData()
-        Dim f As New Form1
+        Dim f As New VisitAmountForm
         f.ShowDialog()
         f.Dispose()
         ' The dialog is always shown first, but nothing is saved unless both codes are non-empty
@@ -116,8 +116,8 @@ Partial Public Class EmployeeDataForm
                 DataAccessor = New UnionMemberData
                 ' The record is looked up with the filled-in values: if any row comes back it is
                 ' updated, otherwise a new one is inserted.
-                db = DataAccessor.LoadDS(_dataSource)
-                If db.Rows.Count > 0 Then
+                _existingVisits = DataAccessor.LoadDS(_dataSource)
+                If _existingVisits.Rows.Count > 0 Then
                     DataAccessor.UpdateInfo(_dataSource)
                 Else
                     DataAccessor.InsertInfo(_dataSource)
