@@ -1,10 +1,6 @@
 Partial Public Class EmployeeForm
     Inherits Form
 
-#Region "Declarations"
-
-#End Region
-
     ''' <summary>
     ''' Browse mode sets the mode label to "DELETE", locks the detail fields and fills
     ''' _employeeTable with the division's employees.

@@ -11,6 +11,4 @@ Partial Class EmployeeForm
         MyBase.Dispose(disposing)
     End Sub
 
-    'Requerido por el Diseñador de Windows Forms
-
 End Class

@@ -21,11 +21,11 @@ Partial Public Class EmployeeForm
                     End If
                 End If
             Next
-            ' A zero total formats as ".00", which Val still reads as 0 for the net below.
+            ' A zero total formats as ".00", which Val still reads as 0 for the increment below.
             SupplierTextBox.Text = Format(_grossTotal, "#.00")
             CommentTextBox.Text = Format(_othersTotal, "#.00")
-            ' Net is the salary total minus InvoiceNumberTextBox, both read back from the
-            ' two-decimal text (1500.50 - 200 = 1300.50).
+            ' The increment is the gross (SupplierTextBox) minus the previous rate
+            ' (InvoiceNumberTextBox), both read back from the two-decimal text (1500.50 - 200 = 1300.50).
             CustomerTextBox.Text = Format(Val(SupplierTextBox.Text) - Val(InvoiceNumberTextBox.Text), "#.00")
         End If
     End Sub
