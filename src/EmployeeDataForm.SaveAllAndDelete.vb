@@ -3,10 +3,6 @@ Imports System.Data.SqlClient
 Partial Public Class EmployeeDataForm
     Inherits System.Windows.Forms.Form
 
-#Region "Khai báo"
-
-#End Region
-
     'Xử lý sự kiện
 #Region "Sự kiện"
 
